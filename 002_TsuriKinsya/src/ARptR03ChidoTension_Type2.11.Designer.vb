@@ -1,0 +1,82 @@
+Partial Public Class ARptR03ChidoTension_Type2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+#Region "Windows フォーム デザイナで生成されたコード "
+
+    Friend WithEvents txtPageNoAll As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtPageNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox136 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtMainTitle As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTime As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Line1 As DataDynamics.ActiveReports.Line
+    Friend WithEvents GroupHeader1 As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents GroupFooter1 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents txtLineNameTCount As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtKentouJyoutai As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtExplain1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtExplain2 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtExplain3 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents GroupHeader2 As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents GroupFooter2 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents Line4 As DataDynamics.ActiveReports.Line
+    Friend WithEvents Line5 As DataDynamics.ActiveReports.Line
+    Friend WithEvents txtDipMax01 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax02 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax03 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax04 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax05 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax06 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax07 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax08 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax09 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax10 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax11 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax12 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax13 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax14 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax15 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax16 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax17 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax18 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax19 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDipMax20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Line6 As DataDynamics.ActiveReports.Line
+    Friend WithEvents txtLmax01 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax02 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax03 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax04 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax05 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax06 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax07 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax08 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax09 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax10 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax11 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax12 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax13 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax14 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax15 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax16 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax17 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax18 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax19 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtLmax20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox47 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Line7 As DataDynamics.ActiveReports.Line
+    Friend WithEvents txtTNoGF01 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF02 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF03 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF04 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF05 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF06 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF07 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF08 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF09 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF10 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF11 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTNoGF12 As DataDynamics.ActiveReports.TextBox
+#End Region
+
+End Class

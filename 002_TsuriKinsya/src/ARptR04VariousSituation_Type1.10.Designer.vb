@@ -1,0 +1,7 @@
+Imports DataDynamics.ActiveReports 
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class ARptR04VariousSituation_Type1
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class

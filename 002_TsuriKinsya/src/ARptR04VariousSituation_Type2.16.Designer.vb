@@ -1,0 +1,84 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ARptR04VariousSituation_Type2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    Friend WithEvents txtSib31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib33 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib35 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib38 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib39 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib40 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib41 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtSib42 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox56 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox57 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox58 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents Line10 As DataDynamics.ActiveReports.Line
+    Friend WithEvents txtP22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP26 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP30 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP33 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP35 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP38 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP39 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP40 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP41 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtP42 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox82 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV26 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV30 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV33 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV35 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV38 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV39 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV40 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV41 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtV42 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH26 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH30 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH33 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH35 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH38 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtH39 As DataDynamics.ActiveReports.TextBox
+End Class

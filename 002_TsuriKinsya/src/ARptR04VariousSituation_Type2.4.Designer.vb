@@ -1,0 +1,750 @@
+Partial Public Class ARptR04VariousSituation_Type2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    'メモ: 以下のプロシージャは Active Reports デザイナで必要です。
+    'Active Reports デザイナを使用して変更できます。  
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart4()
+        '
+        'txtP11
+        '
+        Me.txtP11.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP11.Height = 0.1496063!
+        Me.txtP11.Left = 5.5!
+        Me.txtP11.Name = "txtP11"
+        Me.txtP11.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP11.Text = Nothing
+        Me.txtP11.Top = 1.092782!
+        Me.txtP11.Width = 0.472441!
+        '
+        'txtP12
+        '
+        Me.txtP12.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP12.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP12.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP12.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP12.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP12.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP12.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP12.Height = 0.1496063!
+        Me.txtP12.Left = 5.989583!
+        Me.txtP12.Name = "txtP12"
+        Me.txtP12.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP12.Text = Nothing
+        Me.txtP12.Top = 1.092782!
+        Me.txtP12.Width = 0.472441!
+        '
+        'txtP13
+        '
+        Me.txtP13.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP13.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP13.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP13.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP13.Height = 0.1496063!
+        Me.txtP13.Left = 6.479167!
+        Me.txtP13.Name = "txtP13"
+        Me.txtP13.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP13.Text = Nothing
+        Me.txtP13.Top = 1.092782!
+        Me.txtP13.Width = 0.472441!
+        '
+        'txtP14
+        '
+        Me.txtP14.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP14.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP14.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP14.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP14.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP14.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP14.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP14.Height = 0.1496063!
+        Me.txtP14.Left = 6.96875!
+        Me.txtP14.Name = "txtP14"
+        Me.txtP14.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP14.Text = Nothing
+        Me.txtP14.Top = 1.092782!
+        Me.txtP14.Width = 0.472441!
+        '
+        'txtP15
+        '
+        Me.txtP15.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP15.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP15.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP15.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP15.Height = 0.1496063!
+        Me.txtP15.Left = 7.458334!
+        Me.txtP15.Name = "txtP15"
+        Me.txtP15.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP15.Text = Nothing
+        Me.txtP15.Top = 1.092782!
+        Me.txtP15.Width = 0.472441!
+        '
+        'txtP16
+        '
+        Me.txtP16.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP16.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP16.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP16.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP16.Height = 0.1496063!
+        Me.txtP16.Left = 7.947917!
+        Me.txtP16.Name = "txtP16"
+        Me.txtP16.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP16.Text = Nothing
+        Me.txtP16.Top = 1.092782!
+        Me.txtP16.Width = 0.472441!
+        '
+        'txtP17
+        '
+        Me.txtP17.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP17.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP17.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP17.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP17.Height = 0.1496063!
+        Me.txtP17.Left = 8.4375!
+        Me.txtP17.Name = "txtP17"
+        Me.txtP17.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP17.Text = Nothing
+        Me.txtP17.Top = 1.092782!
+        Me.txtP17.Width = 0.472441!
+        '
+        'txtP18
+        '
+        Me.txtP18.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP18.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP18.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP18.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP18.Height = 0.1496063!
+        Me.txtP18.Left = 8.927083!
+        Me.txtP18.Name = "txtP18"
+        Me.txtP18.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP18.Text = Nothing
+        Me.txtP18.Top = 1.092782!
+        Me.txtP18.Width = 0.472441!
+        '
+        'txtP19
+        '
+        Me.txtP19.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP19.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP19.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP19.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP19.Height = 0.1496063!
+        Me.txtP19.Left = 9.416667!
+        Me.txtP19.Name = "txtP19"
+        Me.txtP19.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP19.Text = Nothing
+        Me.txtP19.Top = 1.092782!
+        Me.txtP19.Width = 0.472441!
+        '
+        'txtP20
+        '
+        Me.txtP20.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP20.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP20.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP20.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP20.Height = 0.1496063!
+        Me.txtP20.Left = 9.906251!
+        Me.txtP20.Name = "txtP20"
+        Me.txtP20.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP20.Text = Nothing
+        Me.txtP20.Top = 1.092782!
+        Me.txtP20.Width = 0.472441!
+        '
+        'txtP21
+        '
+        Me.txtP21.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtP21.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP21.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtP21.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP21.Border.RightColor = System.Drawing.Color.Black
+        Me.txtP21.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP21.Border.TopColor = System.Drawing.Color.Black
+        Me.txtP21.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtP21.Height = 0.1496063!
+        Me.txtP21.Left = 10.39583!
+        Me.txtP21.Name = "txtP21"
+        Me.txtP21.Style = "text-align: center; white-space: nowrap; "
+        Me.txtP21.Text = Nothing
+        Me.txtP21.Top = 1.092782!
+        Me.txtP21.Width = 0.472441!
+        '
+        'TextBox30
+        '
+        Me.TextBox30.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox30.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox30.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox30.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox30.Height = 0.1496063!
+        Me.TextBox30.Left = 0.0!
+        Me.TextBox30.Name = "TextBox30"
+        Me.TextBox30.Style = "text-align: center; white-space: nowrap; "
+        Me.TextBox30.Text = "P"
+        Me.TextBox30.Top = 1.092782!
+        Me.TextBox30.Width = 0.472441!
+        '
+        'txtV01
+        '
+        Me.txtV01.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV01.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV01.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV01.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV01.Height = 0.1496063!
+        Me.txtV01.Left = 0.6041667!
+        Me.txtV01.Name = "txtV01"
+        Me.txtV01.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV01.Text = Nothing
+        Me.txtV01.Top = 0.8011153!
+        Me.txtV01.Width = 0.472441!
+        '
+        'txtV02
+        '
+        Me.txtV02.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV02.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV02.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV02.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV02.Height = 0.1496063!
+        Me.txtV02.Left = 1.09375!
+        Me.txtV02.Name = "txtV02"
+        Me.txtV02.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV02.Text = Nothing
+        Me.txtV02.Top = 0.8011153!
+        Me.txtV02.Width = 0.472441!
+        '
+        'txtV03
+        '
+        Me.txtV03.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV03.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV03.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV03.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV03.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV03.Height = 0.1496063!
+        Me.txtV03.Left = 1.583333!
+        Me.txtV03.Name = "txtV03"
+        Me.txtV03.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV03.Text = Nothing
+        Me.txtV03.Top = 0.8011153!
+        Me.txtV03.Width = 0.472441!
+        '
+        'txtV04
+        '
+        Me.txtV04.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV04.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV04.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV04.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV04.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV04.Height = 0.1496063!
+        Me.txtV04.Left = 2.072917!
+        Me.txtV04.Name = "txtV04"
+        Me.txtV04.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV04.Text = Nothing
+        Me.txtV04.Top = 0.8011153!
+        Me.txtV04.Width = 0.472441!
+        '
+        'txtV05
+        '
+        Me.txtV05.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV05.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV05.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV05.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV05.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV05.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV05.Height = 0.1496063!
+        Me.txtV05.Left = 2.5625!
+        Me.txtV05.Name = "txtV05"
+        Me.txtV05.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV05.Text = Nothing
+        Me.txtV05.Top = 0.8011153!
+        Me.txtV05.Width = 0.472441!
+        '
+        'txtV06
+        '
+        Me.txtV06.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV06.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV06.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV06.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV06.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV06.Height = 0.1496063!
+        Me.txtV06.Left = 3.052083!
+        Me.txtV06.Name = "txtV06"
+        Me.txtV06.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV06.Text = Nothing
+        Me.txtV06.Top = 0.8011153!
+        Me.txtV06.Width = 0.472441!
+        '
+        'txtV07
+        '
+        Me.txtV07.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV07.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV07.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV07.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV07.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV07.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV07.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV07.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV07.Height = 0.1496063!
+        Me.txtV07.Left = 3.541667!
+        Me.txtV07.Name = "txtV07"
+        Me.txtV07.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV07.Text = Nothing
+        Me.txtV07.Top = 0.8011153!
+        Me.txtV07.Width = 0.472441!
+        '
+        'txtV08
+        '
+        Me.txtV08.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV08.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV08.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV08.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV08.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV08.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV08.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV08.Height = 0.1496063!
+        Me.txtV08.Left = 4.03125!
+        Me.txtV08.Name = "txtV08"
+        Me.txtV08.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV08.Text = Nothing
+        Me.txtV08.Top = 0.8011153!
+        Me.txtV08.Width = 0.472441!
+        '
+        'txtV09
+        '
+        Me.txtV09.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV09.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV09.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV09.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV09.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV09.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV09.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV09.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV09.Height = 0.1496063!
+        Me.txtV09.Left = 4.520833!
+        Me.txtV09.Name = "txtV09"
+        Me.txtV09.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV09.Text = Nothing
+        Me.txtV09.Top = 0.8011153!
+        Me.txtV09.Width = 0.472441!
+        '
+        'txtV10
+        '
+        Me.txtV10.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV10.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV10.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV10.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV10.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV10.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV10.Height = 0.1496063!
+        Me.txtV10.Left = 5.010417!
+        Me.txtV10.Name = "txtV10"
+        Me.txtV10.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV10.Text = Nothing
+        Me.txtV10.Top = 0.8011153!
+        Me.txtV10.Width = 0.472441!
+        '
+        'txtV11
+        '
+        Me.txtV11.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV11.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV11.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV11.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV11.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV11.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV11.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV11.Height = 0.1496063!
+        Me.txtV11.Left = 5.5!
+        Me.txtV11.Name = "txtV11"
+        Me.txtV11.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV11.Text = Nothing
+        Me.txtV11.Top = 0.8011153!
+        Me.txtV11.Width = 0.472441!
+        '
+        'txtV12
+        '
+        Me.txtV12.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV12.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV12.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV12.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV12.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV12.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV12.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV12.Height = 0.1496063!
+        Me.txtV12.Left = 5.989583!
+        Me.txtV12.Name = "txtV12"
+        Me.txtV12.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV12.Text = Nothing
+        Me.txtV12.Top = 0.8011153!
+        Me.txtV12.Width = 0.472441!
+        '
+        'txtV13
+        '
+        Me.txtV13.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV13.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV13.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV13.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV13.Height = 0.1496063!
+        Me.txtV13.Left = 6.479167!
+        Me.txtV13.Name = "txtV13"
+        Me.txtV13.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV13.Text = Nothing
+        Me.txtV13.Top = 0.8011153!
+        Me.txtV13.Width = 0.472441!
+        '
+        'txtV14
+        '
+        Me.txtV14.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV14.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV14.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV14.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV14.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV14.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV14.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV14.Height = 0.1496063!
+        Me.txtV14.Left = 6.96875!
+        Me.txtV14.Name = "txtV14"
+        Me.txtV14.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV14.Text = Nothing
+        Me.txtV14.Top = 0.8011153!
+        Me.txtV14.Width = 0.472441!
+        '
+        'txtV15
+        '
+        Me.txtV15.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV15.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV15.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV15.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV15.Height = 0.1496063!
+        Me.txtV15.Left = 7.458334!
+        Me.txtV15.Name = "txtV15"
+        Me.txtV15.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV15.Text = Nothing
+        Me.txtV15.Top = 0.8011153!
+        Me.txtV15.Width = 0.472441!
+        '
+        'txtV16
+        '
+        Me.txtV16.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV16.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV16.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV16.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV16.Height = 0.1496063!
+        Me.txtV16.Left = 7.947917!
+        Me.txtV16.Name = "txtV16"
+        Me.txtV16.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV16.Text = Nothing
+        Me.txtV16.Top = 0.8011153!
+        Me.txtV16.Width = 0.472441!
+        '
+        'txtV17
+        '
+        Me.txtV17.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV17.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV17.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV17.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV17.Height = 0.1496063!
+        Me.txtV17.Left = 8.4375!
+        Me.txtV17.Name = "txtV17"
+        Me.txtV17.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV17.Text = Nothing
+        Me.txtV17.Top = 0.8011153!
+        Me.txtV17.Width = 0.472441!
+        '
+        'txtV18
+        '
+        Me.txtV18.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV18.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV18.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV18.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV18.Height = 0.1496063!
+        Me.txtV18.Left = 8.927083!
+        Me.txtV18.Name = "txtV18"
+        Me.txtV18.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV18.Text = Nothing
+        Me.txtV18.Top = 0.8011153!
+        Me.txtV18.Width = 0.472441!
+        '
+        'txtV19
+        '
+        Me.txtV19.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV19.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV19.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV19.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV19.Height = 0.1496063!
+        Me.txtV19.Left = 9.416667!
+        Me.txtV19.Name = "txtV19"
+        Me.txtV19.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV19.Text = Nothing
+        Me.txtV19.Top = 0.8011153!
+        Me.txtV19.Width = 0.472441!
+        '
+        'txtV20
+        '
+        Me.txtV20.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV20.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV20.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV20.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV20.Height = 0.1496063!
+        Me.txtV20.Left = 9.90625!
+        Me.txtV20.Name = "txtV20"
+        Me.txtV20.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV20.Text = Nothing
+        Me.txtV20.Top = 0.8011153!
+        Me.txtV20.Width = 0.472441!
+        '
+        'txtV21
+        '
+        Me.txtV21.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtV21.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV21.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtV21.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV21.Border.RightColor = System.Drawing.Color.Black
+        Me.txtV21.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV21.Border.TopColor = System.Drawing.Color.Black
+        Me.txtV21.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtV21.Height = 0.1496063!
+        Me.txtV21.Left = 10.39583!
+        Me.txtV21.Name = "txtV21"
+        Me.txtV21.Style = "text-align: center; white-space: nowrap; "
+        Me.txtV21.Text = Nothing
+        Me.txtV21.Top = 0.8011153!
+        Me.txtV21.Width = 0.472441!
+        '
+        'txtH01
+        '
+        Me.txtH01.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH01.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH01.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH01.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH01.Height = 0.1496063!
+        Me.txtH01.Left = 0.6041667!
+        Me.txtH01.Name = "txtH01"
+        Me.txtH01.Style = "text-align: center; white-space: nowrap; "
+        Me.txtH01.Text = Nothing
+        Me.txtH01.Top = 0.9528048!
+        Me.txtH01.Width = 0.472441!
+        '
+        'txtH02
+        '
+        Me.txtH02.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH02.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH02.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH02.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH02.Height = 0.1496063!
+        Me.txtH02.Left = 1.09375!
+        Me.txtH02.Name = "txtH02"
+        Me.txtH02.Style = "text-align: center; white-space: nowrap; "
+        Me.txtH02.Text = Nothing
+        Me.txtH02.Top = 0.9528048!
+        Me.txtH02.Width = 0.472441!
+        '
+        'txtH03
+        '
+        Me.txtH03.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH03.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH03.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH03.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH03.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH03.Height = 0.1496063!
+        Me.txtH03.Left = 1.583333!
+        Me.txtH03.Name = "txtH03"
+        Me.txtH03.Style = "text-align: center; white-space: nowrap; "
+        Me.txtH03.Text = Nothing
+        Me.txtH03.Top = 0.9528048!
+        Me.txtH03.Width = 0.472441!
+        '
+        'txtH04
+        '
+        Me.txtH04.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH04.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH04.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH04.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH04.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH04.Height = 0.1496063!
+        Me.txtH04.Left = 2.072917!
+        Me.txtH04.Name = "txtH04"
+        Me.txtH04.Style = "text-align: center; white-space: nowrap; "
+        Me.txtH04.Text = Nothing
+        Me.txtH04.Top = 0.9528048!
+        Me.txtH04.Width = 0.472441!
+        '
+        'txtH05
+        '
+        Me.txtH05.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH05.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH05.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH05.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH05.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH05.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH05.Height = 0.1496063!
+        Me.txtH05.Left = 2.5625!
+        Me.txtH05.Name = "txtH05"
+        Me.txtH05.Style = "text-align: center; white-space: nowrap; "
+        Me.txtH05.Text = Nothing
+        Me.txtH05.Top = 0.9528048!
+        Me.txtH05.Width = 0.472441!
+        '
+        'txtH06
+        '
+        Me.txtH06.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH06.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH06.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH06.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH06.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH06.Height = 0.1496063!
+        Me.txtH06.Left = 3.052083!
+        Me.txtH06.Name = "txtH06"
+        Me.txtH06.Style = "text-align: center; white-space: nowrap; "
+        Me.txtH06.Text = Nothing
+        Me.txtH06.Top = 0.9528048!
+        Me.txtH06.Width = 0.472441!
+        '
+        'txtH07
+        '
+        Me.txtH07.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH07.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH07.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH07.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH07.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH07.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH07.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH07.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH07.Height = 0.1496063!
+        Me.txtH07.Left = 3.541667!
+        Me.txtH07.Name = "txtH07"
+        Me.txtH07.Style = "text-align: center; white-space: nowrap; "
+        Me.txtH07.Text = Nothing
+        Me.txtH07.Top = 0.9528048!
+        Me.txtH07.Width = 0.472441!
+        '
+        'txtH08
+        '
+        Me.txtH08.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH08.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH08.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH08.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH08.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH08.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH08.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH08.Height = 0.1496063!
+        Me.txtH08.Left = 4.03125!
+        Me.txtH08.Name = "txtH08"
+        Me.txtH08.Style = "text-align: center; white-space: nowrap; "
+        Me.txtH08.Text = Nothing
+        Me.txtH08.Top = 0.9528048!
+        Me.txtH08.Width = 0.472441!
+        '
+        'txtH09
+        '
+        Me.txtH09.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH09.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH09.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH09.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+    End Sub
+
+End Class

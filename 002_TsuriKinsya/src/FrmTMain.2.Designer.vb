@@ -1,0 +1,54 @@
+Partial Class FrmTMain
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents msp As System.Windows.Forms.MenuStrip
+    Private WithEvents tsmFile As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspCalc As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspMainMenu As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tsmEdit As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspAllClear As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents tspCut As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspCopy As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspPaste As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tsmTool As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspTaniTrans As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents tspWireRopeMainte As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents tspSaveSetting As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspAutoSaveSetting As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tsmHelp As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspVerInfo As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents gpbMessage As System.Windows.Forms.GroupBox
+    Private WithEvents rtxtHelp As System.Windows.Forms.RichTextBox
+    Private WithEvents gpbTani As System.Windows.Forms.GroupBox
+    Private WithEvents rdoCgs As System.Windows.Forms.RadioButton
+    Private WithEvents rdoSi As System.Windows.Forms.RadioButton
+    Private WithEvents dgvWireRope1 As Gslsn08.Win.Forms.DataGridView_Cust
+    Private WithEvents dgvWireRope2 As Gslsn08.Win.Forms.DataGridView_Cust
+    Private WithEvents dgvPowerLine2 As Gslsn08.Win.Forms.DataGridView_Cust
+    Private WithEvents dgvPowerLine1 As Gslsn08.Win.Forms.DataGridView_Cust
+    Private WithEvents btnCalc As System.Windows.Forms.Button
+    Private WithEvents btnGoBackMainMenu As System.Windows.Forms.Button
+    Private WithEvents btnFileSave As System.Windows.Forms.Button
+    Private WithEvents btnFileOpen As System.Windows.Forms.Button
+    Private WithEvents gpbFile As System.Windows.Forms.GroupBox
+    Private WithEvents tspFileSave As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents tspFileOpen As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents gpbShijiLineSelect As System.Windows.Forms.GroupBox
+    Private WithEvents tclShijiSen As System.Windows.Forms.TabControl
+    Private WithEvents tabShijiRope As System.Windows.Forms.TabPage
+    Private WithEvents tabShijiPL As System.Windows.Forms.TabPage
+    Private WithEvents cmbShijiWR As Gslsn08.Win.Forms.ComboBox_Cust
+    Private WithEvents cmbShijiPL As Gslsn08.Win.Forms.ComboBox_Cust
+    Private WithEvents txtWRDanseiKeisuu As Gslsn08.Win.Forms.TextBox_Cust
+    Private WithEvents gpbSG As System.Windows.Forms.GroupBox
+    Private WithEvents clmWRSosenkei As System.Windows.Forms.DataGridViewTextBoxColumn
+    Private WithEvents clmWRDanmenseki As System.Windows.Forms.DataGridViewTextBoxColumn
+    Private WithEvents clmWRSetsudanKajyuu As System.Windows.Forms.DataGridViewTextBoxColumn
+    Private WithEvents clmWRTaniWeight As System.Windows.Forms.DataGridViewTextBoxColumn
+    Private WithEvents clmPLSenBoutyouKeisuu As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
