@@ -115,6 +115,15 @@ Public Class ClsCH
         Renzoku_Tenkaiji
         Renzoku_Ensenji
         Renzoku_Kaisyuuji
+        '呼出し元の名前(上の値の別名)
+        TanDokuKoukan = Tandoku
+        Ken_Tanmonosu = Tandoku
+        InitialTension = Renzoku_Tenkaiji
+        BefOrAftKousa = Renzoku_Ensenji
+        Senzai = Renzoku_Kaisyuuji
+        RenKoukanEndEndEkidou = Renzoku_Tenkaiji
+        RenKoukanFreeEndEkidou = Renzoku_Ensenji
+        RenKoukanFreeFreeEkidou = Renzoku_Kaisyuuji
     End Enum
 
     Public Enum ShijisenType

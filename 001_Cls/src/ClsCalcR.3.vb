@@ -260,6 +260,9 @@ Partial Public Class ClsCalcR
             If resultShijisenTensionSI = ClsCHR.CalcResult.OverflowExceptionNaN OrElse _
                resultShijisenTension = ClsCHR.CalcResult.OverflowExceptionNaN Then
                 Return ClsCHR.CalcResult.OverflowExceptionNaN
+            ElseIf resultShijisenTensionSI = ClsCHR.CalcResult.MaxShijiTensionSmall OrElse _
+                   resultShijisenTension = ClsCHR.CalcResult.MaxShijiTensionSmall Then
+                Return ClsCHR.CalcResult.MaxShijiTensionSmall
             ElseIf resultShijisenTensionSI = ClsCHR.CalcResult.CollisionWithObstacle_Si AndAlso _
                    resultShijisenTension = ClsCHR.CalcResult.CollisionWithObstacle_Cgs Then
                 Return ClsCHR.CalcResult.CollisionWithObstacle_SiCgs

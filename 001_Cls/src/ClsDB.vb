@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports JetOleDb
 Imports Gslsn08.Win.Forms
 Imports System.IO
 
@@ -156,9 +156,8 @@ Public Class ClsDB
 
         If Not File.Exists(strPath) Then
 
-            With PLCMessage.Share
 
-                Select Case .MSG_FileRestore(strPath)
+                Select Case PLCMessage.Share.MSG_FileRestore(strPath)
 
                     Case Windows.Forms.DialogResult.No
 
@@ -189,7 +188,6 @@ Public Class ClsDB
 
                 End Select
 
-            End With
 
         End If
 

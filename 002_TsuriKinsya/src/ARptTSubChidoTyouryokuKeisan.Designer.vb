@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Public Class ARptTSubChidoTyouryokuKeisan
+Partial Public Class ARptTSubChidoTyouryokuKeisan
     Inherits DataDynamics.ActiveReports.ActiveReport3
 
     'ActiveReport はフォームを上書きします。Dispose をオーバーライドします

@@ -2,7 +2,7 @@
 ''' Sub-report listing span, sag, tension, sideways swing and added sag. SI or gravitational units
 ''' are chosen by the print-unit flag.
 ''' </summary>
-Public Class ARptTSubChidoTyouryokuKeisan
+Partial Public Class ARptTSubChidoTyouryokuKeisan
 
 #Region "メンバ変数"
     Private _IstFrmTMain As FrmTMain

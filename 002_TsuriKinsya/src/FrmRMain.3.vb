@@ -486,6 +486,7 @@ Partial Public Class FrmRMain
     Private Sub tspFileMenu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tspFileSave.Click, tspFileOpen.Click, tspCalc.Click, tspMainMenu.Click
         Dim tspF As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
         If tspF.Equals(Me.tspCalc) Then
+            Call CalcStart()
         ElseIf tspF.Equals(Me.tspFileOpen) Then
             Call OpenFile()
         ElseIf tspF.Equals(Me.tspFileSave) Then

@@ -389,7 +389,7 @@ Partial Public Class FrmRMain
                         Case Cls.ClsCHR.CalcResult.CalcAbort
                             Exit Sub
 
-                        Case Cls.ClsCHR.CalcResult.ChokusenKN_Error_SG
+                        Case Cls.ClsCHR.CalcResult.ChokusenKN_Error_SG, Cls.ClsCHR.CalcResult.DakikakuImaginaryNumber
                             PLCMessage.S010TsuriKinsya.MSG_HorizontalTensionCalcError()
                             Exit Sub
 
