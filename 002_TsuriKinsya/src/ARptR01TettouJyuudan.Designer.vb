@@ -370,7 +370,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox5.Style = "text-align: center; "
         Me.TextBox5.Text = "S[m]"
         Me.TextBox5.Top = 0.02312992!
-        Me.TextBox5.Width = 0.7874016!
+        Me.TextBox5.Width = 0.6874016!
         '
         'TextBox6
         '
@@ -383,12 +383,12 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox6.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox6.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox6.Height = 0.1574803!
-        Me.TextBox6.Left = 2.755905!
+        Me.TextBox6.Left = 2.655905!
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Style = "text-align: center; "
         Me.TextBox6.Text = "H[m]"
         Me.TextBox6.Top = 0.02312992!
-        Me.TextBox6.Width = 0.7874016!
+        Me.TextBox6.Width = 0.6874016!
         '
         'TextBox7
         '
@@ -401,7 +401,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox7.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox7.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox7.Height = 0.1574803!
-        Me.TextBox7.Left = 3.543307!
+        Me.TextBox7.Left = 3.343307!
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Style = "text-align: center; "
         Me.TextBox7.Text = "L1[m]"
@@ -419,7 +419,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox8.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox8.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox8.Height = 0.1574803!
-        Me.TextBox8.Left = 4.212598!
+        Me.TextBox8.Left = 4.012598!
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Style = "text-align: center; "
         Me.TextBox8.Text = "L2[m]"
@@ -437,7 +437,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox9.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox9.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox9.Height = 0.1574803!
-        Me.TextBox9.Left = 4.881889!
+        Me.TextBox9.Left = 4.681889!
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Style = "text-align: center; "
         Me.TextBox9.Text = "L3[m]"
@@ -455,7 +455,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox10.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox10.Height = 0.1574803!
-        Me.TextBox10.Left = 5.551181!
+        Me.TextBox10.Left = 5.351181!
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Style = "text-align: center; "
         Me.TextBox10.Text = "θ[°]"
@@ -473,7 +473,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox11.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox11.Height = 0.1574803!
-        Me.TextBox11.Left = 6.141732!
+        Me.TextBox11.Left = 5.941732!
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Style = "text-align: center; "
         Me.TextBox11.Text = "θ[’]"
@@ -491,7 +491,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox12.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox12.Height = 0.1574803!
-        Me.TextBox12.Left = 6.732283!
+        Me.TextBox12.Left = 6.532283!
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Style = "text-align: center; "
         Me.TextBox12.Text = "a[m]"
@@ -509,7 +509,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox13.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox13.Height = 0.1574803!
-        Me.TextBox13.Left = 7.440945!
+        Me.TextBox13.Left = 7.240945!
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Style = "text-align: center; "
         Me.TextBox13.Text = "b[m]"
@@ -527,7 +527,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox14.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox14.Height = 0.1574803!
-        Me.TextBox14.Left = 8.149606!
+        Me.TextBox14.Left = 7.949606!
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Style = "text-align: center; "
         Me.TextBox14.Text = "c[m]"
@@ -545,7 +545,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox15.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox15.Height = 0.1574803!
-        Me.TextBox15.Left = 8.858267!
+        Me.TextBox15.Left = 8.658267!
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Style = "text-align: center; "
         Me.TextBox15.Text = "δ[m]"
@@ -563,12 +563,12 @@ Partial Public Class ARptR01TettouJyuudan
         Me.TextBox16.Border.TopColor = System.Drawing.Color.Black
         Me.TextBox16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.TextBox16.Height = 0.1574803!
-        Me.TextBox16.Left = 9.566929!
+        Me.TextBox16.Left = 9.366929!
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Style = "text-align: center; "
         Me.TextBox16.Text = "補正支持点高低差[m]"
         Me.TextBox16.Top = 0.02312992!
-        Me.TextBox16.Width = 1.334651!
+        Me.TextBox16.Width = 1.534651!
         '
         'Line3
         '
@@ -651,7 +651,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtS.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtS.Text = Nothing
         Me.txtS.Top = 0.02312992!
-        Me.txtS.Width = 0.7874016!
+        Me.txtS.Width = 0.6874016!
         '
         'txtH
         '
@@ -664,12 +664,12 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtH.Border.TopColor = System.Drawing.Color.Black
         Me.txtH.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtH.Height = 0.1574803!
-        Me.txtH.Left = 2.755905!
+        Me.txtH.Left = 2.655905!
         Me.txtH.Name = "txtH"
         Me.txtH.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtH.Text = Nothing
         Me.txtH.Top = 0.02312992!
-        Me.txtH.Width = 0.7874016!
+        Me.txtH.Width = 0.6874016!
         '
         'txtL1
         '
@@ -682,7 +682,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtL1.Border.TopColor = System.Drawing.Color.Black
         Me.txtL1.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtL1.Height = 0.1574803!
-        Me.txtL1.Left = 3.543307!
+        Me.txtL1.Left = 3.343307!
         Me.txtL1.Name = "txtL1"
         Me.txtL1.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtL1.Text = Nothing
@@ -700,7 +700,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtL2.Border.TopColor = System.Drawing.Color.Black
         Me.txtL2.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtL2.Height = 0.1574803!
-        Me.txtL2.Left = 4.212598!
+        Me.txtL2.Left = 4.012598!
         Me.txtL2.Name = "txtL2"
         Me.txtL2.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtL2.Text = Nothing
@@ -718,7 +718,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtL3.Border.TopColor = System.Drawing.Color.Black
         Me.txtL3.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtL3.Height = 0.1574803!
-        Me.txtL3.Left = 4.881889!
+        Me.txtL3.Left = 4.681889!
         Me.txtL3.Name = "txtL3"
         Me.txtL3.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtL3.Text = Nothing
@@ -736,7 +736,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtShita1.Border.TopColor = System.Drawing.Color.Black
         Me.txtShita1.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtShita1.Height = 0.1574803!
-        Me.txtShita1.Left = 5.551181!
+        Me.txtShita1.Left = 5.351181!
         Me.txtShita1.Name = "txtShita1"
         Me.txtShita1.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtShita1.Text = Nothing
@@ -754,7 +754,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtShita2.Border.TopColor = System.Drawing.Color.Black
         Me.txtShita2.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtShita2.Height = 0.1574803!
-        Me.txtShita2.Left = 6.141732!
+        Me.txtShita2.Left = 5.941732!
         Me.txtShita2.Name = "txtShita2"
         Me.txtShita2.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtShita2.Text = Nothing
@@ -772,7 +772,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtA.Border.TopColor = System.Drawing.Color.Black
         Me.txtA.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtA.Height = 0.1574803!
-        Me.txtA.Left = 6.732283!
+        Me.txtA.Left = 6.532283!
         Me.txtA.Name = "txtA"
         Me.txtA.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtA.Text = Nothing
@@ -790,7 +790,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtB.Border.TopColor = System.Drawing.Color.Black
         Me.txtB.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtB.Height = 0.1574803!
-        Me.txtB.Left = 7.440945!
+        Me.txtB.Left = 7.240945!
         Me.txtB.Name = "txtB"
         Me.txtB.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtB.Text = Nothing
@@ -808,7 +808,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtC.Border.TopColor = System.Drawing.Color.Black
         Me.txtC.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtC.Height = 0.1574803!
-        Me.txtC.Left = 8.149606!
+        Me.txtC.Left = 7.949606!
         Me.txtC.Name = "txtC"
         Me.txtC.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtC.Text = Nothing
@@ -826,7 +826,7 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtDelta.Border.TopColor = System.Drawing.Color.Black
         Me.txtDelta.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtDelta.Height = 0.1574803!
-        Me.txtDelta.Left = 8.858267!
+        Me.txtDelta.Left = 8.658267!
         Me.txtDelta.Name = "txtDelta"
         Me.txtDelta.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtDelta.Text = Nothing
@@ -844,12 +844,12 @@ Partial Public Class ARptR01TettouJyuudan
         Me.txtHoseiKouteisa.Border.TopColor = System.Drawing.Color.Black
         Me.txtHoseiKouteisa.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtHoseiKouteisa.Height = 0.1574803!
-        Me.txtHoseiKouteisa.Left = 9.566929!
+        Me.txtHoseiKouteisa.Left = 9.366929!
         Me.txtHoseiKouteisa.Name = "txtHoseiKouteisa"
         Me.txtHoseiKouteisa.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; white-space: nowrap; "
         Me.txtHoseiKouteisa.Text = Nothing
         Me.txtHoseiKouteisa.Top = 0.02312992!
-        Me.txtHoseiKouteisa.Width = 1.334651!
+        Me.txtHoseiKouteisa.Width = 1.534651!
         '
         'GroupFooter2
         '

@@ -60,7 +60,7 @@ Partial Public Class ARptTMain
         Me.txtMainTitle.Style = "ddo-char-set: 128; font-size: 9.75pt; vertical-align: middle; "
         Me.txtMainTitle.Text = "* 吊金車による延線施工設計(単独径間) *"
         Me.txtMainTitle.Top = 0!
-        Me.txtMainTitle.Width = 4.5!
+        Me.txtMainTitle.Width = 4.192914!
         '
         'txtTime
         '
@@ -74,12 +74,12 @@ Partial Public Class ARptTMain
         Me.txtTime.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.[None]
         Me.txtTime.CanGrow = False
         Me.txtTime.Height = 0.1979167!
-        Me.txtTime.Left = 4.897775!
+        Me.txtTime.Left = 4.192914!
         Me.txtTime.Name = "txtTime"
         Me.txtTime.Style = "ddo-char-set: 128; text-align: right; font-size: 9.75pt; font-family: ＭＳ 明朝; vertical-align: middle; "
         Me.txtTime.Text = "平成@@年@@月@@日"
         Me.txtTime.Top = 0!
-        Me.txtTime.Width = 1.795139!
+        Me.txtTime.Width = 2.5!
         '
         'Line1
         '

@@ -1,0 +1,147 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' テスト共通処理: HASP確認の後ろから、プログラム自身の画面を操作する
+''' </summary>
+Public Module Ui
+
+    Private _Started As Boolean
+    Private _Failure As Exception
+    Private ReadOnly _Queue As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private _Thread As Threading.Thread
+    Private _Top As TsuriKinsya.FrmTop
+
+    ''' <summary>
+    ''' body を1本の画面スレッド(STA)で実行する。全テストの画面は同じスレッドで作られ、
+    ''' メインメニュー(FrmTop)はプログラムと同じく最初に1度だけ作られて表示される
+    ''' </summary>
+    Public Sub Run(ByVal body As Action(Of TsuriKinsya.FrmTop))
+        If _Thread Is Nothing Then
+            _Thread = New Threading.Thread(Sub()
+                                               For Each a As Action In _Queue.GetConsumingEnumerable()
+                                                   a()
+                                               Next
+                                           End Sub)
+            _Thread.SetApartmentState(Threading.ApartmentState.STA)
+            _Thread.IsBackground = True
+            _Thread.Start()
+        End If
+        Dim err As Exception = Nothing
+        Dim done As New Threading.ManualResetEvent(False)
+        _Queue.Add(Sub()
+                       Try
+                           Behind()
+                           If _Top Is Nothing Then
+                               _Top = New TsuriKinsya.FrmTop
+                               _Top.Show()
+                           End If
+                           _Top.Visible = True
+                           body(_Top)
+                           Application.DoEvents()
+                           Rethrow()
+                       Catch ex As Exception
+                           err = ex
+                       Finally
+                           done.Set()
+                       End Try
+                   End Sub)
+        If Not done.WaitOne(180000) Then Throw New TimeoutException("画面操作が終わらない")
+        If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    ''' <summary>
+    ''' 作業フォルダ(./backup と ./C:/PLCData)を用意し、HASP確認フォームを表示せずに生成する
+    ''' (コンストラクタが IstFrmHaspCheck を登録する。表示すると拒否されるため表示しない)
+    ''' </summary>
+    Public Sub Behind()
+        If _Started Then Return
+        _Started = True
+        Dim here As String = Path.GetDirectoryName(GetType(Ui).Assembly.Location)
+        Dim backup As String = Path.GetFullPath(Path.Combine(here, "../../../../../002_TsuriKinsya/src/bin/Debug/net48/backup"))
+        Dim work As String = Path.Combine(Path.GetTempPath(), "tk-tests-" & Process.GetCurrentProcess().Id)
+        Directory.CreateDirectory(Path.Combine(work, "backup"))
+        For Each f As String In Directory.GetFiles(backup, "*.mdb")
+            File.Copy(f, Path.Combine(work, "backup", Path.GetFileName(f)), True)
+        Next
+        Environment.CurrentDirectory = work
+        ' 起動時の復元処理(「はい」と答えた後)と同じ経路でデータベースを用意する
+        For Each name As String In New String() {"EnsenSekou.mdb", "PowerLine.mdb", "Wire.mdb"}
+            Cls.ClsDB.MdbExistent(Cls.ClsDB.PLCDataDirPath, name)
+        Next
+        Dim hasp As New gshsck.FrmHsck(Guid.NewGuid().ToString())
+    End Sub
+
+    ''' <summary>フォームの非公開フィールド(コントロール、メニュー項目)を取り出す</summary>
+    Public Function Fld(Of T)(ByVal obj As Object, ByVal name As String) As T
+        Dim tp As Type = obj.GetType()
+        While tp IsNot Nothing
+            ' WithEvents のフィールドは "_" + 名前 で保持される
+            Dim fi As FieldInfo = If(tp.GetField("_" & name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase),
+                                     tp.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase))
+            If fi IsNot Nothing Then Return CType(fi.GetValue(obj), T)
+            tp = tp.BaseType
+        End While
+        Throw New MissingFieldException(obj.GetType().Name, name)
+    End Function
+
+    ''' <summary>非公開メソッドを呼ぶ</summary>
+    Public Function Invoke(ByVal obj As Object, ByVal name As String, ParamArray args() As Object) As Object
+        Return obj.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(obj, args)
+    End Function
+
+    ''' <summary>
+    ''' 型 T のフォームが表示されたら act を1度だけ実行する(モーダルのメッセージループ中に動く)
+    ''' </summary>
+    Public Sub OnShown(Of T As Form)(ByVal act As Action(Of T))
+        Watch(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
+    End Sub
+
+    ''' <summary>
+    ''' 次に表示されたメッセージボックスの本文を控え、ボタン(Yes/No/OK/Cancel)を押す
+    ''' </summary>
+    Public Sub Answer(ByVal button As String, Optional ByVal seen As List(Of String) = Nothing)
+        Watch(Function(f) f.GetType().Name = "MessageBoxForm",
+              Sub(f)
+                  If seen IsNot Nothing Then seen.Add(MessageText(f))
+                  For Each c As Control In f.Controls
+                      If TypeOf c Is Button AndAlso c.Text = button Then DirectCast(c, Button).PerformClick() : Return
+                  Next
+                  Throw New InvalidOperationException("button " & button & " not found")
+              End Sub)
+    End Sub
+
+    Private Function MessageText(ByVal f As Form) As String
+        Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
+    End Function
+
+    Private Sub Watch(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms
+                    If f.Visible AndAlso match(f) Then
+                        tmr.Stop()
+                        tmr.Dispose()
+                        Try
+                            act(f)
+                        Catch ex As Exception
+                            If _Failure Is Nothing Then _Failure = ex
+                            f.Close()
+                        End Try
+                        Return
+                    End If
+                Next
+            End Sub
+        tmr.Start()
+    End Sub
+
+    ''' <summary>モーダル中に起きた失敗をテストへ返す</summary>
+    Public Sub Rethrow()
+        Dim ex As Exception = _Failure
+        _Failure = Nothing
+        If ex IsNot Nothing Then Throw New Exception("モーダル画面での失敗", ex)
+    End Sub
+
+End Module
