@@ -58,7 +58,7 @@ Public Module Ui
         If _Started Then Return
         _Started = True
         Dim here As String = Path.GetDirectoryName(GetType(Ui).Assembly.Location)
-        Dim backup As String = Path.GetFullPath(Path.Combine(here, "../../../../../002_TsuriKinsya/src/bin/Debug/net48/backup"))
+        Dim backup As String = Path.Combine(here, "backup")
         Dim work As String = Path.Combine(Path.GetTempPath(), "tk-tests-" & Process.GetCurrentProcess().Id)
         Directory.CreateDirectory(Path.Combine(work, "backup"))
         For Each f As String In Directory.GetFiles(backup, "*.mdb")
@@ -136,6 +136,21 @@ Public Module Ui
             End Sub
         tmr.Start()
     End Sub
+
+    ''' <summary>帳票ドキュメントの各ページに印字された文字列(ページごとに改行で連結)</summary>
+    Public Function PageTexts(ByVal doc As DataDynamics.ActiveReports.Document.Document) As List(Of String)
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim pages As IEnumerable = CType(doc.Pages.GetType().GetField("List", flags).GetValue(doc.Pages), IEnumerable)
+        Dim result As New List(Of String)
+        For Each page As Object In pages
+            Dim texts As New List(Of String)
+            For Each item As Object In CType(page.GetType().GetField("Items", flags).GetValue(page), IEnumerable)
+                texts.Add(CStr(item.GetType().GetField("Text", flags).GetValue(item)))
+            Next
+            result.Add(String.Join(vbLf, texts))
+        Next
+        Return result
+    End Function
 
     ''' <summary>モーダル中に起きた失敗をテストへ返す</summary>
     Public Sub Rethrow()
