@@ -136,6 +136,10 @@ Namespace DataDynamics.ActiveReports.Viewer
         ''' <summary>ツールの並びからツールバーを作り直す</summary>
         Private Sub BuildStrip()
             _strip.SuspendLayout()
+            '前の項目は破棄する (残すと終了時にファイナライザが破棄して GDI+ の後始末後に落ちる)
+            For i As Integer = _strip.Items.Count - 1 To 0 Step -1
+                _strip.Items(i).Dispose()
+            Next
             _strip.Items.Clear()
             _strip.Font = Toolbar.Font
             For Each t As Tool In Toolbar.Tools.List

@@ -74,11 +74,12 @@ Namespace Gslsn08.Sys
         End Function
 
         ''' <summary>
-        ''' 現在の日時を日本語の書式で返す (帳票の印刷日時)
+        ''' 現在の日時を日本の書式で返す (帳票の印刷日時)。
+        ''' 帳票見出しの txtTime 欄 (幅 1.8 インチ、9.75pt) に 1 行で収まる長さにする
         ''' </summary>
-        ''' <returns>例: 2024年04月01日 13時05分</returns>
+        ''' <returns>例: 2024/04/01 13:05</returns>
         Public Shared Function DateTimeJpn() As String
-            Return DateTime.Now.ToString("yyyy年MM月dd日 HH時mm分")
+            Return DateTime.Now.ToString("yyyy/MM/dd HH:mm", Globalization.CultureInfo.GetCultureInfo("ja-JP"))
         End Function
 
         ''' <summary>
