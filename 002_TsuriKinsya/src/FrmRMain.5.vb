@@ -257,7 +257,7 @@ Partial Public Class FrmRMain
                     End If
                 ElseIf TypeOf objBase Is Gslsn08.Win.Forms.ComboBox_Cust Then
                     Dim ctlcmbCus As Gslsn08.Win.Forms.ComboBox_Cust = CType(objBase, Gslsn08.Win.Forms.ComboBox_Cust)
-                    If ctlcmbCus.SelectedIndex = -1 AndAlso ctlcmbCus.DropDownStyle = ComboBoxStyle.DropDownList Then
+                    If ctlcmbCus.SelectedIndex = -1 AndAlso ctlcmbCus.DropDownStyle = ComboBoxStyle.DropDownList AndAlso ctlcmbCus.Enabled Then
                         dtError.Rows.Add(ctlcmbCus.TabOrder, ctlcmbCus.Name)
                     End If
                 End If
