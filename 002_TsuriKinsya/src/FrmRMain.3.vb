@@ -528,9 +528,9 @@ Partial Public Class FrmRMain
             ' through the radio buttons rather than calling TaniTrans directly, so the menu and
             ' the buttons share one path.
             If tspTaniTrans.Text.Contains("SI単位系 [ kN ]") Then
-                rdoSi.Select()
+                rdoSi.PerformClick()
             ElseIf tspTaniTrans.Text.Contains("CGS単位系 [ kgf ]") Then
-                rdoCgs.Select()
+                rdoCgs.PerformClick()
             End If
         ElseIf tspT.Equals(Me.tspWireRopeMainte) Then
             Call WireRopeMainte()
@@ -928,11 +928,11 @@ Partial Public Class FrmRMain
             ' is still inactive by its Tag. Cancel or any other result leaves everything as it is.
             If msg = "SI単位系 [ kN ]" Then
                 If Not Convert.ToBoolean(rdoSi.Tag) Then
-                    rdoCgs.Select()
+                    rdoCgs.PerformClick()
                 End If
             ElseIf msg = "CGS単位系 [ kgf ]" Then
                 If Not Convert.ToBoolean(rdoCgs.Tag) Then
-                    rdoSi.Select()
+                    rdoSi.PerformClick()
                 End If
             End If
         End If

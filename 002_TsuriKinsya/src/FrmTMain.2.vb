@@ -341,9 +341,9 @@ Partial Public Class FrmTMain
         If ts.Equals(Me.tspTaniTrans) Then
             '単位系変更タスクバー
             If tspTaniTrans.Text.Contains("SI単位系 [ kN ]") Then
-                rdoSi.Select()
+                rdoSi.PerformClick()
             ElseIf tspTaniTrans.Text.Contains("CGS単位系 [ kgf ]") Then
-                rdoCgs.Select()
+                rdoCgs.PerformClick()
             End If
 
         ElseIf ts.Equals(Me.tspWireRopeMainte) Then
@@ -515,12 +515,12 @@ Partial Public Class FrmTMain
             If msg = "SI単位系 [ kN ]" Then
                 If Not Convert.ToBoolean(rdoSi.Tag) Then
                     '選択されている単位系が[ CGS単位系 ]の場合
-                    rdoCgs.Select()
+                    rdoCgs.PerformClick()
                 End If
             ElseIf msg = "CGS単位系 [ kgf ]" Then
                 If Not Convert.ToBoolean(rdoCgs.Tag) Then
                     '選択されている単位系が[ SI単位系 ]の場合
-                    rdoSi.Select()
+                    rdoSi.PerformClick()
                 End If
 
             End If

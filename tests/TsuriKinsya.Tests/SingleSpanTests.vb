@@ -65,4 +65,110 @@ Public Class SingleSpanTests
                      {shown("lblDmax"), shown("lblLmax"), shown("lblD"), shown("lblDDash"), shown("lblT"), shown("lblTDash"), shown("lblLDash")})
     End Sub
 
+    ''' <summary>画面の全テキストボックスの名前と値</summary>
+    Private Shared Function Texts(ByVal ctl As Control, Optional ByVal acc As Dictionary(Of String, String) = Nothing) As Dictionary(Of String, String)
+        If acc Is Nothing Then acc = New Dictionary(Of String, String)
+        For Each c As Control In ctl.Controls
+            If TypeOf c Is TextBox Then acc(c.Name) = c.Text
+            Texts(c, acc)
+        Next
+        Return acc
+    End Function
+
+    <Fact>
+    Public Sub SI単位で入力するとkNの結果が表示される()
+        Dim shown As New Dictionary(Of String, String)
+        Ui.Run(Sub(top)
+                   OpenTMain(top, Sub(frm)
+                                      Try
+                                          Ui.Answer("Yes")
+                                          Fld(Of RadioButton)(frm, "rdoSi").PerformClick()
+                                          FillSample(frm)
+                                          ' CGS の例 (10.000×10³ kgf/mm²、1000 kgf、7000 kgf) を kN に直した値
+                                          Fld(Of TextBox)(frm, "txtWRDanseiKeisuu").Text = "98.07"
+                                          Fld(Of TextBox)(frm, "txtSGMinEnsenTension").Text = "9.81"
+                                          Fld(Of TextBox)(frm, "txtMSKMaxSouteiTension").Text = "68.65"
+                                          Ui.OnShown(Of FrmTSub)(
+                                              Sub(s)
+                                                  Fld(Of TextBox)(s, "txtSpan").Text = "100"
+                                                  Fld(Of Button)(s, "btnCalc").PerformClick()
+                                                  For Each n As String In New String() {"lblSfDash", "lblF1", "lblDmax", "lblD", "lblT", "lblTDash", "lblTTani"}
+                                                      shown(n) = Fld(Of Label)(s, n).Text
+                                                  Next
+                                                  s.Close()
+                                              End Sub)
+                                          Fld(Of Button)(frm, "btnCalc").PerformClick()
+                                      Finally
+                                          ' 他のテストは CGS で始まる
+                                          cfgFrmTMain.Default.TaniT = False
+                                      End Try
+                                  End Sub)
+               End Sub)
+        ' CGS の結果 T=6836.9 kgf、T'=6967.9 kgf に g/1000 を掛けた値 (入力の丸め分だけずれる)
+        Assert.Equal({"3.38", "0.69", "0.27", "67.051", "68.336", "[kN ]"},
+                     {shown("lblSfDash"), shown("lblDmax"), shown("lblD"), shown("lblT"), shown("lblTDash"), shown("lblTTani")})
+        Assert.Contains("kN/mm²", shown("lblF1"))
+    End Sub
+
+    <Fact>
+    Public Sub 径間の範囲外は離れると消え空のまま計算すると未入力と出る()
+        Dim seen As New List(Of String)
+        Dim span As String = Nothing, dmax As String = Nothing
+        Ui.Run(Sub(top)
+                   OpenTMain(top, Sub(frm)
+                                      FillSample(frm)
+                                      Ui.OnShown(Of FrmTSub)(
+                                          Sub(s)
+                                              Dim txt As TextBox = Fld(Of TextBox)(s, "txtSpan")
+                                              txt.Text = "5"
+                                              Ui.Answer("OK", seen)
+                                              txt.Select()
+                                              Fld(Of Button)(s, "btnCalc").Select()
+                                              span = txt.Text
+                                              Ui.Answer("OK", seen)
+                                              Fld(Of Button)(s, "btnCalc").PerformClick()
+                                              dmax = Fld(Of Label)(s, "lblDmax").Text
+                                              s.Close()
+                                          End Sub)
+                                      Fld(Of Button)(frm, "btnCalc").PerformClick()
+                                  End Sub)
+               End Sub)
+        Assert.Equal("", span)
+        Assert.Equal({"10 ～ 2000 の範囲の数値を入力してください。", "径間長(S)が入力されていません。"}, seen)
+        Assert.Equal("―――", dmax)
+    End Sub
+
+    <Fact>
+    Public Sub 保存したファイルを開くと全項目が戻る()
+        Dim seen As New List(Of String)
+        Dim before As Dictionary(Of String, String) = Nothing, cleared As Dictionary(Of String, String) = Nothing, after As Dictionary(Of String, String) = Nothing
+        Dim wr As String = Nothing, cut As String = Nothing
+        Ui.Run(Sub(top)
+                   Dim file As String = IO.Path.Combine(Environment.CurrentDirectory, "単独径間.ttk")
+                   IO.File.Delete(file)
+                   OpenTMain(top, Sub(frm)
+                                      FillSample(frm)
+                                      before = Texts(frm)
+                                      Ui.AnswerFile(file)
+                                      Ui.Answer("OK", seen)
+                                      Fld(Of Button)(frm, "btnFileSave").PerformClick()
+                                      Ui.Answer("Yes", seen)
+                                      Fld(Of ToolStripMenuItem)(frm, "tspAllClear").PerformClick()
+                                      cleared = Texts(frm)
+                                      Ui.AnswerFile(file)
+                                      Ui.Answer("OK", seen)
+                                      Fld(Of Button)(frm, "btnFileOpen").PerformClick()
+                                      after = Texts(frm)
+                                      wr = Fld(Of ComboBox)(frm, "cmbShijiWR").Text
+                                      cut = Fld(Of DataGridView)(frm, "dgvWireRope2").Rows(0).Cells("clmWRSetsudanKajyuu").Value.ToString
+                                  End Sub)
+               End Sub)
+        Assert.Equal(3, seen.Count)
+        Assert.StartsWith("ファイルを保存しました。", seen(0))
+        Assert.Equal("ファイルを読み込みました。", seen(2))
+        Assert.NotEqual(before, cleared)
+        Assert.Equal(before, after)
+        Assert.Equal({"6×37 C種 20[mm]", "23640"}, {wr, cut})
+    End Sub
+
 End Class

@@ -111,6 +111,25 @@ Public Module Ui
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' 次に表示されたファイルダイアログ(Mono では CommonDialog の DialogForm)で path のフォルダへ移り
+    ''' (初期フォルダの Desktop が無いと保存/開くが拒まれるため)、ファイル名欄に path を入れて保存/開くを押す
+    ''' </summary>
+    Public Sub AnswerFile(ByVal path As String)
+        Watch(Function(f) f.GetType().Name = "DialogForm",
+              Sub(f)
+                  Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+                  Dim dlg As Object = f.GetType().GetField("owner", flags).GetValue(f)
+                  Dim name As ComboBox = CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dlg), ComboBox)
+                  Dim ok As Button = CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dlg), Button)
+                  Dim view As Object = GetType(FileDialog).GetField("mwfFileView", flags).GetValue(dlg)
+                  view.GetType().GetMethod("ChangeDirectory", flags Or BindingFlags.Public, Nothing, {GetType(Object), GetType(String)}, Nothing).
+                      Invoke(view, {Nothing, IO.Path.GetDirectoryName(path)})
+                  name.Text = path
+                  ok.PerformClick()
+              End Sub)
+    End Sub
+
     Private Function MessageText(ByVal f As Form) As String
         Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
         Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))

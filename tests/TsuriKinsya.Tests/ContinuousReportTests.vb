@@ -1,0 +1,82 @@
+Imports TsuriKinsya
+
+''' <summary>
+''' 連続径間の印刷: FrmRSub の印刷(ckb01～ckb05) → FrmReport(帳票ビューア)
+''' </summary>
+Public Class ContinuousReportTests
+
+    ''' <summary>ページの節(R01 鉄塔縦断条件、R02 入力条件、R03 弛度張力、R04 各種状況、R05 負荷係数)</summary>
+    Private Shared Function Section(ByVal page As String) As String
+        If page.Contains("補正支持点高低差[m]") Then Return "R01"
+        If page.Contains("** 入 力 条 件 **") Then Return "R02"
+        If page.Contains("DIP") Then Return "R03"
+        If page.Contains("φ") Then Return "R04"
+        Return "R05"
+    End Function
+
+    ''' <summary>表の1列(状態)の先頭 count 行を「|」でつなぐ</summary>
+    Private Shared Function Column(ByVal dt As DataTable, ByVal col As Integer, ByVal count As Integer) As String
+        Return String.Join("|", dt.Rows.Cast(Of DataRow).Take(count).Select(Function(r) r(col).ToString.Trim()))
+    End Function
+
+    ''' <summary>
+    ''' 5項目をすべて選んで印刷すると、節が R01～R05 の順に並び、各節に計算結果の表の値が印刷単位で印字される。
+    ''' 4径間(延線、CGS で入力・CGS で印刷)は Type1、22径間(回収、CGS で入力・SI で印刷)は Type2 の様式(20径間で段を分ける)。
+    ''' </summary>
+    <Theory>
+    <InlineData(0, False, "延線鉄塔基数：3基", "kgf", "( D )|No.22|No.23|No.24|( E )", "[10]：GSW 90[mm²]", "3000 [ kgf ]")>
+    <InlineData(1, True, "延線鉄塔基数：21基", "kN ", "No.21|No.22|( E )", "[8]：6×37 C種 20[mm]", "29.42 [ kN  ]")>
+    Public Sub 五項目の印刷で各節が計算結果どおり印刷単位で印字される(ByVal line As Integer, ByVal printSi As Boolean, ByVal towerCount As String,
+                                                     ByVal unit As String, ByVal towers As String, ByVal shijisen As String, ByVal maxTension As String)
+        Dim pages As List(Of String) = Nothing
+        Dim expected As New List(Of String)
+        Ui.Run(Sub(top)
+                   Using w As New Watch
+                       ContinuousSpanTests.OpenRMain(top, line, Sub(frm)
+                                                                    ContinuousSpanTests.SetUnit(frm, w, False)
+                                                                    ContinuousSpanTests.FillGrid(frm, "40.0", "5.0")
+                                                                    If line = 0 Then ContinuousSpanTests.FillEnsen(frm, 0) Else ContinuousSpanTests.FillKaisyuu(frm, False)
+                                                                    w.OnShown(Of FrmRSub)(
+                                                                        Sub(s)
+                                                                            Fld(Of RadioButton)(s, If(printSi, "rdoPrintSI", "rdoPrintCGS")).PerformClick()
+                                                                            For Each ckb As String In {"ckb01SekkeiJyouken", "ckb02InputJyouken", "ckb03ChidoTension", "ckb04VariousConditions", "ckb05LoadCoefficient"}
+                                                                                Fld(Of CheckBox)(s, ckb).Checked = True
+                                                                            Next
+                                                                            w.OnShown(Of FrmReport)(Sub(r)
+                                                                                                        pages = Ui.PageTexts(Fld(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer").Document)
+                                                                                                        r.Close()
+                                                                                                    End Sub)
+                                                                            Fld(Of Button)(s, "btnPrint").PerformClick()
+                                                                            Fld(Of Button)(s, "btnPre").PerformClick()
+                                                                        End Sub)
+                                                                    Fld(Of Button)(frm, "btnCalc").PerformClick()
+                                                                    ' 帳票と比べる計算結果(1段は鉄塔21基・径間20まで)
+                                                                    Dim calc As Cls.ClsCalcR = frm.IstCalcR
+                                                                    Dim ensen As DataTable = frm.DtEnsen
+                                                                    Dim n As Integer = ensen.Rows.Count
+                                                                    Dim k As Integer = ensen.Rows.IndexOf(ensen.Rows.Cast(Of DataRow).First(Function(r) CDbl(r("a(m)")) <> 0))
+                                                                    expected.Add(String.Join("|", {"鉄塔番号", "鉄塔～鉄塔", "S(m)", "H(m)", "L1(m)", "L2(m)", "L38m)", "θ(°)", "θ(’)", "a(m)", "b(m)", "c(m)", "δ(m)"}.Select(Function(c) ensen.Rows(k)(c).ToString)) &
+                                                                                 "|" & calc.DtHoseiShijiKouteisa.Rows(k)(0).ToString)
+                                                                    expected.Add(Column(calc.DtTsa2(printSi), 0, Math.Min(n + 1, 21)))
+                                                                    expected.Add(Column(calc.DtV2(printSi), 0, Math.Min(n - 1, 20)))
+                                                                    expected.Add(Column(calc.DtHukaKeisuu, n \ 2, Math.Min(n, 20)))
+                                                                End Sub)
+                   End Using
+               End Sub)
+        Dim sections As New List(Of String)
+        For Each p As String In pages.Select(AddressOf Section)
+            If sections.LastOrDefault() <> p Then sections.Add(p)
+        Next
+        Assert.Equal({"R01", "R02", "R03", "R04", "R05"}, sections)
+        Dim items As String = "|" & String.Join("|", pages.SelectMany(Function(p) p.Split(ChrW(10))).Select(Function(t) t.Trim())) & "|"
+        ' 見出し(延線鉄塔基数、R03・R04 の凡例の印刷単位)
+        For Each text As String In {towerCount, "支持点張力[" & unit & "]", "V：垂直荷重[" & unit & "]"}
+            Assert.Contains(text, items)
+        Next
+        ' 鉄塔番号、R02 の支持線と最大支持点張力(印刷単位に換算)、R01 の障害物のある径間の行、R03 の Tsa・R04 の V(状態1)・R05 の負荷係数(中ほどの状態)
+        For Each text As String In {towers, shijisen, maxTension}.Concat(expected)
+            Assert.Contains("|" & text & "|", items)
+        Next
+    End Sub
+
+End Class
