@@ -479,6 +479,7 @@ Partial Public Class FrmRMain
         _AryDrOpenFileEN_Line(1) = oData.ENS02_TsukesenDr
         If Me.cmbENS02_Tsuke.SelectedIndex <> -1 Then
             Me.cmbENS02_Tsuke.SelectedIndex = -1
+            Me.cmbENS02_Tsuke.SelectedIndex = -1
         End If
         If Me.cmbENS02_TsukeRD.SelectedIndex = 0 Then
             Me.cmbENS02_Tsuke.Text = _AryDrOpenFileEN_Line(1).Item("種別").ToString & " " &

@@ -6,7 +6,7 @@ Imports TsuriKinsya
 Public Class ContinuousFileTests
 
     ''' <summary>確かめる入力欄(延線時)</summary>
-    Private Shared ReadOnly Inputs As String() = {"cmbENS02_Shiji", "txtENS02_TsukeIniTension", "txtENS03_TsuriSpace", "txtENS03_MaxShijiTenTension"}
+    Private Shared ReadOnly Inputs As String() = {"cmbENS02_Shiji", "cmbENS02_Tsuke", "txtENS02_TsukeIniTension", "txtENS03_TsuriSpace", "txtENS03_MaxShijiTenTension"}
 
     ''' <summary>状態タブの番号と入力欄を「|」でつないで読む</summary>
     Private Shared Function Values(ByVal frm As FrmRMain) As String
@@ -63,10 +63,10 @@ Public Class ContinuousFileTests
                        messages.AddRange(w.Messages.Select(Function(m) m.Replace(Environment.NewLine, "/")))
                    End Using
                End Sub)
-        Assert.Equal({"0|[1]：18×7 特種 14[mm]||||0.0/0.0|/|0.0/0.0|/",
-                      "1|GSW90[mm²]|300|20|3000|0.0/0.0|30.0/5.0|0.0/0.0|30.0/5.0",
+        Assert.Equal({"0|[1]：18×7 特種 14[mm]|[1]：18×7 特種 14[mm]||||0.0/0.0|/|0.0/0.0|/",
+                      "1|GSW90[mm²]|ACSR160[mm²]|300|20|3000|0.0/0.0|30.0/5.0|0.0/0.0|30.0/5.0",
                       "True|True|1", "True|True",
-                      "1|GSW90[mm²]|300|20|3000", "c(m)/δ(m) そのまま"}, got)
+                      "1|GSW90[mm²]|ACSR160[mm²]|300|20|3000", "c(m)/δ(m) そのまま"}, got)
         Assert.StartsWith("ファイルを保存しました。", messages(0))
         Assert.Equal({"入力値をすべてクリアしてよろしいですか？", "ファイルを読み込みました。", "メインメニューに戻ります。よろしいですか？",
                       "ファイルを読み込みました。/ファイルの線路が現在の線路と異なるため、c(m)・δ(m)は読み込んでいません。"}, messages.Skip(1))
