@@ -43,6 +43,9 @@ Public Module Ui
                        Catch ex As Exception
                            err = ex
                        Finally
+                           ' 現れなかった画面の監視を次のテストへ残さない
+                           _Timers.ForEach(Sub(t) t.Dispose())
+                           _Timers.Clear()
                            done.Set()
                        End Try
                    End Sub)
@@ -135,8 +138,11 @@ Public Module Ui
         Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
     End Function
 
+    Private ReadOnly _Timers As New List(Of Timer)
+
     Private Sub Watch(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
         Dim tmr As New Timer With {.Interval = 50}
+        _Timers.Add(tmr)
         AddHandler tmr.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
