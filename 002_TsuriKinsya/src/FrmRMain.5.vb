@@ -419,6 +419,7 @@ Partial Public Class FrmRMain
         _AryDrOpenFileTT_Line(1) = oData.TTS02_HuzokusenDr
         If Me.cmbTTS02_HuzokuRDN.SelectedIndex <> 2 AndAlso Me.cmbTTS02_Huzoku.SelectedIndex <> -1 Then
             Me.cmbTTS02_Huzoku.SelectedIndex = -1
+            Me.cmbTTS02_Huzoku.SelectedIndex = -1
         End If
         If Me.cmbTTS02_HuzokuRDN.SelectedIndex = 0 Then
             Me.cmbTTS02_Huzoku.Text = _AryDrOpenFileTT_Line(1).Item("種別").ToString & " " &

@@ -43,7 +43,7 @@ Partial Public Class FrmRMain
         _AryDrOpenFileTK_Line(1) = oData.TKS02_HuzokusenDr
         '線種（コンボボックスの選択で空にされているが、手続き保存を開く時は前回作成時（開いた時）に入力されていた通常の線種を一度セットしないといけない為）
 
-        If cmbTKS02_HuzokuRDN.SelectedIndex <> 2 AndAlso Me.cmbTKS02_Huzoku.SelectedIndex <> -1 Then Me.cmbTKS02_Huzoku.SelectedIndex = -1
+        If cmbTKS02_HuzokuRDN.SelectedIndex <> 2 AndAlso Me.cmbTKS02_Huzoku.SelectedIndex <> -1 Then Me.cmbTKS02_Huzoku.SelectedIndex = -1 : Me.cmbTKS02_Huzoku.SelectedIndex = -1
         If cmbTKS02_HuzokuRDN.SelectedIndex = 0 Then
             cmbTKS02_Huzoku.Text = _AryDrOpenFileTK_Line(1).Item("種別").ToString & " " + _AryDrOpenFileTK_Line(1).Item("線種").ToString _
                                     .Replace("0", "").Replace("1", "A種").Replace("2", "B種").Replace("3", "C種").Replace("4", "G種").Replace("5", "特種") _
