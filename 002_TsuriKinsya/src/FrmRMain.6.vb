@@ -489,7 +489,7 @@ Partial Public Class FrmRMain
         If _dtPL.Rows.Count = 0 Then
             btnCalc.Enabled = False
             tspCalc.Enabled = False
-            PLCMessage.Share.MSG_WireDataNotFound()
+            PLCMessage.Share.MSG_PowerLineDataNotFound()
         Else
             btnCalc.Enabled = True
             tspCalc.Enabled = True

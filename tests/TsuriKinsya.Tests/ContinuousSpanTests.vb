@@ -201,6 +201,37 @@ Public Class ContinuousSpanTests
         Assert.Same(before, after)
     End Sub
 
+    ''' <summary>検討画面の電力線データメンテナンスで電力線を全部消すと、電力線が無い旨を示して初期計算を止める</summary>
+    <Fact>
+    Public Sub 電力線を全部消すと電力線のメッセージで初期計算を止める()
+        Dim messages As New List(Of String)
+        Dim enabled As Boolean = True
+        Try
+            Ui.Run(Sub(top)
+                       Using w As New Watch
+                           OpenRMain(top, 0, Sub(frm)
+                                                 w.OnShown(Of DMPowerLine.FrmPowerLineDataMainte)(
+                                                     Sub(f)
+                                                         Dim dgv As DataGridView = Fld(Of DataGridView)(f, "dgvPowerLine")
+                                                         While dgv.RowCount > 0
+                                                             Fld(Of Button)(f, "btnDelete").PerformClick()
+                                                         End While
+                                                         Fld(Of Button)(f, "btnSave").PerformClick()
+                                                     End Sub)
+                                                 Fld(Of ToolStripMenuItem)(frm, "tspPowerLineMainte").PerformClick()
+                                                 enabled = Fld(Of Button)(frm, "btnCalc").Enabled
+                                                 messages.AddRange(w.Messages.Select(Function(m) m.Split(ChrW(10))(0).Trim()))
+                                             End Sub)
+                       End Using
+                   End Sub)
+        Finally
+            ' 他のテストは元の電力線を使うので、バックアップから戻す
+            IO.File.Copy("./backup/PowerLine.mdb", Cls.ClsDB.PowerLineMdbPath, True)
+        End Try
+        Assert.Equal({"電力線のデータが登録されていないため計算できません。"}, messages)
+        Assert.False(enabled)
+    End Sub
+
 End Class
 
 ''' <summary>
