@@ -297,7 +297,14 @@ Namespace DataDynamics.ActiveReports.Viewer
             Using pd As Drawing.Printing.PrintDocument = NewPrintDocument(), dlg As New PrintDialog
                 dlg.Document = pd
                 dlg.UseEXDialog = True
-                If dlg.ShowDialog(Me) = DialogResult.OK Then pd.Print()
+                If dlg.ShowDialog(Me) = DialogResult.OK Then
+                    Try
+                        pd.Print()
+                    Catch ex As Drawing.Printing.InvalidPrinterException
+                        'プリンタが無いときは知らせて、帳票は開いたままにする
+                        MessageBox.Show("印刷できませんでした。" & Environment.NewLine & "プリンタがインストールされていません。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    End Try
+                End If
             End Using
         End Sub
 

@@ -15,12 +15,13 @@ Public Class SingleSpanPrintTests
         Dim pages As List(Of String) = Nothing
         Dim caption As String = Nothing
         Dim pdf As String = Nothing
+        Dim open As Boolean
         Ui.Run(Sub(top)
                    pdf = Path.Combine(Environment.CurrentDirectory, "単独径間.pdf")
                    File.Delete(pdf)
                    SingleSpanTests.OpenTMain(top, Sub(frm)
                                                       SingleSpanTests.FillSample(frm)
-                                                      Ui.OnShown(Of FrmTSub)(Sub(s) Print(s, shown, seen, pdf, pages, caption))
+                                                      Ui.OnShown(Of FrmTSub)(Sub(s) Print(s, shown, seen, pdf, pages, caption, open))
                                                       Fld(Of Button)(frm, "btnCalc").PerformClick()
                                                   End Sub)
                End Sub)
@@ -37,14 +38,18 @@ Public Class SingleSpanPrintTests
         Assert.StartsWith("%PDF", body)
         Assert.Equal(pages.Count, Regex.Matches(body, "/Type /Page /").Count)
         Assert.Contains("/Count " & pages.Count & " ", body)
-        Assert.Equal({"PDFファイルを保存しました。" & Environment.NewLine & pdf}, seen)
+        ' プリンタの無い印刷はメッセージで知らせ、報告書は開いたまま PDF に保存できる
+        Assert.Equal({"印刷できませんでした。" & Environment.NewLine & "プリンタがインストールされていません。",
+                      "PDFファイルを保存しました。" & Environment.NewLine & pdf}, seen)
+        Assert.True(open)
     End Sub
 
-    ''' <summary>径間 100m で計算して印刷し、注釈を入れて報告書を開き、PDF に保存して閉じる</summary>
+    ''' <summary>径間 100m で計算して印刷し、注釈を入れて報告書を開き、ツールバーで印刷 (プリンタ無し) してから PDF に保存して閉じる</summary>
     Private Shared Sub Print(ByVal s As FrmTSub, ByVal shown As Dictionary(Of String, String), ByVal seen As List(Of String),
-                             ByVal pdf As String, ByRef pages As List(Of String), ByRef caption As String)
+                             ByVal pdf As String, ByRef pages As List(Of String), ByRef caption As String, ByRef open As Boolean)
         Dim got As List(Of String) = Nothing
         Dim cap As String = Nothing
+        Dim opened As Boolean
         Fld(Of TextBox)(s, "txtSpan").Text = "100"
         Fld(Of Button)(s, "btnCalc").PerformClick()
         For Each n As String In New String() {"lblSfDash", "lblDmax", "lblT", "lblTDash"}
@@ -62,9 +67,13 @@ Public Class SingleSpanPrintTests
                             Dim btn As ToolStripItem = strip.Items.Cast(Of ToolStripItem)().First(
                                 Function(i) TypeOf i.Tag Is AR.Toolbar.Tool AndAlso DirectCast(i.Tag, AR.Toolbar.Tool).Id = 1000)
                             cap = btn.Text
+                            Ui.AnswerPrint()
+                            Ui.Answer("OK", seen)
+                            strip.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "印刷").PerformClick()
                             Ui.AnswerFile(pdf)
                             Ui.Answer("OK", seen)
                             btn.PerformClick()
+                            opened = r.Visible
                         Finally
                             r.Close()
                         End Try
@@ -75,6 +84,7 @@ Public Class SingleSpanPrintTests
         Fld(Of Button)(s, "btnPrint").PerformClick()
         pages = got
         caption = cap
+        open = opened
         s.Close()
     End Sub
 

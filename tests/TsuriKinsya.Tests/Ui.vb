@@ -133,6 +133,11 @@ Public Module Ui
               End Sub)
     End Sub
 
+    ''' <summary>次に表示された印刷ダイアログ(Mono では CommonDialog の DialogForm)で OK を押す</summary>
+    Public Sub AnswerPrint()
+        Watch(Function(f) f.GetType().Name = "DialogForm", Sub(f) CType(f.AcceptButton, Button).PerformClick())
+    End Sub
+
     Private Function MessageText(ByVal f As Form) As String
         Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
         Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
