@@ -65,6 +65,42 @@ Public Class SingleSpanTests
                      {shown("lblDmax"), shown("lblLmax"), shown("lblD"), shown("lblDDash"), shown("lblT"), shown("lblTDash"), shown("lblLDash")})
     End Sub
 
+    <Fact>
+    Public Sub 小数をキー入力すると小数点が残り初期計算に使われる()
+        Dim seen As New List(Of String)
+        Dim typed As New List(Of String)
+        Dim shown As New Dictionary(Of String, String)
+        Ui.Run(Sub(top)
+                   OpenTMain(top, Sub(frm)
+                                      FillSample(frm)
+                                      For Each kv In New Dictionary(Of String, String) From {
+                                          {"txtSGTsurikinDanmenseki", "0.1"}, {"txtSGSaikaPlWrTaniWeight", "1.2"}, {"txtShijisenAnzenritsu", "2.5"}}
+                                          Dim txt As TextBox = Fld(Of TextBox)(frm, kv.Key)
+                                          Ui.Answer("OK", seen) ' 範囲外のメッセージが出れば閉じて控える
+                                          txt.Select()
+                                          txt.Clear()
+                                          ' キーボードと同じく1文字ずつ WM_CHAR を送る(入力規制 OnKeyPress を通る)
+                                          For Each c As Char In kv.Value
+                                              Ui.Invoke(txt, "WndProc", Message.Create(txt.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero))
+                                          Next
+                                          Fld(Of Button)(frm, "btnCalc").Select()
+                                          typed.Add(txt.Text)
+                                      Next
+                                      Ui.OnShown(Of FrmTSub)(
+                                          Sub(s)
+                                              shown("sf") = Fld(Of Label)(s, "lblSf").Text
+                                              shown("qk") = Fld(Of Label)(s, "lblQk").Text
+                                              s.Close()
+                                          End Sub)
+                                      Fld(Of Button)(frm, "btnCalc").PerformClick()
+                                  End Sub)
+               End Sub)
+        Assert.Equal({"0.10", "1.200", "2.5"}, typed)
+        Assert.Empty(seen)
+        ' qk = √(W5² + W4²) / 1.480: 断面積 0.1・単位重量 1.2 で 2.54 (入力例の 0.20・0.900 なら 2.37)
+        Assert.Equal({"2.5", "2.54"}, {shown("sf"), shown("qk")})
+    End Sub
+
     ''' <summary>画面の全テキストボックスの名前と値</summary>
     Private Shared Function Texts(ByVal ctl As Control, Optional ByVal acc As Dictionary(Of String, String) = Nothing) As Dictionary(Of String, String)
         If acc Is Nothing Then acc = New Dictionary(Of String, String)

@@ -16,7 +16,7 @@ Namespace Gslsn08.Win.Forms
         Public Enum Inputregulation_Type
             ''' <summary>半角の数字・小数点・マイナス</summary>
             Numeric
-            ''' <summary>半角の数字・マイナス</summary>
+            ''' <summary>半角の数字・小数点・マイナス (Numeric と同じ。呼び出し元は小数の値を入力させる)</summary>
             Int
             ''' <summary>文字の種類は規制せず、文字数 (MaxLength) だけを規制する</summary>
             CharCount_Function
@@ -71,7 +71,7 @@ Namespace Gslsn08.Win.Forms
                     Case Inputregulation_Type.Numeric
                         ok = digit OrElse c = "."c OrElse c = "-"c
                     Case Inputregulation_Type.Int
-                        ok = digit OrElse c = "-"c
+                        ok = digit OrElse c = "."c OrElse c = "-"c
                     Case Inputregulation_Type.Only_HalfSizeNumber
                         ok = digit
                     Case Inputregulation_Type.Half
