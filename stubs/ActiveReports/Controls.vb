@@ -83,10 +83,12 @@ Namespace DataDynamics.ActiveReports
             it.BackColor = CssStyle.ToColor(CssStyle.Value(st, "background-color", ""), Color.Empty)
             it.ForeColor = CssStyle.ToColor(CssStyle.Value(st, "color", ""), Color.Black)
             it.NoWrap = CssStyle.Value(st, "white-space", "") = "nowrap"
+            '右から左の枠は文字を右端から並べる (左右の寄せも入れ替わる)
+            it.RightToLeft = rightToLeft
             Select Case CssStyle.Value(st, "text-align", "left")
                 Case "center" : it.Align = StringAlignment.Center
-                Case "right" : it.Align = If(rightToLeft, StringAlignment.Near, StringAlignment.Far)
-                Case Else : it.Align = If(rightToLeft, StringAlignment.Far, StringAlignment.Near)
+                Case "right" : it.Align = StringAlignment.Far
+                Case Else : it.Align = StringAlignment.Near
             End Select
             Select Case CssStyle.Value(st, "vertical-align", "top")
                 Case "middle" : it.VAlign = StringAlignment.Center

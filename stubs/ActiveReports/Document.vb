@@ -54,6 +54,8 @@ Namespace DataDynamics.ActiveReports.Document
         Friend Align As StringAlignment
         Friend VAlign As StringAlignment
         Friend NoWrap As Boolean
+        ''' <summary>右から左の枠 (文字を右端から並べ、Near が右寄せ)</summary>
+        Friend RightToLeft As Boolean
         Friend BackColor As Color = Color.Empty
         Friend ForeColor As Color = Color.Black
         ''' <summary>上・右・下・左の枠線の色 (線なしは Color.Empty)</summary>
@@ -124,6 +126,7 @@ Namespace DataDynamics.ActiveReports.Document
                             sf.Alignment = it.Align
                             sf.LineAlignment = it.VAlign
                             If it.NoWrap Then sf.FormatFlags = StringFormatFlags.NoWrap
+                            If it.RightToLeft Then sf.FormatFlags = sf.FormatFlags Or StringFormatFlags.DirectionRightToLeft
                             g.DrawString(it.Text, fonts(key), b, r, sf)
                         End Using
                     End If
