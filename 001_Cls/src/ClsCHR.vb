@@ -45,12 +45,12 @@ Public Class ClsCHR
 #Region "帳票の位置表示"
     ''' <summary>１段に並ぶ径間の数(鉄塔の列は 21、径間は 20)</summary>
     Private Const POS_BAND_SPAN As Integer = 20
-    ''' <summary>１径間(鉄塔の列の間隔 0.49inch)に当たる記号の数(10pt の "=" "~" は 5.84pt)</summary>
-    Private Const POS_SPAN_MARK As Integer = 6
-    ''' <summary>１径間に当たる空白の数(10pt の空白は 2.78pt)</summary>
-    Private Const POS_SPAN_SPACE As Double = 12.7
-    ''' <summary>列の端から鉄塔(列の中央)までの空白</summary>
-    Private Const POS_LEAD As String = "      "
+    ''' <summary>１径間(鉄塔の列の間隔 0.49inch = 35.3pt)に当たる記号の数(位置表示の書体「ＭＳ 明朝」の半角は 0.5em、10pt の "=" "~" は 5pt)</summary>
+    Private Const POS_SPAN_MARK As Integer = 7
+    ''' <summary>１径間に当たる空白の数(10pt の空白も 5pt。35.3pt / 5pt)</summary>
+    Private Const POS_SPAN_SPACE As Double = 7.05
+    ''' <summary>列の端から鉄塔(列の中央、17pt)までの空白(4 つで 20pt)</summary>
+    Private Const POS_LEAD As String = "    "
     ''' <summary>吊金車(付け線)が架かっている径間の記号</summary>
     Private Const POS_TSUKE As Char = "="c
     ''' <summary>引き線が架かっている径間の記号</summary>

@@ -120,7 +120,7 @@ Namespace DataDynamics.ActiveReports.Document
                     If it.Text <> "" Then
                         Dim key As String = it.FontName & "|" & it.FontSize & "|" & it.Bold
                         If Not fonts.ContainsKey(key) Then
-                            fonts(key) = New Font(it.FontName, it.FontSize * scale / 72.0!, If(it.Bold, FontStyle.Bold, FontStyle.Regular), GraphicsUnit.Pixel)
+                            fonts(key) = New Font(FamilyName(it.FontName), it.FontSize * scale / 72.0!, If(it.Bold, FontStyle.Bold, FontStyle.Regular), GraphicsUnit.Pixel)
                         End If
                         Using sf As New StringFormat, b As New SolidBrush(it.ForeColor)
                             sf.Alignment = it.Align
@@ -144,6 +144,17 @@ Namespace DataDynamics.ActiveReports.Document
                 Next
             End Try
         End Sub
+
+        ''' <summary>
+        ''' 帳票の書体名を描く書体名にする。この機械に無い「ＭＳ 明朝」「ＭＳ ゴシック」(「ＭＳ Ｐ明朝」「ＭＳ Ｐゴシック」) は、
+        ''' 字幅の同じ IPAMincho・IPAGothic (IPAPMincho・IPAPGothic) で描く。
+        ''' </summary>
+        Private Function FamilyName(ByVal name As String) As String
+            Using ff As New FontFamily(name)
+                If ff.Name = name OrElse Not name.StartsWith("ＭＳ ") Then Return name
+            End Using
+            Return "IPA" & If(name.Contains("Ｐ"), "P", "") & If(name.Contains("ゴシック"), "Gothic", "Mincho")
+        End Function
     End Module
 
 End Namespace

@@ -1,5 +1,5 @@
 ' ActiveReports 3 の代替: DataDynamics.ActiveReports.Export.Pdf.PdfExport (PDF 出力) の代わり。
-' 各ページをビューアと同じ PageRenderer で 150dpi の画像に描き、JPEG (DCTDecode) として最小限の PDF に埋め込む。
+' 各ページをビューアと同じ PageRenderer で 144dpi の画像に描き、JPEG (DCTDecode) として最小限の PDF に埋め込む。
 Imports System.IO
 Imports System.Drawing.Imaging
 Imports DataDynamics.ActiveReports.Document
@@ -10,7 +10,8 @@ Namespace DataDynamics.ActiveReports.Export.Pdf
     Public Class PdfExport
         Implements IDisposable
 
-        Private Const Dpi As Integer = 150
+        ''' <summary>72 の倍数 (libgdiplus は字送りを整数ピクセルに丸めるため、整数ポイントの文字の半角幅が整数ピクセルになる解像度にする)</summary>
+        Private Const Dpi As Integer = 144
 
         Public Sub New()
         End Sub

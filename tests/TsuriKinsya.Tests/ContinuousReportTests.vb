@@ -79,4 +79,65 @@ Public Class ContinuousReportTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' 4径間の延線を逆方向((D)←(E))で印刷して PDF に保存すると、R03 の各状態の位置表示の付け線(=)が (E) から 1 径間ずつ伸び、
+    ''' 両端が鉄塔の列に揃う(PDF に描かれた "=" の両端を (D)=0～(E)=4 の列で読み、1/4 径間以内なら列の番号にする)。
+    ''' </summary>
+    <Fact>
+    Public Sub 逆方向の延線の位置表示は付け線がEの鉄塔から列に揃って伸びる()
+        Dim pdf As String = Nothing
+        Dim doc As DataDynamics.ActiveReports.Document.Document = Nothing
+        Ui.Run(Sub(top)
+                   pdf = IO.Path.Combine(Environment.CurrentDirectory, "逆方向の延線.pdf")
+                   Using w As New Watch
+                       ContinuousSpanTests.OpenRMain(top, 0, Sub(frm)
+                                                                 ContinuousSpanTests.SetUnit(frm, w, False)
+                                                                 ContinuousSpanTests.FillGrid(frm, "40.0", "5.0")
+                                                                 ContinuousSpanTests.FillEnsen(frm, 0)
+                                                                 w.OnShown(Of FrmRSub)(
+                                                                     Sub(s)
+                                                                         For Each ckb As String In {"ckb01SekkeiJyouken", "ckb02InputJyouken", "ckb03ChidoTension", "ckb04VariousConditions", "ckb05LoadCoefficient"}
+                                                                             Fld(Of CheckBox)(s, ckb).Checked = (ckb = "ckb03ChidoTension")
+                                                                         Next
+                                                                         w.OnShown(Of FrmReport)(Sub(r)
+                                                                                                     Dim v As DataDynamics.ActiveReports.Viewer.Viewer = Fld(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer")
+                                                                                                     doc = v.Document
+                                                                                                     Ui.AnswerFile(pdf)
+                                                                                                     v.Controls.OfType(Of ToolStrip)().First().Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "PDFの保存").PerformClick()
+                                                                                                     r.Close()
+                                                                                                 End Sub)
+                                                                         Fld(Of Button)(s, "btnPrint").PerformClick()
+                                                                         Fld(Of Button)(s, "btnPre").PerformClick()
+                                                                     End Sub)
+                                                                 Fld(Of Button)(frm, "btnCalc").PerformClick()
+                                                             End Sub)
+                   End Using
+               End Sub)
+        ' 1ページ目(R03)の文字の枠(インチ): (D)・(E) の列の中央と、状態ごとの位置表示
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Dim value As Func(Of Object, String, Object) = Function(o, n) o.GetType().GetField(n, flags).GetValue(o)
+        Dim page As Object = CType(value(doc.Pages, "List"), IList)(0)
+        Dim items As List(Of Object) = CType(value(page, "Items"), IEnumerable).Cast(Of Object).Where(Function(it) value(it, "Text") <> "").ToList()
+        Dim center As Func(Of String, Single) = Function(t) items.Where(Function(it) value(it, "Text") = t).Select(Function(it) CSng(value(it, "X") + value(it, "W") / 2)).First()
+        Dim d As Single = center("( D )"), e As Single = center("( E )")
+        ' PDF の1ページ目の画像で、各枠の "=" (縦に線が2本並ぶ画素の列。"~" は1本) の両端を読む
+        Dim bytes As Byte() = IO.File.ReadAllBytes(pdf)
+        Dim m As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(Text.Encoding.ASCII.GetString(bytes), "/Length (\d+) >>\nstream\n")
+        Dim got As New List(Of String)
+        Using bmp As New Drawing.Bitmap(New IO.MemoryStream(bytes, m.Index + m.Length, CInt(m.Groups(1).Value)))
+            Dim dpi As Single = bmp.Width / CSng(value(page, "Width"))
+            Dim tower As Func(Of Integer, String) = Function(x)
+                                                        Dim t As Double = (x / dpi - d) / (e - d) * 4
+                                                        Return If(Math.Abs(t - Math.Round(t)) <= 0.25, Math.Round(t).ToString(), t.ToString("0.00"))
+                                                    End Function
+            For Each row As Object In items.Where(Function(it) Text.RegularExpressions.Regex.IsMatch(value(it, "Text"), "^ *[=~][=~ ]*$"))
+                Dim y0 As Integer = CInt(value(row, "Y") * dpi), y1 As Integer = CInt((value(row, "Y") + value(row, "H")) * dpi)
+                Dim marks As List(Of Integer) = Enumerable.Range(CInt(value(row, "X") * dpi), CInt(value(row, "W") * dpi)).Where(
+                    Function(x) Enumerable.Range(y0, y1 - y0).Count(Function(y) bmp.GetPixel(x, y).GetBrightness() < 0.6 AndAlso bmp.GetPixel(x, y - 1).GetBrightness() >= 0.6) >= 2).ToList()
+                got.Add(If(marks.Count = 0, "", tower(marks.First()) & ".." & tower(marks.Last())))
+            Next
+        End Using
+        Assert.Equal({"", "3..4", "2..4", "1..4", "0..4"}, got)
+    End Sub
+
 End Class
