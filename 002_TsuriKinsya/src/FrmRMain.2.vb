@@ -146,6 +146,8 @@ Partial Public Class FrmRMain
             Case WM_SYSCOMMAND
                 Select Case m.WParam.ToInt32
                     Case SC_CLOSE
+                        'Mono は ShowDialog で無効になったフォームの Close を無視するため有効にする
+                        FrmTop.IstFrmTop.Enabled = True
                         FrmTop.IstFrmTop.Close()
                         Exit Sub
                 End Select

@@ -75,6 +75,8 @@ Public Class FrmRSub
         Select Case m.Msg
             Case WM_SYSCOMMAND
                 If m.WParam.ToInt32 = SC_CLOSE Then
+                    'Mono は ShowDialog で無効になったフォームの Close を無視するため有効にする
+                    FrmTop.IstFrmTop.Enabled = True
                     FrmTop.IstFrmTop.Close()
                     Return
                 End If

@@ -118,6 +118,8 @@ Partial Public Class FrmTMain
                 ' passed on, so this form is not closed here directly.
                 If m.WParam.ToInt32 = SC_CLOSE Then
                     'メインメニューを閉じる
+                    'Mono は ShowDialog で無効になったフォームの Close を無視するため有効にする
+                    FrmTop.IstFrmTop.Enabled = True
                     FrmTop.IstFrmTop.Close()
                     Return
                 End If

@@ -85,6 +85,8 @@ Public Class FrmTSub
                     '閉じるボタン押下
                     Case SC_CLOSE
                         'Top Formを終了する(=全てのFormを終了)
+                        'Mono は ShowDialog で無効になったフォームの Close を無視するため有効にする
+                        FrmTop.IstFrmTop.Enabled = True
                         Call FrmTop.IstFrmTop.Close()
                         ' Return skips MyBase.WndProc, so the default close for this form never
                         ' runs here. Closing the top form closes every form.

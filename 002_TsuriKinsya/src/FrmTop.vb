@@ -258,6 +258,13 @@ Public Class FrmTop
                 oFrmRMain.ShowDialog(Me)
             End Using
         End If
+        ' 検討画面の閉じるボタンで終了確認に「はい」: Mono ではモーダルの中で閉じたメインメニューに終了の通知が届かないため、ここで終了する
+        ' 「いいえ」: Mono は閉じるボタンの後で検討画面を閉じるため、メインメニューを表示する
+        If Me.IsDisposed Then
+            Environment.Exit(0)
+        Else
+            Me.Visible = True
+        End If
     End Sub
 
     Private Sub DamaMainteEnsen()

@@ -40,6 +40,24 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub 検討画面の閉じるボタンは終了を確認しいいえでメインメニューに戻る()
+        Dim seen As New List(Of String)
+        Dim stayed, back As Boolean
+        Ui.Run(Sub(top)
+                   ' 閉じるボタン: Mono は WM_SYSCOMMAND(SC_CLOSE) を送り、続く WM_CLOSE で検討画面を閉じる(OpenTMain の Close)
+                   SingleSpanTests.OpenTMain(top, Sub(frm)
+                                                      Ui.Answer("No", seen)
+                                                      Invoke(frm, "WndProc", Message.Create(frm.Handle, &H112, New IntPtr(&HF060), IntPtr.Zero))
+                                                      stayed = frm.Visible AndAlso Not top.IsDisposed
+                                                  End Sub)
+                   back = top.Visible
+               End Sub)
+        Assert.Equal({"プログラムを終了します。よろしいですか？"}, seen)
+        Assert.True(stayed)
+        Assert.True(back)
+    End Sub
+
+    <Fact>
     Public Sub 検討画面の戻る確認と全クリアと単位切替()
         Dim seen As New List(Of String)
         Dim r As New Dictionary(Of String, Object)
