@@ -68,9 +68,7 @@ Namespace Gslsn08.Win.Forms
             Dim ok As Boolean = True
             If Not Char.IsControl(c) Then
                 Select Case InputValueRegulation
-                    Case Inputregulation_Type.Numeric
-                        ok = digit OrElse c = "."c OrElse c = "-"c
-                    Case Inputregulation_Type.Int
+                    Case Inputregulation_Type.Numeric, Inputregulation_Type.Int
                         ok = digit OrElse c = "."c OrElse c = "-"c
                     Case Inputregulation_Type.Only_HalfSizeNumber
                         ok = digit
