@@ -19,6 +19,22 @@ Public Class ContinuousReportTests
         Return String.Join("|", dt.Rows.Cast(Of DataRow).Take(count).Select(Function(r) r(col).ToString.Trim()))
     End Function
 
+    ''' <summary>結果画面の印刷項目(ckb01～ckb05)</summary>
+    Private Shared ReadOnly Boxes As String() = {"ckb01SekkeiJyouken", "ckb02InputJyouken", "ckb03ChidoTension", "ckb04VariousConditions", "ckb05LoadCoefficient"}
+
+    ''' <summary>結果画面で印刷項目のうち boxes を選んで印刷し、開いた帳票ビューアで act を実行して閉じ、検討画面へ戻る</summary>
+    Private Shared Sub PrintReport(ByVal s As FrmRSub, ByVal w As Watch, ByVal boxes As String(), ByVal act As Action(Of DataDynamics.ActiveReports.Viewer.Viewer))
+        For Each ckb As String In ContinuousReportTests.Boxes
+            Fld(Of CheckBox)(s, ckb).Checked = boxes.Contains(ckb)
+        Next
+        w.OnShown(Of FrmReport)(Sub(r)
+                                    act(Fld(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer"))
+                                    r.Close()
+                                End Sub)
+        Fld(Of Button)(s, "btnPrint").PerformClick()
+        Fld(Of Button)(s, "btnPre").PerformClick()
+    End Sub
+
     ''' <summary>
     ''' 5項目をすべて選んで印刷すると、節が R01～R05 の順に並び、各節に計算結果の表の値が印刷単位で印字される。
     ''' 4径間(延線、CGS で入力・CGS で印刷)は Type1、22径間(回収、CGS で入力・SI で印刷)は Type2 の様式(20径間で段を分ける)。
@@ -39,15 +55,7 @@ Public Class ContinuousReportTests
                                                                     w.OnShown(Of FrmRSub)(
                                                                         Sub(s)
                                                                             Fld(Of RadioButton)(s, If(printSi, "rdoPrintSI", "rdoPrintCGS")).PerformClick()
-                                                                            For Each ckb As String In {"ckb01SekkeiJyouken", "ckb02InputJyouken", "ckb03ChidoTension", "ckb04VariousConditions", "ckb05LoadCoefficient"}
-                                                                                Fld(Of CheckBox)(s, ckb).Checked = True
-                                                                            Next
-                                                                            w.OnShown(Of FrmReport)(Sub(r)
-                                                                                                        pages = Ui.PageTexts(Fld(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer").Document)
-                                                                                                        r.Close()
-                                                                                                    End Sub)
-                                                                            Fld(Of Button)(s, "btnPrint").PerformClick()
-                                                                            Fld(Of Button)(s, "btnPre").PerformClick()
+                                                                            PrintReport(s, w, Boxes, Sub(v) pages = Ui.PageTexts(v.Document))
                                                                         End Sub)
                                                                     Fld(Of Button)(frm, "btnCalc").PerformClick()
                                                                     ' 帳票と比べる計算結果(1段は鉄塔21基・径間20まで)
@@ -95,27 +103,18 @@ Public Class ContinuousReportTests
                                                                  ContinuousSpanTests.FillGrid(frm, "40.0", "5.0")
                                                                  ContinuousSpanTests.FillEnsen(frm, 0)
                                                                  w.OnShown(Of FrmRSub)(
-                                                                     Sub(s)
-                                                                         For Each ckb As String In {"ckb01SekkeiJyouken", "ckb02InputJyouken", "ckb03ChidoTension", "ckb04VariousConditions", "ckb05LoadCoefficient"}
-                                                                             Fld(Of CheckBox)(s, ckb).Checked = (ckb = "ckb03ChidoTension")
-                                                                         Next
-                                                                         w.OnShown(Of FrmReport)(Sub(r)
-                                                                                                     Dim v As DataDynamics.ActiveReports.Viewer.Viewer = Fld(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer")
-                                                                                                     doc = v.Document
-                                                                                                     Ui.AnswerFile(pdf)
-                                                                                                     v.Controls.OfType(Of ToolStrip)().First().Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "PDFの保存").PerformClick()
-                                                                                                     r.Close()
-                                                                                                 End Sub)
-                                                                         Fld(Of Button)(s, "btnPrint").PerformClick()
-                                                                         Fld(Of Button)(s, "btnPre").PerformClick()
-                                                                     End Sub)
+                                                                     Sub(s) PrintReport(s, w, {"ckb03ChidoTension"},
+                                                                                        Sub(v)
+                                                                                            doc = v.Document
+                                                                                            Ui.AnswerFile(pdf)
+                                                                                            v.Controls.OfType(Of ToolStrip)().First().Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "PDFの保存").PerformClick()
+                                                                                        End Sub))
                                                                  Fld(Of Button)(frm, "btnCalc").PerformClick()
                                                              End Sub)
                    End Using
                End Sub)
         ' 1ページ目(R03)の文字の枠(インチ): (D)・(E) の列の中央と、状態ごとの位置表示
-        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
-        Dim value As Func(Of Object, String, Object) = Function(o, n) o.GetType().GetField(n, flags).GetValue(o)
+        Dim value As Func(Of Object, String, Object) = AddressOf Fld(Of Object)
         Dim page As Object = CType(value(doc.Pages, "List"), IList)(0)
         Dim items As List(Of Object) = CType(value(page, "Items"), IEnumerable).Cast(Of Object).Where(Function(it) value(it, "Text") <> "").ToList()
         Dim center As Func(Of String, Single) = Function(t) items.Where(Function(it) value(it, "Text") = t).Select(Function(it) CSng(value(it, "X") + value(it, "W") / 2)).First()
