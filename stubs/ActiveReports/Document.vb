@@ -146,6 +146,19 @@ Namespace DataDynamics.ActiveReports.Document
         End Sub
 
         ''' <summary>
+        ''' ページを dpi の画像に描く (画面・PDF)。libgdiplus は字送りを整数ピクセルに丸めるので、dpi は 144 の倍数にする
+        ''' (整数ポイントの文字の半角幅が整数ピクセルになる。画面の 96dpi で描くと 10pt の半角が 5% 広がる)。
+        ''' </summary>
+        Friend Function DrawBitmap(ByVal page As ReportPage, ByVal dpi As Integer) As Bitmap
+            Dim bmp As New Bitmap(CInt(Math.Ceiling(page.Width * dpi)), CInt(Math.Ceiling(page.Height * dpi)), Imaging.PixelFormat.Format24bppRgb)
+            bmp.SetResolution(dpi, dpi)
+            Using g As Graphics = Graphics.FromImage(bmp)
+                Draw(g, page, dpi)
+            End Using
+            Return bmp
+        End Function
+
+        ''' <summary>
         ''' 帳票の書体名を描く書体名にする。この機械に無い「ＭＳ 明朝」「ＭＳ ゴシック」(「ＭＳ Ｐ明朝」「ＭＳ Ｐゴシック」) は、
         ''' 字幅の同じ IPAMincho・IPAGothic (IPAPMincho・IPAPGothic) で描く。
         ''' </summary>

@@ -72,13 +72,9 @@ Namespace DataDynamics.ActiveReports.Export.Pdf
 
         ''' <summary>ページを画像に描いて JPEG にする</summary>
         Private Shared Function PageJpeg(ByVal page As ReportPage, ByRef w As Integer, ByRef h As Integer) As Byte()
-            w = CInt(Math.Ceiling(page.Width * Dpi))
-            h = CInt(Math.Ceiling(page.Height * Dpi))
-            Using bmp As New Bitmap(w, h, PixelFormat.Format24bppRgb), ms As New MemoryStream
-                bmp.SetResolution(Dpi, Dpi)
-                Using g As Graphics = Graphics.FromImage(bmp)
-                    PageRenderer.Draw(g, page, Dpi)
-                End Using
+            Using bmp As Bitmap = PageRenderer.DrawBitmap(page, Dpi), ms As New MemoryStream
+                w = bmp.Width
+                h = bmp.Height
                 Dim codec As ImageCodecInfo = Array.Find(ImageCodecInfo.GetImageEncoders(), Function(c) c.FormatID = ImageFormat.Jpeg.Guid)
                 Using ps As New EncoderParameters(1)
                     ps.Param(0) = New EncoderParameter(Encoder.Quality, 90L)

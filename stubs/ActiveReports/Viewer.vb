@@ -283,11 +283,11 @@ Namespace DataDynamics.ActiveReports.Viewer
                 If Not r.IntersectsWith(e.ClipRectangle) Then Continue For
                 Dim page As ReportPage = _document.Pages.List(p.Key)
                 e.Graphics.FillRectangle(Brushes.Black, r.X + 3, r.Y + 3, r.Width, r.Height)
-                Dim st As Drawing2D.GraphicsState = e.Graphics.Save()
-                e.Graphics.TranslateTransform(r.X, r.Y)
-                e.Graphics.SetClip(New RectangleF(0, 0, r.Width, r.Height))
-                PageRenderer.Draw(e.Graphics, page, r.Width / page.Width)
-                e.Graphics.Restore(st)
+                '画面の解像度で描くと字送りが丸められて文字列が伸びるので、PDF と同じく 144dpi の倍数で描いた画像を縮めて表示する
+                Using bmp As Bitmap = PageRenderer.DrawBitmap(page, 144 * CInt(Math.Ceiling(r.Width / page.Width / 144)))
+                    e.Graphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+                    e.Graphics.DrawImage(bmp, r)
+                End Using
             Next
         End Sub
 
