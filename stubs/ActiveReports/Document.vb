@@ -146,9 +146,12 @@ Namespace DataDynamics.ActiveReports.Document
         End Sub
 
         ''' <summary>
-        ''' ページを dpi の画像に描く (画面・PDF)。libgdiplus は字送りを整数ピクセルに丸めるので、dpi は 144 の倍数にする
+        ''' 画像に描く解像度の単位。libgdiplus は字送りを整数ピクセルに丸めるので、画像はこの倍数の dpi で描く
         ''' (整数ポイントの文字の半角幅が整数ピクセルになる。画面の 96dpi で描くと 10pt の半角が 5% 広がる)。
         ''' </summary>
+        Friend Const ImageDpi As Integer = 144
+
+        ''' <summary>ページを dpi (ImageDpi の倍数) の画像に描く (画面・PDF)</summary>
         Friend Function DrawBitmap(ByVal page As ReportPage, ByVal dpi As Integer) As Bitmap
             Dim bmp As New Bitmap(CInt(Math.Ceiling(page.Width * dpi)), CInt(Math.Ceiling(page.Height * dpi)), Imaging.PixelFormat.Format24bppRgb)
             bmp.SetResolution(dpi, dpi)

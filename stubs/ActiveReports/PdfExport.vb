@@ -10,9 +10,6 @@ Namespace DataDynamics.ActiveReports.Export.Pdf
     Public Class PdfExport
         Implements IDisposable
 
-        ''' <summary>72 の倍数 (libgdiplus は字送りを整数ピクセルに丸めるため、整数ポイントの文字の半角幅が整数ピクセルになる解像度にする)</summary>
-        Private Const Dpi As Integer = 144
-
         Public Sub New()
         End Sub
 
@@ -72,7 +69,7 @@ Namespace DataDynamics.ActiveReports.Export.Pdf
 
         ''' <summary>ページを画像に描いて JPEG にする</summary>
         Private Shared Function PageJpeg(ByVal page As ReportPage, ByRef w As Integer, ByRef h As Integer) As Byte()
-            Using bmp As Bitmap = PageRenderer.DrawBitmap(page, Dpi), ms As New MemoryStream
+            Using bmp As Bitmap = PageRenderer.DrawBitmap(page, PageRenderer.ImageDpi), ms As New MemoryStream
                 w = bmp.Width
                 h = bmp.Height
                 Dim codec As ImageCodecInfo = Array.Find(ImageCodecInfo.GetImageEncoders(), Function(c) c.FormatID = ImageFormat.Jpeg.Guid)

@@ -283,8 +283,8 @@ Namespace DataDynamics.ActiveReports.Viewer
                 If Not r.IntersectsWith(e.ClipRectangle) Then Continue For
                 Dim page As ReportPage = _document.Pages.List(p.Key)
                 e.Graphics.FillRectangle(Brushes.Black, r.X + 3, r.Y + 3, r.Width, r.Height)
-                '画面の解像度で描くと字送りが丸められて文字列が伸びるので、PDF と同じく 144dpi の倍数で描いた画像を縮めて表示する
-                Using bmp As Bitmap = PageRenderer.DrawBitmap(page, 144 * CInt(Math.Ceiling(r.Width / page.Width / 144)))
+                '画面の解像度で描くと字送りが丸められて文字列が伸びるので、PDF と同じく ImageDpi の倍数で描いた画像を縮めて表示する
+                Using bmp As Bitmap = PageRenderer.DrawBitmap(page, PageRenderer.ImageDpi * CInt(Math.Ceiling(r.Width / page.Width / PageRenderer.ImageDpi)))
                     e.Graphics.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
                     e.Graphics.DrawImage(bmp, r)
                 End Using
