@@ -264,6 +264,8 @@ Public Class FrmTop
             Environment.Exit(0)
         Else
             Me.Visible = True
+            ' 結果画面の「メインメニューへ」: Mono は結果画面の中で閉じた検討画面の FormClosed を出さず、ShowDialog で無効にしたメインメニューを有効に戻さないため有効にする
+            Me.Enabled = True
         End If
     End Sub
 

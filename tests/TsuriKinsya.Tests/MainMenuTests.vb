@@ -58,6 +58,41 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub 結果画面のメインメニューへではいと答えるとメインメニューから検討画面を開き直せる()
+        Dim got As New List(Of String)
+        Dim messages As New List(Of String)
+        Ui.Run(Sub(top)
+                   Using w As New Watch
+                       ' 単独径間: 検討画面は閉じず、結果画面のメインメニューへ(確認には Watch が「はい」と答える)で戻る
+                       Fld(Of RadioButton)(top, "rdoTandoku").Checked = True
+                       w.OnShown(Of FrmTMain)(Sub(frm)
+                                                 SingleSpanTests.FillSample(frm)
+                                                 w.OnShown(Of FrmTSub)(Sub(s) Fld(Of Button)(s, "btnGoBackToMainMenu").PerformClick())
+                                                 Fld(Of Button)(frm, "btnCalc").PerformClick()
+                                             End Sub)
+                       Fld(Of Button)(top, "btnKentouStart").PerformClick()
+                       got.Add(top.Name & top.Visible & top.Enabled)
+                       SingleSpanTests.OpenTMain(top, Sub(frm) got.Add(frm.Name))
+                       ' 連続径間も同じ
+                       Fld(Of RadioButton)(top, "rdoRenzoku").Checked = True
+                       Fld(Of ListBox)(top, "lbxLineName").SelectedIndex = 0
+                       w.OnShown(Of FrmRMain)(Sub(frm)
+                                                 ContinuousSpanTests.FillGrid(frm, "30.0", "5.0")
+                                                 ContinuousSpanTests.FillTenkai(frm, 7, 2, "3000")
+                                                 w.OnShown(Of FrmRSub)(Sub(s) Fld(Of Button)(s, "btnGoBackToMainMenu").PerformClick())
+                                                 Fld(Of Button)(frm, "btnCalc").PerformClick()
+                                             End Sub)
+                       Fld(Of Button)(top, "btnKentouStart").PerformClick()
+                       got.Add(top.Name & top.Visible & top.Enabled)
+                       ContinuousSpanTests.OpenRMain(top, 0, Sub(frm) got.Add(frm.Name))
+                       messages.AddRange(w.Messages)
+                   End Using
+               End Sub)
+        Assert.Equal({"メインメニューに戻ります。よろしいですか？", "メインメニューに戻ります。よろしいですか？"}, messages)
+        Assert.Equal({"FrmTopTrueTrue", "FrmTMain", "FrmTopTrueTrue", "FrmRMain"}, got)
+    End Sub
+
+    <Fact>
     Public Sub 検討画面の戻る確認と全クリアと単位切替()
         Dim seen As New List(Of String)
         Dim r As New Dictionary(Of String, Object)
