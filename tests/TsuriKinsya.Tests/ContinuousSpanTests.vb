@@ -12,14 +12,7 @@ Public Class ContinuousSpanTests
     Friend Shared Sub OpenRMain(ByVal top As FrmTop, ByVal line As Integer, ByVal act As Action(Of FrmRMain))
         Fld(Of RadioButton)(top, "rdoRenzoku").Checked = True
         Fld(Of ListBox)(top, "lbxLineName").SelectedIndex = line
-        Ui.OnShown(Of FrmRMain)(Sub(frm)
-                                    Try
-                                        act(frm)
-                                    Finally
-                                        frm.Close()
-                                    End Try
-                                End Sub)
-        Fld(Of Button)(top, "btnKentouStart").PerformClick()
+        Ui.OpenStudy(top, act)
     End Sub
 
     ''' <summary>単位系を選ぶ(設定は前の検討から引き継がれるため、違うときだけ切り替える。確認には Watch が「はい」と答える)</summary>
@@ -237,7 +230,6 @@ End Class
 ''' <summary>
 ''' 連続径間のテスト用の画面監視: 登録した型のフォームが表示されたら1度だけ処理し、メッセージボックスは本文を控えて
 ''' 「Yes」(無ければ「OK」)で閉じる。Dispose で止めるので、出なかった画面の監視が次の検討へ残らない。
-''' (Mono のタイマーは処理中に同じタイマーを呼ばないため、監視ごとに別のタイマーを使う)
 ''' </summary>
 Friend NotInheritable Class Watch
     Implements IDisposable
@@ -246,43 +238,25 @@ Friend NotInheritable Class Watch
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly _Timers As New List(Of Timer)
     Private ReadOnly _Answered As New HashSet(Of Form)
-    Private _Failure As Exception
 
     Public Sub New()
-        Start(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso _Answered.Add(f),
-              Sub(f)
-                  Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                  Dim buttons As List(Of Button) = f.Controls.OfType(Of Button).ToList()
-                  Call If(buttons.FirstOrDefault(Function(b) b.Text = "Yes"), buttons.First(Function(b) b.Text = "OK")).PerformClick()
-              End Sub, False)
+        _Timers.Add(Ui.Watch(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso _Answered.Add(f),
+                             Sub(f)
+                                 Messages.Add(Ui.MessageText(f))
+                                 Dim buttons As List(Of Button) = f.Controls.OfType(Of Button).ToList()
+                                 Call If(buttons.FirstOrDefault(Function(b) b.Text = "Yes"), buttons.First(Function(b) b.Text = "OK")).PerformClick()
+                             End Sub, False))
     End Sub
 
     ''' <summary>型 T のフォームが表示されたら act を実行する(モーダルのメッセージループ中に動く)</summary>
     Public Sub OnShown(Of T As Form)(ByVal act As Action(Of T))
-        Start(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)), True)
-    End Sub
-
-    Private Sub Start(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form), ByVal once As Boolean)
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso match(x))
-                                 If f Is Nothing Then Return
-                                 If once Then tmr.Stop()
-                                 Try
-                                     act(f)
-                                 Catch ex As Exception
-                                     If _Failure Is Nothing Then _Failure = ex
-                                     f.Close()
-                                 End Try
-                             End Sub
-        _Timers.Add(tmr)
-        tmr.Start()
+        _Timers.Add(Ui.Watch(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T))))
     End Sub
 
     ''' <summary>監視を止め、監視中の処理で起きた失敗を投げる</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         _Timers.ForEach(Sub(t) t.Dispose())
-        If _Failure IsNot Nothing Then Throw New Exception("モーダル画面での失敗", _Failure)
+        Ui.Rethrow()
     End Sub
 
 End Class

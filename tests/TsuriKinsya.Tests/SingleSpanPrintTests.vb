@@ -50,11 +50,7 @@ Public Class SingleSpanPrintTests
         Dim got As List(Of String) = Nothing
         Dim cap As String = Nothing
         Dim opened As Boolean
-        Fld(Of TextBox)(s, "txtSpan").Text = "100"
-        Fld(Of Button)(s, "btnCalc").PerformClick()
-        For Each n As String In New String() {"lblSfDash", "lblDmax", "lblT", "lblTDash"}
-            shown(n) = Fld(Of Label)(s, n).Text
-        Next
+        SingleSpanTests.CalcSpan100(s, shown, "lblSfDash", "lblDmax", "lblT", "lblTDash")
         Ui.OnShown(Of Cls.dlgTyuusyaku)(
             Sub(d)
                 Ui.OnShown(Of FrmReport)(

@@ -28,14 +28,16 @@ Public Class SingleSpanTests
     ''' <summary>メインメニューから単独径間の検討画面を開き、act を実行して閉じる</summary>
     Friend Shared Sub OpenTMain(ByVal top As FrmTop, ByVal act As Action(Of FrmTMain))
         Fld(Of RadioButton)(top, "rdoTandoku").Checked = True
-        Ui.OnShown(Of FrmTMain)(Sub(frm)
-                                    Try
-                                        act(frm)
-                                    Finally
-                                        frm.Close()
-                                    End Try
-                                End Sub)
-        Fld(Of Button)(top, "btnKentouStart").PerformClick()
+        Ui.OpenStudy(top, act)
+    End Sub
+
+    ''' <summary>結果画面で径間 100m の弛度張力計算をし、names の欄の表示を shown に控える</summary>
+    Friend Shared Sub CalcSpan100(ByVal s As FrmTSub, ByVal shown As Dictionary(Of String, String), ByVal ParamArray names() As String)
+        Fld(Of TextBox)(s, "txtSpan").Text = "100"
+        Fld(Of Button)(s, "btnCalc").PerformClick()
+        For Each n As String In names
+            shown(n) = Fld(Of Label)(s, n).Text
+        Next
     End Sub
 
     <Fact>
@@ -48,11 +50,7 @@ Public Class SingleSpanTests
                                           Sub(s)
                                               shown("sf'") = Fld(Of Label)(s, "lblSfDash").Text
                                               shown("sfResult") = Fld(Of Label)(s, "lblSfResult").Text
-                                              Fld(Of TextBox)(s, "txtSpan").Text = "100"
-                                              Fld(Of Button)(s, "btnCalc").PerformClick()
-                                              For Each n As String In New String() {"lblDmax", "lblLmax", "lblD", "lblDDash", "lblT", "lblTDash", "lblLDash"}
-                                                  shown(n) = Fld(Of Label)(s, n).Text
-                                              Next
+                                              CalcSpan100(s, shown, "lblDmax", "lblLmax", "lblD", "lblDDash", "lblT", "lblTDash", "lblLDash")
                                               s.Close()
                                           End Sub)
                                       Fld(Of Button)(frm, "btnCalc").PerformClick()
@@ -126,11 +124,7 @@ Public Class SingleSpanTests
                                           Fld(Of TextBox)(frm, "txtMSKMaxSouteiTension").Text = "68.65"
                                           Ui.OnShown(Of FrmTSub)(
                                               Sub(s)
-                                                  Fld(Of TextBox)(s, "txtSpan").Text = "100"
-                                                  Fld(Of Button)(s, "btnCalc").PerformClick()
-                                                  For Each n As String In New String() {"lblSfDash", "lblF1", "lblDmax", "lblD", "lblT", "lblTDash", "lblTTani"}
-                                                      shown(n) = Fld(Of Label)(s, n).Text
-                                                  Next
+                                                  CalcSpan100(s, shown, "lblSfDash", "lblF1", "lblDmax", "lblD", "lblT", "lblTDash", "lblTTani")
                                                   s.Close()
                                               End Sub)
                                           Fld(Of Button)(frm, "btnCalc").PerformClick()

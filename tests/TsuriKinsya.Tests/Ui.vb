@@ -100,6 +100,18 @@ Public Module Ui
         Watch(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Sub
 
+    ''' <summary>メインメニューの検討開始ボタンで検討画面 T を開き、act を実行して閉じる</summary>
+    Public Sub OpenStudy(Of T As Form)(ByVal top As TsuriKinsya.FrmTop, ByVal act As Action(Of T))
+        OnShown(Of T)(Sub(frm)
+                          Try
+                              act(frm)
+                          Finally
+                              frm.Close()
+                          End Try
+                      End Sub)
+        Fld(Of Button)(top, "btnKentouStart").PerformClick()
+    End Sub
+
     ''' <summary>
     ''' 次に表示されたメッセージボックスの本文を控え、ボタン(Yes/No/OK/Cancel)を押す
     ''' </summary>
@@ -138,22 +150,28 @@ Public Module Ui
         Watch(Function(f) f.GetType().Name = "DialogForm", Sub(f) CType(f.AcceptButton, Button).PerformClick())
     End Sub
 
-    Private Function MessageText(ByVal f As Form) As String
+    Friend Function MessageText(ByVal f As Form) As String
         Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
         Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
     End Function
 
     Private ReadOnly _Timers As New List(Of Timer)
 
-    Private Sub Watch(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
+    ''' <summary>
+    ''' 表示中のフォームが match に合えば act を実行する監視タイマーを始める(once なら1度だけ)。act の失敗は控えて Rethrow で投げる
+    ''' (Mono のタイマーは処理中に同じタイマーを呼ばないため、監視ごとに別のタイマーを使う)
+    ''' </summary>
+    Friend Function Watch(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form), Optional ByVal once As Boolean = True) As Timer
         Dim tmr As New Timer With {.Interval = 50}
         _Timers.Add(tmr)
         AddHandler tmr.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
                     If f.Visible AndAlso match(f) Then
-                        tmr.Stop()
-                        tmr.Dispose()
+                        If once Then
+                            tmr.Stop()
+                            tmr.Dispose()
+                        End If
                         Try
                             act(f)
                         Catch ex As Exception
@@ -165,7 +183,8 @@ Public Module Ui
                 Next
             End Sub
         tmr.Start()
-    End Sub
+        Return tmr
+    End Function
 
     ''' <summary>帳票ドキュメントの各ページに印字された文字列(ページごとに改行で連結)</summary>
     Public Function PageTexts(ByVal doc As DataDynamics.ActiveReports.Document.Document) As List(Of String)
