@@ -181,7 +181,7 @@ Partial Public Class ClsCalcR : Implements IDisposable
                         tensionMid += (tensionMax - tensionMid) / 2
                         ' Once halving can no longer move the trial, no start tension reaches the
                         ' band. The search then fails for every case, not only this one.
-                        If tensionMax = tensionMid Then
+                        If tensionMax = tensionMid OrElse tensionMid = tensionMin Then
                             Return ClsCHR.CalcResult.ShijiT_ZoukaritsuHuge
                         End If
                     ElseIf MathSn.MyRound(maxTension, 1, False, "") > Convert.ToDouble(MathSn.MyRound(_MaxShijiTension_CGS - 10, 1, False, "")) Then
