@@ -238,9 +238,9 @@ Partial Public Class ClsCalcR
                 ' Length grows as tension falls, so a cable that comes out too short means the
                 ' guess is too high. Max takes the current value and the guess moves halfway
                 ' toward Min.
-                If SYOKICYOUKA = Min Then
+                If SYOKICYOUKA = Min OrElse SYOKICYOUKA = Max Then
                     ' When the halved step no longer changes the Double, the guess equals Min
-                    ' exactly. The search then gives up with ShijiT_ZoukaritsuHuge instead of
+                    ' or stays at Max exactly. The search then gives up with ShijiT_ZoukaritsuHuge instead of
                     ' looping forever.
                     Return ClsCHR.CalcResult.ShijiT_ZoukaritsuHuge
                 End If
@@ -253,9 +253,9 @@ Partial Public Class ClsCalcR
                 ' A cable that comes out too long means the guess is too low, so Min takes the
                 ' current value and the guess moves halfway toward Max.
                 SYOKICYOUKA += ((Max - SYOKICYOUKA) / 2)
-                ' Once the midpoint lands on Max the loop exits and also ends with
+                ' Once the midpoint lands on Max or stays at Min the loop exits and also ends with
                 ' ShijiT_ZoukaritsuHuge, so both exhausted bounds report the same result.
-                If Max = SYOKICYOUKA Then	'中間値がMAXと同じの場合
+                If Max = SYOKICYOUKA OrElse Min = SYOKICYOUKA Then	'中間値がMAXと同じの場合
                     Exit Do
                 End If
 
