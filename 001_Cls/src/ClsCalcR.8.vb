@@ -408,9 +408,9 @@ Partial Public Class ClsCalcR
                             End If
                             dt.Rows(iRow).Item(iCol) = CType(dt.Rows(iRow - 1).Item(iCol), Double) * (1.0# + Kiago_Zouka_Keisu) + _Ten * Math.Sin(sita) + k * _Ten * Math.Cos(sita)
                         Case 1
-                            ' Backward compares with c itself, not N - c: spans below c use the
-                            ' pulling rope's weight.
-                            If iRow < iCol Then
+                            ' Backward compares with the mirrored position N - c: spans up to
+                            ' N - c use the pulling rope's weight.
+                            If iRow <= _dtEnsen.Rows.Count - iCol Then
                                 _Ten = CDbl(_HikiTaniWeight_CGS) * CDbl(_dtLx2_Cgs.Rows(iRow - 1).Item(iCol))
                             Else
                                 _Ten = CDbl(_HuzokuTaniWeight_CGS) * CDbl(_dtLx2_Cgs.Rows(iRow - 1).Item(iCol))
@@ -505,7 +505,7 @@ Partial Public Class ClsCalcR
                             End If
                             dt.Rows(iRow).Item(iCol) = CType(dt.Rows(iRow - 1).Item(iCol), Double) * (1.0# + Kiago_Zouka_Keisu) + _Ten * Math.Sin(sita) + k * _Ten * Math.Cos(sita)
                         Case 1
-                            If iRow < iCol Then
+                            If iRow <= _dtEnsen.Rows.Count - iCol Then
                                 _Ten = CDbl(_HikiTaniWeight_SI) * CDbl(_dtLx2_Si.Rows(iRow - 1).Item(iCol))
                             Else
                                 _Ten = CDbl(_HuzokuTaniWeight_SI) * CDbl(_dtLx2_Si.Rows(iRow - 1).Item(iCol))

@@ -194,6 +194,37 @@ Public Class ContinuousSpanTests
         Assert.Same(before, after)
     End Sub
 
+    ''' <summary>
+    ''' 延線を逆方向((D)←(E))で引くと、牽引力の表の列 c (付け線が (E) から c 径間進んだ状態)では (D) から N-c 径間目までが
+    ''' 引き線、その先が付け線の重さを受ける(順方向の鏡写し)。引き線を重いロープ(6×37 20mm)にし、径間ごとの牽引力の増分を
+    ''' 全部が付け線の列 N と比べて重い(H)か同じ(L)かを読む。径間1はほぼ水平の下りで増分が 0 に近いため読まない。
+    ''' </summary>
+    <Fact>
+    Public Sub 逆方向の延線の牽引力は列ごとにDからN引くc径間目まで引き線の重さを受ける()
+        Dim calc As Cls.ClsCalcR = Nothing
+        Ui.Run(Sub(top)
+                   Using w As New Watch
+                       OpenRMain(top, 0, Sub(frm)
+                                             SetUnit(frm, w, False)
+                                             FillGrid(frm, "40.0", "5.0")
+                                             FillEnsen(frm, 1)
+                                             Fld(Of ComboBox)(frm, "cmbENS02_Hiki").SelectedIndex = 7
+                                             w.OnShown(Of FrmRSub)(Sub(s) Fld(Of Button)(s, "btnPre").PerformClick())
+                                             Fld(Of Button)(frm, "btnCalc").PerformClick()
+                                             calc = frm.IstCalcR
+                                         End Sub)
+                   End Using
+               End Sub)
+        For Each si As Boolean In {False, True}
+            Dim r2 As DataTable = calc.DtR2(si)
+            Dim n As Integer = r2.Rows.Count - 1
+            ' 径間 s の増分: 鉄塔 s-1 の牽引力から、鉄塔 s の牽引力に付け線の張力増加率(0.010、(E) 側の最初の径間は 0)を掛けたものを引く
+            Dim inc As Func(Of Integer, Integer, Double) = Function(c, s) CDbl(r2.Rows(s - 1)(c)) - CDbl(r2.Rows(s)(c)) * If(s = n, 1.0, 1.01)
+            Assert.Equal({"HHH", "HHL", "HLL", "LLL", "LLL"},
+                         Enumerable.Range(0, n + 1).Select(Function(c) String.Concat(Enumerable.Range(2, n - 1).Select(Function(s) If(inc(c, s) > 1.5 * inc(n, s), "H", "L")))))
+        Next
+    End Sub
+
     ''' <summary>検討画面の電力線データメンテナンスで電力線を全部消すと、電力線が無い旨を示して初期計算を止める</summary>
     <Fact>
     Public Sub 電力線を全部消すと電力線のメッセージで初期計算を止める()
