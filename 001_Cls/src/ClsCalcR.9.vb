@@ -153,10 +153,10 @@ Partial Public Class ClsCalcR
                     ' it held before this call and no partial table is published.
                     Return ClsCHR.CalcResult.DakikakuImaginaryNumber
                 End If
-                ' Atan(√(1−c²)/c) matches the arccosine only for c > 0. c = 0 gives +Infinity and
-                ' 90°, and a negative c gives a negative angle, so results lie between −90° and
-                ' 90°. For c = 0.5: atan(0.866/0.5) = 60°.
-                Fi2 = Math.Atan(Math.Sqrt(1 - Fi2 ^ 2) / Fi2)
+                ' Acos(c) gives the wrap angle for any c from −1 to 1. c = 0 gives 90°, and a
+                ' negative c gives an obtuse angle, so results lie between 0° and 180°.
+                ' For c = 0.5: acos(0.5) = 60°.
+                Fi2 = Math.Acos(Fi2)
                 Fi2 = Fi2 * 180 / Math.PI
 
                 dtSia2.Rows(i)(j) = dblSia2
@@ -298,7 +298,7 @@ Partial Public Class ClsCalcR
                 If 1 < Fi2 ^ 2 Then
                     Return ClsCHR.CalcResult.DakikakuImaginaryNumber
                 End If
-                Fi2 = Math.Atan(Math.Sqrt(1 - Fi2 ^ 2) / Fi2)
+                Fi2 = Math.Acos(Fi2)
                 Fi2 = Fi2 * 180 / Math.PI
 
                 dtSia2.Rows(i)(j) = dblSia2
