@@ -50,11 +50,11 @@ Public Class ClsMsp
     ''' <summary>指定データベース名をロックに登録後、DataEntry開始 </summary>
     Public Shared Function KinsenDataMainte(ByVal frm As Form) As DialogResult
         Try
-            ' If ShowDialog throws, the exception is swallowed and the function ends without a
-            ' Return, so the result is DialogResult.None (0). The passed-in form is always
-            ' disposed, so callers must not reuse it.
+            ' If ShowDialog throws, the exception goes on to the caller. The passed-in form is
+            ' always disposed, so callers must not reuse it.
             Return frm.ShowDialog
         Catch ex As Exception
+            Throw
         Finally
             'recさせる(Garbege Collection)
             frm.Dispose()
@@ -66,6 +66,7 @@ Public Class ClsMsp
         Try
             Return frm.ShowDialog
         Catch ex As Exception
+            Throw
         Finally
             'recさせる(Garbege Collection)
             frm.Dispose()
@@ -85,6 +86,7 @@ Public Class ClsMsp
         Try
             Return frm.ShowDialog
         Catch ex As Exception
+            Throw
         Finally
             'recさせる(Garbege Collection)
             frm.Dispose()
@@ -103,6 +105,7 @@ Public Class ClsMsp
         Try
             Return frm.ShowDialog
         Catch ex As Exception
+            Throw
         Finally
             'recさせる(Garbege Collection)
             frm.Dispose()
