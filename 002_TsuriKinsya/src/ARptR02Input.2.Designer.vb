@@ -26,7 +26,7 @@ Partial Public Class ARptR02Input
             _dlgWait.MaxJyoutaiCount = 5
         End If
         txtTime.Text = Gslsn08.Sys.ConvertSn.DateTimeJpn()
-        _dlgWait.NowCount(1)
+        If _dlgWait IsNot Nothing Then _dlgWait.NowCount(1)
         Select Case _IstInputData.J01_jyoutai
             Case 0
                 txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
@@ -44,13 +44,13 @@ Partial Public Class ARptR02Input
             Case 2
                 txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
         End Select
-        _dlgWait.NowCount(2)
+        If _dlgWait IsNot Nothing Then _dlgWait.NowCount(2)
         txtLineNameTCount.Text = txtLineNameTCount.Text.Replace("@1", _IstFrmRMain.LineName).Replace("@2", (_IstFrmRMain.DtEnsen.Rows.Count - 1).ToString())
-        _dlgWait.NowCount(3)
+        If _dlgWait IsNot Nothing Then _dlgWait.NowCount(3)
         SenSyubetsuView()
-        _dlgWait.NowCount(4)
+        If _dlgWait IsNot Nothing Then _dlgWait.NowCount(4)
         SekouJyoukenView()
-        _dlgWait.NowCount(5)
+        If _dlgWait IsNot Nothing Then _dlgWait.NowCount(5)
     End Sub
 
     Private Sub LineInfoinitialize()
@@ -144,7 +144,7 @@ Partial Public Class ARptR02Input
                 ElseIf _PrintTani Then
                     _ShijisenDanseiKeisuu = Gslsn08.Sys.ConvertSn.TaniTrans(Convert.ToDecimal(_IstInputData.TKS02_ShijisenDanseikeisuu) * 1000, Gslsn08.Sys.ConvertSn.TaniTrans_Type.kgf_kN).ToString("0.00")
                 Else
-                    _ShijisenDanseiKeisuu = (Convert.ToDecimal(_IstInputData.TKS02_ShijisenDanseikeisuu) * 1000).ToString("0.00")
+                    _ShijisenDanseiKeisuu = (Convert.ToDecimal(_IstInputData.TKS02_ShijisenDanseikeisuu) * 1000).ToString("0")
                 End If
                 _ShijisenTtensionZoukaritsu = _IstInputData.TKS02_ShijisenTensionZoukaritsu
                 _drHuzokusen = _IstInputData.TKS02_HuzokusenDr
