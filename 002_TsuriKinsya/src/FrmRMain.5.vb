@@ -366,7 +366,7 @@ Partial Public Class FrmRMain
                 Me.cmbS01EnsenArm.SelectedIndex = .S01_EnsenShiyouArm
                 Me.cmbS01ShijitenKouteisa.SelectedIndex = .S01_ShijitenKouteisa
                 If _LineName = .LineName OrElse (_ControlCode = .ControlCode AndAlso _dtEnsen.Rows.Count = .S01_dtJyuudanDataCD.Rows.Count) Then
-                    For i As Integer = 0 To _dtEnsen.Rows.Count - 1
+                    For i As Integer = 0 To Math.Min(_dtEnsen.Rows.Count, .S01_dtJyuudanDataCD.Rows.Count) - 1
                         If Not String.IsNullOrEmpty(.S01_dtJyuudanDataCD.Rows(i)("c(m)").ToString) AndAlso
                             Convert.ToDouble(.S01_dtJyuudanDataCD.Rows(i)("c(m)")) <> 0 Then
                             If String.IsNullOrEmpty(_dtEnsen.Rows(i)("c(m)").ToString) OrElse
