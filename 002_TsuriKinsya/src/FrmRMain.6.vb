@@ -207,7 +207,7 @@ Partial Public Class FrmRMain
         sf.ENS02_ShijisenRD = cmbENS02_ShijiRD.SelectedIndex
         Dim oShijisenDt As DataTable
         oShijisenDt = CType(Me.cmbENS02_Shiji.DataSource, DataView).Table.Clone
-        oShijisenDt.TableName = "展開時支持線"
+        oShijisenDt.TableName = "延線時支持線"
         If Me.cmbENS02_Shiji.SelectedIndex = -1 Then
             oShijisenDt.ImportRow(_AryDrOpenFileEN_Line(0))
         Else
@@ -454,7 +454,7 @@ Partial Public Class FrmRMain
             btnCalc.Enabled = False
             tspCalc.Enabled = False
             PLCMessage.Share.MSG_WireDataNotFound()
-        Else
+        ElseIf _dtPL.Rows.Count > 0 Then
             btnCalc.Enabled = True
             tspCalc.Enabled = True
         End If
@@ -485,12 +485,12 @@ Partial Public Class FrmRMain
             Next
         End If
 
-        ' Calculation is enabled or disabled from the power line count alone.
+        ' Calculation is disabled when the power line table is empty, and enabled only when the wire table has rows too.
         If _dtPL.Rows.Count = 0 Then
             btnCalc.Enabled = False
             tspCalc.Enabled = False
             PLCMessage.Share.MSG_PowerLineDataNotFound()
-        Else
+        ElseIf _dtWR.Rows.Count > 0 Then
             btnCalc.Enabled = True
             tspCalc.Enabled = True
         End If

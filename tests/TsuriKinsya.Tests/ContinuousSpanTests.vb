@@ -225,7 +225,7 @@ Public Class ContinuousSpanTests
         Next
     End Sub
 
-    ''' <summary>検討画面の電力線データメンテナンスで電力線を全部消すと、電力線が無い旨を示して初期計算を止める</summary>
+    ''' <summary>検討画面の電力線データメンテナンスで電力線を全部消すと、電力線が無い旨を示して初期計算を止め、ワイヤロープの保守を閉じても止めたまま</summary>
     <Fact>
     Public Sub 電力線を全部消すと電力線のメッセージで初期計算を止める()
         Dim messages As New List(Of String)
@@ -243,6 +243,9 @@ Public Class ContinuousSpanTests
                                                          Fld(Of Button)(f, "btnSave").PerformClick()
                                                      End Sub)
                                                  Fld(Of ToolStripMenuItem)(frm, "tspPowerLineMainte").PerformClick()
+                                                 ' ワイヤロープの保守を何も変えずに閉じても、電力線が無いので止めたまま
+                                                 w.OnShown(Of DMWire.FrmWireMainte)(Sub(f) Fld(Of Button)(f, "btnClose").PerformClick())
+                                                 Fld(Of ToolStripMenuItem)(frm, "tspWireRopeMainte").PerformClick()
                                                  enabled = Fld(Of Button)(frm, "btnCalc").Enabled
                                                  messages.AddRange(w.Messages.Select(Function(m) m.Split(ChrW(10))(0).Trim()))
                                              End Sub)
