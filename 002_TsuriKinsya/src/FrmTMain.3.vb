@@ -662,6 +662,7 @@ Partial Public Class FrmTMain
                 Try
                     frmSub.ShowDialog(Me)
                 Catch ex As Exception
+                    MessageBox.Show(Me, ex.Message, FormTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
                     frmSub.Dispose()
                 End Try
@@ -692,7 +693,7 @@ Partial Public Class FrmTMain
             btnCalc.Enabled = False
             tspCalc.Enabled = False
             MSG_WireDataNotFound()
-        Else
+        ElseIf _dtPL.Rows.Count > 0 Then
             btnCalc.Enabled = True
             tspCalc.Enabled = True
         End If
@@ -721,7 +722,7 @@ Partial Public Class FrmTMain
             btnCalc.Enabled = False
             tspCalc.Enabled = False
             MSG_PowerLineDataNotFound()
-        Else
+        ElseIf _dtWR.Rows.Count > 0 Then
             btnCalc.Enabled = True
             tspCalc.Enabled = True
         End If
