@@ -81,7 +81,7 @@ Public Class FrmTSub
         Select Case m.Msg
             Case WM_SYSCOMMAND
                 'タイトルバーのボタンが押された場合
-                Select Case m.WParam.ToInt32
+                Select Case (m.WParam.ToInt32 And &HFFF0)
                     '閉じるボタン押下
                     Case SC_CLOSE
                         'Top Formを終了する(=全てのFormを終了)
