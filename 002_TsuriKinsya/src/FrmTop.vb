@@ -80,7 +80,7 @@ Public Class FrmTop
         End Select
         'フォームの位置を保存
         My.Settings.FrmTopLocationSave = True
-        My.Settings.FrmTopLocation = Me.Location
+        My.Settings.FrmTopLocation = If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds.Location, Me.Location)
         My.Settings.Save()
         'マスターデータ保存 True:保存する False:保存しない
         If My.Settings.AutoSaveT Then
