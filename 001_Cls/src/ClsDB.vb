@@ -165,9 +165,9 @@ Public Class ClsDB
 
                     Case Windows.Forms.DialogResult.Yes
 
-                        ' A relative path resolves against the process's current directory,
-                        ' which need not be the executable's folder.
-                        Dim backUpSrc As String = "./backup/" & FileName
+                        ' The backup folder is resolved against the program folder, not the
+                        ' process's current directory.
+                        Dim backUpSrc As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backup", FileName)
 
                         Dim copyDist As String = strPath
 
@@ -208,7 +208,7 @@ Public Class ClsDB
             strPath = DirPath & "/" & FileName
         End If
 
-        Dim backUpSrc As String = "./backup/" & FileName
+        Dim backUpSrc As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backup", FileName)
 
         Dim copyDist As String = strPath
 
