@@ -144,7 +144,7 @@ Partial Public Class FrmRMain
             ' Closing from the title bar or system menu closes the top form instead, and Exit Sub
             ' keeps this message from reaching the base handler.
             Case WM_SYSCOMMAND
-                Select Case m.WParam.ToInt32
+                Select Case (m.WParam.ToInt32 And &HFFF0)
                     Case SC_CLOSE
                         'Mono は ShowDialog で無効になったフォームの Close を無視するため有効にする
                         FrmTop.IstFrmTop.Enabled = True

@@ -74,7 +74,7 @@ Public Class FrmRSub
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
             Case WM_SYSCOMMAND
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     'Mono は ShowDialog で無効になったフォームの Close を無視するため有効にする
                     FrmTop.IstFrmTop.Enabled = True
                     FrmTop.IstFrmTop.Close()

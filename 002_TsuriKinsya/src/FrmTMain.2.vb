@@ -116,7 +116,7 @@ Partial Public Class FrmTMain
             Case WM_SYSCOMMAND
                 ' The system-menu Close is redirected to the top form and the message is not
                 ' passed on, so this form is not closed here directly.
-                If m.WParam.ToInt32 = SC_CLOSE Then
+                If (m.WParam.ToInt32 And &HFFF0) = SC_CLOSE Then
                     'メインメニューを閉じる
                     'Mono は ShowDialog で無効になったフォームの Close を無視するため有効にする
                     FrmTop.IstFrmTop.Enabled = True
