@@ -247,7 +247,7 @@ Public Class ClsCalcT
 
 	Private Sub CalcSyokiSub()
 		Dim w2 As Double    '地域別風力考慮による撤去後の支持線より上に架空電力線が載荷している場合の線荷重（鉛直荷重 kg/m)
-		Dim w2_1 As Double    '地域別風力考慮による撤去後の支持線に撤去後の架空電力線が載荷している場合の線荷重（鉛直荷重 kg/m)
+		Dim w3 As Double    '地域別風力考慮による撤去後の支持線に撤去後の架空電力線が載荷している場合の線荷重（鉛直荷重 kg/m)
 		Dim w4 As Double    '地域別風力考慮による撤去後の支持線より上に架空電力線が載荷している場合の線荷重（横方向水平荷重 kg/m)
 		Dim w5 As Double    '地域別風力考慮による撤去後の支持線より下に架空電力線が載荷している場合の線荷重（横方向水平荷重 kg/m)
 		Dim q1 As Double    'η1'最大荷重時負荷係数
@@ -304,18 +304,18 @@ Public Class ClsCalcT
 						' Vertical load per unit length: own weight, hanger weight per spacing,
 						' width rope, height rope (weight × real length per spacing) and the
 						' carried line.
-						w2_1 = _WR_TaniWeight_CGS + _MSK_TsurikinWeight_CGS / _MSK_AvrTsurikinSpace + _MSK_WidthRenketsuRopeTaniWeight_CGS + _MSK_HeigthRenketsuTaniWeight_CGS * _MSK_HeightRenketsuRealLength / _MSK_AvrTsurikinSpace + _MSK_SaikaPlWrTaniWeight_CGS
+						w3 = _WR_TaniWeight_CGS + _MSK_TsurikinWeight_CGS / _MSK_AvrTsurikinSpace + _MSK_WidthRenketsuRopeTaniWeight_CGS + _MSK_HeigthRenketsuTaniWeight_CGS * _MSK_HeightRenketsuRealLength / _MSK_AvrTsurikinSpace + _MSK_SaikaPlWrTaniWeight_CGS
 					Case 1 'アルミ
 						w2 = f_max * ((_PL_Chokkei + _MSK_WidthRenketsuRopeChokkei + _MSK_SaikaPlWrChokkei) * 0.001 + _MSK_TsurikinDanmenseki / _MSK_AvrTsurikinSpace)
-						w2_1 = _PL_TaniWeight_CGS + _MSK_TsurikinWeight_CGS / _MSK_AvrTsurikinSpace + _MSK_WidthRenketsuRopeTaniWeight_CGS + _MSK_HeigthRenketsuTaniWeight_CGS * _MSK_HeightRenketsuRealLength / _MSK_AvrTsurikinSpace + _MSK_SaikaPlWrTaniWeight_CGS
+						w3 = _PL_TaniWeight_CGS + _MSK_TsurikinWeight_CGS / _MSK_AvrTsurikinSpace + _MSK_WidthRenketsuRopeTaniWeight_CGS + _MSK_HeigthRenketsuTaniWeight_CGS * _MSK_HeightRenketsuRealLength / _MSK_AvrTsurikinSpace + _MSK_SaikaPlWrTaniWeight_CGS
 				End Select
 				.Rows(1).Item("W2") = w2                      'W2 CGS
-				.Rows(1).Item("W3") = w2_1                      'W3 CGS
+				.Rows(1).Item("W3") = w3                      'W3 CGS
 				.Rows(0).Item("W2") = ConvertSn.TaniTrans(CDec(w2), ConvertSn.TaniTrans_Type.kgfToKN)                'W2 SI
-				.Rows(0).Item("W3") = ConvertSn.TaniTrans(CDec(w2_1), ConvertSn.TaniTrans_Type.kgfToKN)                 'W3 SI
+				.Rows(0).Item("W3") = ConvertSn.TaniTrans(CDec(w3), ConvertSn.TaniTrans_Type.kgfToKN)                 'W3 SI
 				' Resultant of horizontal and vertical loads. qs is the resultant over own weight.
 				' Example: W2 3, W3 4 and own weight 2 give 5 / 2 = 2.5.
-				q1 = Math.Sqrt(w2 ^ 2 + w2_1 ^ 2)                           '最大荷重時負荷係数
+				q1 = Math.Sqrt(w2 ^ 2 + w3 ^ 2)                           '最大荷重時負荷係数
 				Select Case _IstMainInputData.Shijisen
 					Case 0 '鋼
 						.Rows(0).Item("最大荷重時負荷係数(qs)") = q1 / _WR_TaniWeight_CGS
