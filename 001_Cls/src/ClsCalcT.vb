@@ -466,8 +466,8 @@ Public Class ClsCalcT
 		Dim k3 As Double
 		Dim m3_ion As Double
 		Dim m3_no As Double
-		Dim w2_1 As Double
-		Dim w2_2 As Double
+		Dim f3_ion As Double
+		Dim f3_no As Double
 
 
 		'４）弛度張力計算
@@ -477,23 +477,23 @@ Public Class ClsCalcT
 				k3 = -(f1 - (qs * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_CGS) / (24 * (f1 ^ 2)))
 				m3_ion = (qk * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_CGS) / 24
 				Dim f1To3 As Double = CalcTheThirdExpression(k3, m3_ion)
-				' The name w2_1 is reused for the working-state stress here. It is unrelated to
-				' the vertical load w2_1 in CalcSyokiSub.
-				w2_1 = f1To3
+				' f3_ion is the working-state stress and f3_no the no-load stress, both per unit
+				' cross-section, so they are multiplied by the cross-section below.
+				f3_ion = f1To3
 				' A load factor of 1 means own weight only, which gives the no-load stress.
 				m3_no = (1 * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_CGS) / 24
 				f1To3 = CalcTheThirdExpression(k3, m3_no)
 
-				w2_2 = f1To3
+				f3_no = f1To3
 			Case 1 'アルミ
 				'無負荷時張力(T)
 				k3 = -(f1 - (qs * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_CGS) / (24 * (f1 ^ 2)))
 				m3_ion = (qk * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_CGS) / 24
 				Dim f1To3 As Double = CalcTheThirdExpression(k3, m3_ion)
-				w2_1 = f1To3
+				f3_ion = f1To3
 				m3_no = (1 * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_CGS) / 24
 				f1To3 = CalcTheThirdExpression(k3, m3_no)
-				w2_2 = f1To3
+				f3_no = f1To3
 		End Select
 		'④実短度(Dmax)
 		Select Case _IstMainInputData.Shijisen
@@ -514,9 +514,9 @@ Public Class ClsCalcT
 		Select Case _IstMainInputData.Shijisen
 			Case 0 '鋼
 				' The stress from the cubic times the cross-section gives the working tension.
-				dr("作業時張力(T')") = w2_1 * CDbl(_WR_Danmenseki)
+				dr("作業時張力(T')") = f3_ion * CDbl(_WR_Danmenseki)
 			Case 1 'アルミ
-				dr("作業時張力(T')") = w2_1 * CDbl(_PL_GoukeiDanmenseki)
+				dr("作業時張力(T')") = f3_ion * CDbl(_PL_GoukeiDanmenseki)
 		End Select
 
 		'③作業時弛度(d')
@@ -526,9 +526,9 @@ Public Class ClsCalcT
 		'⑥無負荷時張力(T)
 		Select Case _IstMainInputData.Shijisen
 			Case 0 '鋼
-				dr("無負荷時張力(T)") = w2_2 * CDbl(_WR_Danmenseki)
+				dr("無負荷時張力(T)") = f3_no * CDbl(_WR_Danmenseki)
 			Case 1 'アルミ
-				dr("無負荷時張力(T)") = w2_2 * CDbl(_PL_GoukeiDanmenseki)
+				dr("無負荷時張力(T)") = f3_no * CDbl(_PL_GoukeiDanmenseki)
 		End Select
 
 
@@ -559,8 +559,8 @@ Public Class ClsCalcT
 		Dim k3 As Double
 		Dim m3_ion As Double
 		Dim m3_no As Double
-		Dim w2_1 As Double
-		Dim w2_2 As Double
+		Dim f3_ion As Double
+		Dim f3_no As Double
 
 		'４）弛度張力計算
 		Select Case _IstMainInputData.Shijisen
@@ -569,20 +569,20 @@ Public Class ClsCalcT
 				k3 = -(f1 - (qs * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_SI) / (24 * (f1 ^ 2)))
 				m3_ion = (qk * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_SI) / 24
 				Dim f1To3 As Double = CalcTheThirdExpression(k3, m3_ion)
-				w2_1 = f1To3
+				f3_ion = f1To3
 				m3_no = (1 * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_SI) / 24
 				f1To3 = CalcTheThirdExpression(k3, m3_no)
 
-				w2_2 = f1To3
+				f3_no = f1To3
 			Case 1 'アルミ
 				'無負荷時張力(T)
 				k3 = -(f1 - (qs * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_SI) / (24 * (f1 ^ 2)))
 				m3_ion = (qk * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_SI) / 24
 				Dim f1To3 As Double = CalcTheThirdExpression(k3, m3_ion)
-				w2_1 = f1To3
+				f3_ion = f1To3
 				m3_no = (1 * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_SI) / 24
 				f1To3 = CalcTheThirdExpression(k3, m3_no)
-				w2_2 = f1To3
+				f3_no = f1To3
 		End Select
 		'④実短度(Dmax)
 		Select Case _IstMainInputData.Shijisen
@@ -596,9 +596,9 @@ Public Class ClsCalcT
 		'⑦作業時張力(T')
 		Select Case _IstMainInputData.Shijisen
 			Case 0 '鋼
-				dr("作業時張力(T')") = w2_1 * CDbl(_WR_Danmenseki)
+				dr("作業時張力(T')") = f3_ion * CDbl(_WR_Danmenseki)
 			Case 1 'アルミ
-				dr("作業時張力(T')") = w2_1 * CDbl(_PL_GoukeiDanmenseki)
+				dr("作業時張力(T')") = f3_ion * CDbl(_PL_GoukeiDanmenseki)
 		End Select
 		'③作業時弛度(d')
 		dr("作業時弛度(d')") = w7 * _ChidoTSpan ^ 2 / (8 * CDbl(dr("作業時張力(T')")))
@@ -607,9 +607,9 @@ Public Class ClsCalcT
 		'⑥無負荷時張力(T)
 		Select Case _IstMainInputData.Shijisen
 			Case 0 '鋼
-				dr("無負荷時張力(T)") = w2_2 * CDbl(_WR_Danmenseki)
+				dr("無負荷時張力(T)") = f3_no * CDbl(_WR_Danmenseki)
 			Case 1 'アルミ
-				dr("無負荷時張力(T)") = w2_2 * CDbl(_PL_GoukeiDanmenseki)
+				dr("無負荷時張力(T)") = f3_no * CDbl(_PL_GoukeiDanmenseki)
 		End Select
 		'⑤無負荷時弛度(d)
 		Select Case _IstMainInputData.Shijisen
