@@ -407,15 +407,15 @@ Public Class ClsDB
         Dim adoDp As New OleDbDataAdapter(adoCmd)
         Dim sql As String = "SELECT LineName, ControlCode FROM Master"
 
-        ' dt34 is disposed when the Using block ends, so a copy is cached and bound instead.
-        Using dt34 As New DataTable("EnsenMaster")
+        ' dtEnsenMaster is disposed when the Using block ends, so a copy is cached and bound instead.
+        Using dtEnsenMaster As New DataTable("EnsenMaster")
             Try
                 'SQLコマンド設定
                 adoCmd.CommandText = sql
                 'データ取得
-                adoDp.Fill(dt34)
+                adoDp.Fill(dtEnsenMaster)
 
-                _dtMaster = dt34.Copy()
+                _dtMaster = dtEnsenMaster.Copy()
 
                 ' The ListBox holds _dtMaster itself, not a copy.
                 lbx.DataSource = _dtMaster
@@ -428,7 +428,7 @@ Public Class ClsDB
                                      "Connection Error",
                                      MessageBoxButtons.OK,
                                      MessageBoxIcon.Error)
-                ' Returning inside Using still disposes dt34 and runs Finally.
+                ' Returning inside Using still disposes dtEnsenMaster and runs Finally.
                 Return False
 
             Finally
