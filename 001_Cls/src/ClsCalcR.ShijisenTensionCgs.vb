@@ -12,7 +12,7 @@ Partial Public Class ClsCalcR
     ''' <remarks></remarks>
     Private Function CalcShijisenTensionCgsValue() As ClsCHR.CalcResult
 
-        Dim Diff As Double
+        Dim TsbMin As Double
         Dim TsbMax As Double  '上側耐雪時の支持点張力の最大値
         Dim TsbMidle As Double
 
@@ -66,14 +66,14 @@ Partial Public Class ClsCalcR
         '振れ角算出(deg)
         Dim Tau2 As Double = ((Pow(_SGWind, 2)) * 0.0625 * CDbl((_ShijiChokkei + _RenketsuChokkei + _HuzokuChokkei) / 1000 + _TsurikinDanmenseki / _TsurikinSpace))
 
-        ' Each column i is solved on its own by bisection over the starting support tension. Diff
+        ' Each column i is solved on its own by bisection over the starting support tension. TsbMin
         ' is the lower bound, TsbMax the upper bound and TsbMidle the trial value.
         For i = 0 To _dtEnsen.Rows.Count
-            Diff = 100
+            TsbMin = 100
             TsbMax = CType(_MaxShijiTension_CGS - 10, Double)
             ' The first trial is the midpoint of [100, max - 10]. For example, a max of 1000 gives
             ' 100 + 890 / 2 = 545.
-            TsbMidle = CType(Diff + (_MaxShijiTension_CGS - (Diff + 10)) / 2, Double) '第一のTest値
+            TsbMidle = CType(TsbMin + (_MaxShijiTension_CGS - (TsbMin + 10)) / 2, Double) '第一のTest値
             Do
                 ' Direction 0 fixes the trial at support 0 and walks upward. Direction 1 fixes it
                 ' at the last support and walks down with the height difference negated.
@@ -187,12 +187,12 @@ Partial Public Class ClsCalcR
                     Exit Do
                 ElseIf MyRound(Tkk, 2) < MyRound(CType(_dtIniTension.Rows(1).Item("最大荷重状態支持線実長【L1TO】"), Decimal), 2) Then
                     TsbMax = TsbMidle
-                    TsbMidle -= CType((TsbMidle - Diff) / 2, Double)
-                    If TsbMidle = Diff Then
+                    TsbMidle -= CType((TsbMidle - TsbMin) / 2, Double)
+                    If TsbMidle = TsbMin Then
                         Return ClsCHR.CalcResult.MaxShijiTensionSmall
                     End If
                 ElseIf MyRound(Tkk, 2) > MyRound(CType(_dtIniTension.Rows(1).Item("最大荷重状態支持線実長【L1TO】"), Decimal), 2) Then
-                    Diff = TsbMidle
+                    TsbMin = TsbMidle
                     TsbMidle = TsbMidle + CType((TsbMax - TsbMidle) / 2, Double)
                     If TsbMax = TsbMidle Then
                         Return ClsCHR.CalcResult.MaxShijiTensionSmall
