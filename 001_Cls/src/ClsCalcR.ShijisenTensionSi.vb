@@ -114,13 +114,13 @@ Partial Public Class ClsCalcR
                             ' span starts from this raised value.
                             dtTsb2.Rows(j1).Item(i) = (1D + Me._ShijiTensionZoukaritsu) * CDbl(dtTsa2.Rows(j1).Item(i))  ' (1.0 + 割増率)
 
-                            Dim distance_Cos As Double = Me._ShijiTaniWeight_SI * CDbl(Me._dtHukaKeisuu.Rows(j1 - 1).Item(i))
+                            Dim unitLoad As Double = Me._ShijiTaniWeight_SI * CDbl(Me._dtHukaKeisuu.Rows(j1 - 1).Item(i))
                             Dim TSA1 As Double = dtTsb2.Rows(j1 - 1).Item(i)  ' 老番側：支持点張力TSB［N］
                             Dim TSB2 As Double = dtTsb2.Rows(j1).Item(i)                ' 老番側：支持点張力TSB［N］
                             Dim TSA2 As Double = dtTsa2.Rows(j1).Item(i)
 
                             ' 算出した支持線張力を求める
-                            Dim ret As Double = Calc_SuiheiTension(distance_Cos, MicroS, TSA1, TSA2)    ' 水平張力の計算
+                            Dim ret As Double = Calc_SuiheiTension(unitLoad, MicroS, TSA1, TSA2)    ' 水平張力の計算
 
                             ' A failed horizontal-tension solve aborts every case, and none of the
                             ' result fields are updated.
@@ -160,14 +160,14 @@ Partial Public Class ClsCalcR
 
                             dtTsb2.Rows(j1 - 1).Item(i) = (1D + Me._ShijiTensionZoukaritsu) * CDbl(dtTsa2.Rows(j1 - 1).Item(i)) ' (1.0 + 割増率)
 
-                            Dim distance_Cos As Double = Me._ShijiTaniWeight_SI * CDbl(Me._dtHukaKeisuu.Rows(j1 - 1).Item(i))    ' cosθ
+                            Dim unitLoad As Double = Me._ShijiTaniWeight_SI * CDbl(Me._dtHukaKeisuu.Rows(j1 - 1).Item(i))
 
                             Dim TSA1 As Double = dtTsb2.Rows(j1).Item(i)  ' 老番側：支持点張力TSB［N］
                             Dim TSB2 As Double = dtTsb2.Rows(j1 - 1).Item(i)                ' 若番側：老番点張力TSB［N］
                             Dim TSA2 As Double = dtTsa2.Rows(j1 - 1).Item(i)
 
                             ' 算出した支持線張力を求める
-                            Dim ret As Double = Calc_SuiheiTension(distance_Cos, MicroS, TSA1, TSA2)	' 水平張力の計算
+                            Dim ret As Double = Calc_SuiheiTension(unitLoad, MicroS, TSA1, TSA2)	' 水平張力の計算
 
                             If Double.IsNaN(ret) Then
                                 Return ClsCHR.CalcResult.OverflowExceptionNaN
