@@ -51,7 +51,7 @@ Partial Public Class ClsCalcR
         Dim iEnd As Integer         'カウンタエンド値
         Dim iAdd As Integer         '加算値（Step値）
 
-        Dim wiwk As Double
+        Dim TOS As Double
 
         Dim dChangingHight As Double    '個別計算で用いる補正後の支持点高低差
 
@@ -158,16 +158,16 @@ Partial Public Class ClsCalcR
                         ' The span uses the tension leaving the previous point and arriving at
                         ' this one. A NaN result ends the whole search at once with
                         ' OverflowExceptionNaN.
-                        wiwk = Calc_SuiheiTension(dChangingSun, sss, TSB, TSA)
+                        TOS = Calc_SuiheiTension(dChangingSun, sss, TSB, TSA)
 
-                        If Double.IsNaN(wiwk) Then
+                        If Double.IsNaN(TOS) Then
                             Return ClsCHR.CalcResult.OverflowExceptionNaN
                         Else
                             ' Step (6) of the next span starts from this TSB, so the row must keep
                             ' the values set by (6) and (7), which are written back here.
                             dtTSA.Rows(i).Item("TSB") = HUHOSEI_TENSION
 
-                            dtTOS.Rows(i - 1).Item("TOS") = wiwk
+                            dtTOS.Rows(i - 1).Item("TOS") = TOS
                             dtTS.Rows(i).Item("TSA") = TSA
                         End If
 
@@ -196,13 +196,13 @@ Partial Public Class ClsCalcR
                         TSB = CDbl(dtTSA.Rows(i).Item("TSB"))
                         HUHOSEI_TENSION = CDbl(dtTSA.Rows(i - 1).Item("TSB"))  '補正してある場合、この値を保管しておく
                         TSA = CDbl(dtTS.Rows(i - 1).Item("TSA"))
-                        wiwk = Calc_SuiheiTension(dChangingSun, sss, TSB, TSA)
+                        TOS = Calc_SuiheiTension(dChangingSun, sss, TSB, TSA)
 
-                        If Double.IsNaN(wiwk) Then
+                        If Double.IsNaN(TOS) Then
                             Return ClsCHR.CalcResult.OverflowExceptionNaN
                         Else
                             dtTSA.Rows(i - 1).Item("TSB") = HUHOSEI_TENSION  '補正してあったらその値を返す
-                            dtTOS.Rows(i - 1).Item("TOS") = wiwk
+                            dtTOS.Rows(i - 1).Item("TOS") = TOS
                             dtTS.Rows(i - 1).Item("TSA") = TSA
                         End If
 
@@ -301,7 +301,7 @@ Partial Public Class ClsCalcR
         Dim iEnd As Integer         'カウンタエンド値
         Dim iAdd As Integer         '加算値（Step値）
 
-        Dim wiwk As Double
+        Dim TOS As Double
 
         Dim dChangingHight As Double    '個別計算で用いる補正後の支持点高低差
 
@@ -391,13 +391,13 @@ Partial Public Class ClsCalcR
                         TSB = CDbl(dtTSA.Rows(i - 1).Item("TSB"))
                         HUHOSEI_TENSION = CDbl(dtTSA.Rows(i).Item("TSB"))
                         TSA = CDbl(dtTS.Rows(i).Item("TSA"))
-                        wiwk = Calc_SuiheiTension(dChangingSun, sss, TSB, TSA)
+                        TOS = Calc_SuiheiTension(dChangingSun, sss, TSB, TSA)
 
-                        If Double.IsNaN(wiwk) Then
+                        If Double.IsNaN(TOS) Then
                             Return ClsCHR.CalcResult.OverflowExceptionNaN
                         Else
                             dtTSA.Rows(i).Item("TSB") = HUHOSEI_TENSION
-                            dtTOS.Rows(i - 1).Item("TOS") = wiwk
+                            dtTOS.Rows(i - 1).Item("TOS") = TOS
                             dtTS.Rows(i).Item("TSA") = TSA
                         End If
 
@@ -423,14 +423,14 @@ Partial Public Class ClsCalcR
                         TSB = CDbl(dtTSA.Rows(i).Item("TSB"))
                         HUHOSEI_TENSION = CDbl(dtTSA.Rows(i - 1).Item("TSB"))  '補正してある場合、この値を保管しておく
                         TSA = CDbl(dtTS.Rows(i - 1).Item("TSA"))
-                        wiwk = Calc_SuiheiTension(dChangingSun, sss, TSB, TSA)
+                        TOS = Calc_SuiheiTension(dChangingSun, sss, TSB, TSA)
 
-                        If Double.IsNaN(wiwk) Then
+                        If Double.IsNaN(TOS) Then
                             Return ClsCHR.CalcResult.OverflowExceptionNaN
 
                         Else
                             dtTSA.Rows(i - 1).Item("TSB") = HUHOSEI_TENSION  '補正してあったらその値を返す
-                            dtTOS.Rows(i - 1).Item("TOS") = wiwk
+                            dtTOS.Rows(i - 1).Item("TOS") = TOS
                             dtTS.Rows(i - 1).Item("TSA") = TSA
 
                         End If
