@@ -466,14 +466,14 @@ Partial Public Class ClsCalcR
 
                 For iRow As Integer = iRow_Start To iRow_End Step iRow_Kaizou
 
-                    Dim _Hcgs As Double '支持点の高低差
+                    Dim _H As Double '支持点の高低差
                     Select Case _Houkou
                         Case 0
-                            _Hcgs = CDbl(_dtHoseiShijiKouteisa.Rows(iRow - 1).Item("補正支持点高低差"))
+                            _H = CDbl(_dtHoseiShijiKouteisa.Rows(iRow - 1).Item("補正支持点高低差"))
                         Case 1
-                            _Hcgs = ((-1.0#) * CDbl(_dtHoseiShijiKouteisa.Rows(iRow - 1).Item("補正支持点高低差")))
+                            _H = ((-1.0#) * CDbl(_dtHoseiShijiKouteisa.Rows(iRow - 1).Item("補正支持点高低差")))
                     End Select
-                    Dim sita As Double = Math.Atan(_Hcgs / CDbl(_dtEnsen.Rows(iRow - 1).Item("S(m)")))
+                    Dim sita As Double = Math.Atan(_H / CDbl(_dtEnsen.Rows(iRow - 1).Item("S(m)")))
                     Dim k As Double = Gslsn08.Sys.MathSn.MyAbs(sita * 180.0# / 3.1415926535897936) / 300.0# + 0.07
 
                     Dim Kiago_Zouka_Keisu As Double
