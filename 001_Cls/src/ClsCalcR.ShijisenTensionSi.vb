@@ -287,8 +287,8 @@ Partial Public Class ClsCalcR
                             delTa = 0
                     End Select
                     ' 障害物位置での最大弛度
-                    dt.Rows(i)("障害物位置での最大弛度") = CStr((delTa + dipa).ToString("0.00"))
-                    dt.Rows(i)("障害物位置での制限弛度") = CStr((CDbl(Me._dtEnsen.Rows(i)("c(m)")) - CDbl(Me._dtEnsen.Rows(i)("δ(m)"))).ToString("0.0"))
+                    dt.Rows(i)("障害物位置での最大弛度") = (delTa + dipa).ToString("0.00")
+                    dt.Rows(i)("障害物位置での制限弛度") = (CDbl(Me._dtEnsen.Rows(i)("c(m)")) - CDbl(Me._dtEnsen.Rows(i)("δ(m)"))).ToString("0.0")
                     ' Exact equality counts as OK. The comparison uses unrounded values even
                     ' though the display is rounded to 1 and 2 decimals.
                     If CDbl(Me._dtEnsen.Rows(i)("c(m)")) - CDbl(Me._dtEnsen.Rows(i)("δ(m)")) < (delTa + dipa) Then
@@ -346,8 +346,8 @@ Partial Public Class ClsCalcR
                 If a_m <> 0 Then
 
                     ' D2M is used as the maximum sag here, without the a/S position scaling.
-                    dtSyougaibutsuKentou.Rows(i)("障害物位置での最大弛度") = CStr(D2_m.ToString("0.00"))
-                    dtSyougaibutsuKentou.Rows(i)("障害物位置での制限弛度") = CStr((c_m - delta_m).ToString("0.0"))
+                    dtSyougaibutsuKentou.Rows(i)("障害物位置での最大弛度") = D2_m.ToString("0.00")
+                    dtSyougaibutsuKentou.Rows(i)("障害物位置での制限弛度") = (c_m - delta_m).ToString("0.0")
 
                     If c_m - delta_m < D2_m Then
                         dtSyougaibutsuKentou.Rows(i)("制限弛度との比較") = "≧"
