@@ -153,7 +153,7 @@ Partial Public Class ClsCalcR
 
         '釣金具総重量（ｋｇ）
         _TsurikinWeight_CGS = CDec(idata.TKS03_TsurikinWeight)
-        _TsurikinWeight_SI = sn.TaniTrans(CDec(_TsurikinWeight_CGS), st.T2SI)
+        _TsurikinWeight_SI = sn.TaniTrans(_TsurikinWeight_CGS, st.T2SI)
 
         '釣金具断面積
         _TsurikinDanmenseki = CDec(idata.TKS03_TsurikinDanmenseki)
@@ -163,7 +163,7 @@ Partial Public Class ClsCalcR
 
         '支持器重量（ｋｇ）
         _ShijikiWeight_CGS = CDec(idata.TKS03_ShijikiWeight)
-        _ShijikiWeight_SI = sn.TaniTrans(CDec(_ShijikiWeight_CGS), st.T2SI)
+        _ShijikiWeight_SI = sn.TaniTrans(_ShijikiWeight_CGS, st.T2SI)
 
         '支持点総張力（設計最大荷重）
         If _Tani Then
@@ -444,7 +444,7 @@ Partial Public Class ClsCalcR
                     ' 0.9, fittings 2 every 0.5 m, fitting total 10 over S=100 gives
                     ' (1+0.1+4+0.9+0.1)/1 = 6.1.
                     guess = (_ShijiTaniWeight_CGS + _RenketsuTaniWeight_CGS + _TsurikinWeight_CGS / _TsurikinSpace + _HuzokuTaniWeight_CGS _
-                        + CDec(feWeightTotal / CDec(_dtEnsen.Rows(i)("S(m)")))) / _ShijiTaniWeight_CGS
+                        + feWeightTotal / CDec(_dtEnsen.Rows(i)("S(m)"))) / _ShijiTaniWeight_CGS
 
                     Select Case _Houkou
                         Case 0
