@@ -69,8 +69,7 @@ Public Class ClsDB
     ''' </summary>
     Public Shared ReadOnly Property DtPowerLine() As DataTable
         Get
-            Dim dt As DataTable = _dtPowerLine.Copy
-            Return dt
+            Return _dtPowerLine.Copy
         End Get
     End Property
 
@@ -93,8 +92,7 @@ Public Class ClsDB
 
     Public Shared ReadOnly Property DtWire() As DataTable
         Get
-            Dim dt As DataTable = _dtWire.Copy
-            Return dt
+            Return _dtWire.Copy
         End Get
     End Property
 
@@ -116,8 +114,7 @@ Public Class ClsDB
 
     Public Shared ReadOnly Property DtEnsen() As DataTable
         Get
-            Dim dt As DataTable = _dtEnsen.Copy
-            Return dt
+            Return _dtEnsen.Copy
         End Get
     End Property
 
