@@ -47,8 +47,7 @@ Public Class ClsMy
         Get
             ' Each read builds a new Font that the caller owns and should dispose. The 128
             ' argument is the GDI Shift-JIS charset.
-            Dim font As Drawing.Font = New System.Drawing.Font("ＭＳ ゴシック", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-            Return font
+            Return New System.Drawing.Font("ＭＳ ゴシック", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         End Get
     End Property
 
