@@ -118,7 +118,7 @@ Public Class ClsCalcT
 		' 0 selects steel wire rope and 1 aluminium line. Any other value loads no wire fields but
 		' still returns True.
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				_drShijisen = _IstMainInputData.Shijisen_WR
 				_WR_Kei = CDec(_drShijisen("径"))
 				'20160420
@@ -150,7 +150,7 @@ Public Class ClsCalcT
 					Return False
 				End If
 
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				_drShijisen = _IstMainInputData.Shijisen_PL
 				_PL_Size = CDec(_drShijisen("サイズ"))
 				_PL_DanseiKeisuu_SI = CDec(_drShijisen("弾性係数_SI"))
@@ -277,19 +277,19 @@ Public Class ClsCalcT
 				'支持線発生安全率
 				'-----------------
 				Select Case _IstMainInputData.Shijisen
-					Case 0 '鋼
+					Case ClsCH.ShijisenType.WireRope '鋼
 						.Rows(1).Item("単位断面積当たり重量(δ)") = _WR_TaniWeight_CGS / _WR_Danmenseki
 						.Rows(0).Item("単位断面積当たり重量(δ)") = ConvertSn.TaniTrans(_WR_TaniWeight_CGS / _WR_Danmenseki, ConvertSn.TaniTrans_Type.kgfToKN)
-					Case 1 'アルミ
+					Case ClsCH.ShijisenType.PowerLine 'アルミ
 						.Rows(1).Item("単位断面積当たり重量(δ)") = _PL_TaniWeight_CGS / _PL_GoukeiDanmenseki
 						.Rows(0).Item("単位断面積当たり重量(δ)") = ConvertSn.TaniTrans(_PL_TaniWeight_CGS / _PL_GoukeiDanmenseki, ConvertSn.TaniTrans_Type.kgfToKN)
 				End Select
 
 				Select Case _IstMainInputData.Shijisen
-					Case 0 '鋼
+					Case ClsCH.ShijisenType.WireRope '鋼
 						.Rows(0).Item("単位断面積当たり張力 (f1)") = _MSK_MaxSouteiTension_SI / _WR_Danmenseki       'f1 SI 
 						.Rows(1).Item("単位断面積当たり張力 (f1)") = _MSK_MaxSouteiTension_CGS / _WR_Danmenseki    'f1 CGS
-					Case 1 'アルミ
+					Case ClsCH.ShijisenType.PowerLine 'アルミ
 						.Rows(0).Item("単位断面積当たり張力 (f1)") = _MSK_MaxSouteiTension_SI / _PL_GoukeiDanmenseki       'f1 SI
 						.Rows(1).Item("単位断面積当たり張力 (f1)") = _MSK_MaxSouteiTension_CGS / _PL_GoukeiDanmenseki    'f1 CGS
 				End Select
@@ -297,7 +297,7 @@ Public Class ClsCalcT
 				'W2
 				Dim f_max As Double = 0.0625 * _MSK_Wind ^ 2    '最大風速の場合の単位面積当たりの風力係数
 				Select Case _IstMainInputData.Shijisen
-					Case 0 '鋼
+					Case ClsCH.ShijisenType.WireRope '鋼
 						' A zero hanger spacing makes this Decimal division throw, and CalcSyoki
 						' then returns False with no message.
 						w2 = f_max * ((_WR_Kei + _MSK_WidthRenketsuRopeChokkei + _MSK_SaikaPlWrChokkei) * 0.001 + _MSK_TsurikinDanmenseki / _MSK_AvrTsurikinSpace)
@@ -305,7 +305,7 @@ Public Class ClsCalcT
 						' width rope, height rope (weight × real length per spacing) and the
 						' carried line.
 						w3 = _WR_TaniWeight_CGS + _MSK_TsurikinWeight_CGS / _MSK_AvrTsurikinSpace + _MSK_WidthRenketsuRopeTaniWeight_CGS + _MSK_HeigthRenketsuTaniWeight_CGS * _MSK_HeightRenketsuRealLength / _MSK_AvrTsurikinSpace + _MSK_SaikaPlWrTaniWeight_CGS
-					Case 1 'アルミ
+					Case ClsCH.ShijisenType.PowerLine 'アルミ
 						w2 = f_max * ((_PL_Chokkei + _MSK_WidthRenketsuRopeChokkei + _MSK_SaikaPlWrChokkei) * 0.001 + _MSK_TsurikinDanmenseki / _MSK_AvrTsurikinSpace)
 						w3 = _PL_TaniWeight_CGS + _MSK_TsurikinWeight_CGS / _MSK_AvrTsurikinSpace + _MSK_WidthRenketsuRopeTaniWeight_CGS + _MSK_HeigthRenketsuTaniWeight_CGS * _MSK_HeightRenketsuRealLength / _MSK_AvrTsurikinSpace + _MSK_SaikaPlWrTaniWeight_CGS
 				End Select
@@ -317,9 +317,9 @@ Public Class ClsCalcT
 				' Example: W2 3, W3 4 and own weight 2 give 5 / 2 = 2.5.
 				q1 = Math.Sqrt(w2 ^ 2 + w3 ^ 2)                           '最大荷重時負荷係数
 				Select Case _IstMainInputData.Shijisen
-					Case 0 '鋼
+					Case ClsCH.ShijisenType.WireRope '鋼
 						.Rows(0).Item("最大荷重時負荷係数(qs)") = q1 / _WR_TaniWeight_CGS
-					Case 1 'アルミ
+					Case ClsCH.ShijisenType.PowerLine 'アルミ
 						.Rows(0).Item("最大荷重時負荷係数(qs)") = q1 / _PL_TaniWeight_CGS
 				End Select
 				' qs is a ratio, so the SI row takes the same value, computed from the CGS loads.
@@ -328,10 +328,10 @@ Public Class ClsCalcT
 				'w4
 				Dim f_sak As Double = 0.0625 * _SG_Wind ^ 2
 				Select Case _IstMainInputData.Shijisen
-					Case 0 '鋼
+					Case ClsCH.ShijisenType.WireRope '鋼
 						w4 = f_sak * ((_WR_Kei + _SG_WidthRenketsuRopeChokkei + _SG_SaikaPlWrChokkei) * 0.001 + _SG_TsurikinDanmenseki / _SG_AvrTsurikinSpace)
 						w5 = _WR_TaniWeight_CGS + _SG_TsurikinWeight_CGS / _SG_AvrTsurikinSpace + _SG_WidthRenketsuRopeTaniWeight_CGS + _SG_HeightRenketsuRopeTaniWeight_CGS * _SG_HeightRenketsuRopeRealLength / _SG_AvrTsurikinSpace + _SG_SaikaPlWrTaniWeight_CGS
-					Case 1 'アルミ
+					Case ClsCH.ShijisenType.PowerLine 'アルミ
 						w4 = f_sak * ((_PL_Chokkei + _SG_WidthRenketsuRopeChokkei + _SG_SaikaPlWrChokkei) * 0.001 + _SG_TsurikinDanmenseki / _SG_AvrTsurikinSpace)
 						w5 = _PL_TaniWeight_CGS + _SG_TsurikinWeight_CGS / _SG_AvrTsurikinSpace + _SG_WidthRenketsuRopeTaniWeight_CGS + _SG_HeightRenketsuRopeTaniWeight_CGS * _SG_HeightRenketsuRopeRealLength / _SG_AvrTsurikinSpace + _SG_SaikaPlWrTaniWeight_CGS
 				End Select
@@ -345,20 +345,20 @@ Public Class ClsCalcT
 				.Rows(1).Item("W7") = w7                      'W7 CGS
 				.Rows(0).Item("W7") = ConvertSn.TaniTrans(CDec(w7), ConvertSn.TaniTrans_Type.kgfToKN)                 'W7 SI
 				Select Case _IstMainInputData.Shijisen
-					Case 0 '鋼
+					Case ClsCH.ShijisenType.WireRope '鋼
 						.Rows(0).Item("作業状態負荷係数(qk)") = w7 / _WR_TaniWeight_CGS
-					Case 1 'アルミ
+					Case ClsCH.ShijisenType.PowerLine 'アルミ
 						.Rows(0).Item("作業状態負荷係数(qk)") = w7 / _PL_TaniWeight_CGS
 				End Select
 				.Rows(1).Item("作業状態負荷係数(qk)") = .Rows(0).Item("作業状態負荷係数(qk)")
 
 				Select Case _IstMainInputData.Shijisen
-					Case 0 '鋼
+					Case ClsCH.ShijisenType.WireRope '鋼
 						' sf' is the breaking load over the maximum assumed tension. A zero
 						' maximum tension throws here, and CalcSyoki returns False.
 						.Rows(0).Item("支持線発生安全率(sf')") = _WR_SetsudanKajyuu_SI / _MSK_MaxSouteiTension_SI 'sf' SI
 						.Rows(1).Item("支持線発生安全率(sf')") = _WR_SetsudanKajyuu_CGS / _MSK_MaxSouteiTension_CGS 'sf' CGS
-					Case 1 'アルミ
+					Case ClsCH.ShijisenType.PowerLine 'アルミ
 						' For aluminium the numerator is the line row's 張力 value.
 						.Rows(0).Item("支持線発生安全率(sf')") = _PL_Tension_SI / _MSK_MaxSouteiTension_SI 'sf' SI
 						.Rows(1).Item("支持線発生安全率(sf')") = _PL_Tension_CGS / _MSK_MaxSouteiTension_CGS 'sf' CGS
@@ -472,7 +472,7 @@ Public Class ClsCalcT
 
 		'４）弛度張力計算
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				'無負荷時張力(T)
 				k3 = -(f1 - (qs * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_CGS) / (24 * (f1 ^ 2)))
 				m3_ion = (qk * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_CGS) / 24
@@ -485,7 +485,7 @@ Public Class ClsCalcT
 				f1To3 = CalcTheThirdExpression(k3, m3_no)
 
 				f3_no = f1To3
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				'無負荷時張力(T)
 				k3 = -(f1 - (qs * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_CGS) / (24 * (f1 ^ 2)))
 				m3_ion = (qk * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_CGS) / 24
@@ -497,12 +497,12 @@ Public Class ClsCalcT
 		End Select
 		'④実短度(Dmax)
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				' Parabolic sag w·S²/(8T) with the weight scaled by qs. Example: qs 1.5, span 50,
 				' weight 0.5, tension 1000 gives 0.234.
 				dr("最大負荷時弛度(Dmax)") = qs * _ChidoTSpan ^ 2 * CDbl(_WR_TaniWeight_CGS) / 8 / CDbl(_MSK_MaxSouteiTension_CGS)
 
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				dr("最大負荷時弛度(Dmax)") = qs * _ChidoTSpan ^ 2 * CDbl(_PL_TaniWeight_CGS) / 8 / CDbl(_MSK_MaxSouteiTension_CGS)
 		End Select
 		' Swing is the sag times the sine of the resultant load's angle from vertical,
@@ -512,10 +512,10 @@ Public Class ClsCalcT
 
 		'⑦作業時張力(T')
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				' The stress from the cubic times the cross-section gives the working tension.
 				dr("作業時張力(T')") = f3_ion * CDbl(_WR_Danmenseki)
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				dr("作業時張力(T')") = f3_ion * CDbl(_PL_GoukeiDanmenseki)
 		End Select
 
@@ -525,19 +525,19 @@ Public Class ClsCalcT
 
 		'⑥無負荷時張力(T)
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				dr("無負荷時張力(T)") = f3_no * CDbl(_WR_Danmenseki)
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				dr("無負荷時張力(T)") = f3_no * CDbl(_PL_GoukeiDanmenseki)
 		End Select
 
 
 		'⑤無負荷時弛度(d)
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				' Reads T back from the row, so it must follow the no-load tension step.
 				dr("無負荷時弛度(d)") = CDbl(_WR_TaniWeight_CGS) * _ChidoTSpan ^ 2 / (8 * CDbl(dr("無負荷時張力(T)")))
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				dr("無負荷時弛度(d)") = CDbl(_PL_TaniWeight_CGS) * _ChidoTSpan ^ 2 / (8 * CDbl(dr("無負荷時張力(T)")))
 		End Select
 
@@ -564,7 +564,7 @@ Public Class ClsCalcT
 
 		'４）弛度張力計算
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				'無負荷時張力(T)
 				k3 = -(f1 - (qs * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_SI) / (24 * (f1 ^ 2)))
 				m3_ion = (qk * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_WR_DanseiKeisuu_SI) / 24
@@ -574,7 +574,7 @@ Public Class ClsCalcT
 				f1To3 = CalcTheThirdExpression(k3, m3_no)
 
 				f3_no = f1To3
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				'無負荷時張力(T)
 				k3 = -(f1 - (qs * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_SI) / (24 * (f1 ^ 2)))
 				m3_ion = (qk * delta) ^ 2 * _ChidoTSpan ^ 2 * CDbl(_PL_DanseiKeisuu_SI) / 24
@@ -586,18 +586,18 @@ Public Class ClsCalcT
 		End Select
 		'④実短度(Dmax)
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				dr("最大負荷時弛度(Dmax)") = qs * _ChidoTSpan ^ 2 * CDbl(_WR_TaniWeight_SI) / 8 / CDbl(_MSK_MaxSouteiTension_SI)
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				dr("最大負荷時弛度(Dmax)") = qs * _ChidoTSpan ^ 2 * CDbl(_PL_TaniWeight_SI) / 8 / CDbl(_MSK_MaxSouteiTension_SI)
 		End Select
 		dr("最大負荷時横振れ巾(Lmax)") = CDbl(dr("最大負荷時弛度(Dmax)")) * Math.Sin(Math.Atan(w2 / w3))
 
 		'⑦作業時張力(T')
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				dr("作業時張力(T')") = f3_ion * CDbl(_WR_Danmenseki)
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				dr("作業時張力(T')") = f3_ion * CDbl(_PL_GoukeiDanmenseki)
 		End Select
 		'③作業時弛度(d')
@@ -606,16 +606,16 @@ Public Class ClsCalcT
 
 		'⑥無負荷時張力(T)
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				dr("無負荷時張力(T)") = f3_no * CDbl(_WR_Danmenseki)
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				dr("無負荷時張力(T)") = f3_no * CDbl(_PL_GoukeiDanmenseki)
 		End Select
 		'⑤無負荷時弛度(d)
 		Select Case _IstMainInputData.Shijisen
-			Case 0 '鋼
+			Case ClsCH.ShijisenType.WireRope '鋼
 				dr("無負荷時弛度(d)") = CDbl(_WR_TaniWeight_SI) * _ChidoTSpan ^ 2 / (8 * CDbl(dr("無負荷時張力(T)")))
-			Case 1 'アルミ
+			Case ClsCH.ShijisenType.PowerLine 'アルミ
 				dr("無負荷時弛度(d)") = CDbl(_PL_TaniWeight_SI) * _ChidoTSpan ^ 2 / (8 * CDbl(dr("無負荷時張力(T)")))
 		End Select
 
