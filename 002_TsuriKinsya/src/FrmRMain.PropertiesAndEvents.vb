@@ -152,9 +152,9 @@ Partial Public Class FrmRMain
                         Exit Sub
                 End Select
 
-            Case 16
+            Case WM_CLOSE
         End Select
-        ' Every message not handled above, including message 16, goes to the default window
+        ' Every message not handled above, including WM_CLOSE, goes to the default window
         ' procedure.
         MyBase.WndProc(m)
     End Sub
