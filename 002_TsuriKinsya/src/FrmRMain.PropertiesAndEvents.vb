@@ -168,14 +168,14 @@ Partial Public Class FrmRMain
         _FlagLoading = False
     End Sub
 
-    Private Sub FrmTMain_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub FrmRMain_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Shown fires only the first time the form is displayed, so the top form is hidden just
         ' once.
         _IstFrmTop.Visible = False
     End Sub
 
     '**********エンターでフォーカス移動**********
-    Private Sub FrmTMain_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FrmRMain_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         EnterFocus(sender, e)
     End Sub
 
