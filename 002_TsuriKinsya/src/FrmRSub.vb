@@ -97,12 +97,12 @@ Public Class FrmRSub
     End Sub
 #End Region
 
-#Region "FrmRMain_Shown[/2010.07.22]"
+#Region "FrmRSub_Shown[/2010.07.22]"
     ''' <summary>
     ''' The main menu is hidden only once this form is visible, and the contact message is raised
     ''' here so it appears over the shown form.
     ''' </summary>
-    Private Sub FrmRMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub FrmRSub_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         'メインメニューを非表示に
         _IstFrmRMain.Visible = False
 
