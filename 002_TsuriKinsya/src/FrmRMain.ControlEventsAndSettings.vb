@@ -571,13 +571,13 @@ Partial Public Class FrmRMain
             End If
 
             If CompChk = False Then
-                ' The name is inverted: True means forward. Only Shift alone moves backward, and
+                ' True means forward. Only Shift alone moves backward, and
                 ' Shift combined with another modifier still moves forward.
-                Dim blnShift As Boolean = e.Modifiers <> Keys.Shift
+                Dim forwardFocus As Boolean = e.Modifiers <> Keys.Shift
 
                 ' The arguments restrict the move to tab stops, include nested controls and wrap
                 ' from the last control to the first.
-                Me.SelectNextControl(Me.ActiveControl, blnShift, True, True, True)
+                Me.SelectNextControl(Me.ActiveControl, forwardFocus, True, True, True)
             End If
 
         End If
