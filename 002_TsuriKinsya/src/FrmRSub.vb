@@ -220,7 +220,7 @@ Public Class FrmRSub
             End If
             If focusFlg = False Then
                 ' Only Shift alone reverses the direction; Ctrl+Shift+Enter still moves forward.
-                Dim forwardFocus As Boolean = Not CBool(e.Modifiers = Keys.Shift)
+                Dim forwardFocus As Boolean = Not (e.Modifiers = Keys.Shift)
                 Me.SelectNextControl(Me.ActiveControl, forwardFocus, True, True, True)
             End If
         End If
