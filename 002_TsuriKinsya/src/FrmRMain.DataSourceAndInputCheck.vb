@@ -154,8 +154,7 @@ Partial Public Class FrmRMain
                     Else
                         ' The value is divided by 1000 to fit the × 10³ label, so 21000 becomes
                         ' "21.00".
-                        Dim kei As String = (CDbl(Convert.ToDecimal(_dtPL.Rows(index).Item("弾性係数_CGS"))) / 1000).ToString("0.00") '弾性係数
-                        txtTTS02_ShijiDanseiKeisuu.Text = kei
+                        txtTTS02_ShijiDanseiKeisuu.Text = (CDbl(Convert.ToDecimal(_dtPL.Rows(index).Item("弾性係数_CGS"))) / 1000).ToString("0.00") '弾性係数
                     End If
 
             End Select
@@ -231,8 +230,7 @@ Partial Public Class FrmRMain
                         'SI単位の場合
                         txtENS02_ShijiDanseiKeisuu.Text = _dtPL.Rows(index).Item("弾性係数_SI").ToString() '弾性係数
                     Else
-                        Dim kei As String = (CDbl(Convert.ToDecimal(_dtPL.Rows(index).Item("弾性係数_CGS"))) / 1000).ToString("0.00") '弾性係数
-                        txtENS02_ShijiDanseiKeisuu.Text = kei
+                        txtENS02_ShijiDanseiKeisuu.Text = (CDbl(Convert.ToDecimal(_dtPL.Rows(index).Item("弾性係数_CGS"))) / 1000).ToString("0.00") '弾性係数
                     End If
 
             End Select
@@ -328,8 +326,7 @@ Partial Public Class FrmRMain
                         'SI単位の場合
                         txtTKS02_ShijiDanseiKeisuu.Text = _dtPL.Rows(index).Item("弾性係数_SI").ToString() '弾性係数
                     Else
-                        Dim kei As String = (CDbl(Convert.ToDecimal(_dtPL.Rows(index).Item("弾性係数_CGS"))) / 1000).ToString("0.00") '弾性係数
-                        txtTKS02_ShijiDanseiKeisuu.Text = kei
+                        txtTKS02_ShijiDanseiKeisuu.Text = (CDbl(Convert.ToDecimal(_dtPL.Rows(index).Item("弾性係数_CGS"))) / 1000).ToString("0.00") '弾性係数
                     End If
 
             End Select
