@@ -123,7 +123,7 @@ Partial Public Class FrmTMain
                     FrmTop.IstFrmTop.Close()
                     Return
                 End If
-            Case 16
+            Case WM_CLOSE
         End Select
 
         MyBase.WndProc(m)
