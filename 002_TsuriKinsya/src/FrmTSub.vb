@@ -111,7 +111,7 @@ Public Class FrmTSub
     ''' This handles this form's own Shown event. The main menu is hidden only once this form is on
     ''' screen, and GoBack makes it visible again.
     ''' </summary>
-    Private Sub FrmTMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub FrmTSub_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         'メインメニューを非表示にする
         Me._IstFrmTMain.Visible = False
     End Sub
