@@ -345,9 +345,9 @@ Public Class FrmTSub
     Private Sub GoBackToMainMenu()
         ' This centres the top form on this form, using integer division. For example, Width 681
         ' and a top form 401 wide give an X offset of 340 − 200 = 140.
-        Dim fohFrmTop As New System.Drawing.Point(Me.Location.X + ((Me.Width \ 2) - (FrmTop.IstFrmTop.Width \ 2)), Me.Location.Y + ((Me.Height \ 2) - (FrmTop.IstFrmTop.Height \ 2)))
+        Dim frmTopLocation As New System.Drawing.Point(Me.Location.X + ((Me.Width \ 2) - (FrmTop.IstFrmTop.Width \ 2)), Me.Location.Y + ((Me.Height \ 2) - (FrmTop.IstFrmTop.Height \ 2)))
         ' The form closes only when the main menu confirms with Yes.
-        If Me._IstFrmTMain.GoBackToMainMenu(fohFrmTop) = Windows.Forms.DialogResult.Yes Then
+        If Me._IstFrmTMain.GoBackToMainMenu(frmTopLocation) = Windows.Forms.DialogResult.Yes Then
             Call Me.Close()
         End If
 
