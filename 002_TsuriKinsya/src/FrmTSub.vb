@@ -101,7 +101,7 @@ Public Class FrmTSub
 
     Private Sub FrmTSub_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '初期計算結果一覧表の表示をする
-        Call IntialCalcResultView()
+        Call InitialCalcResultView()
 
         '設定の読み込み
         Call LoadSettings()
@@ -216,7 +216,7 @@ Public Class FrmTSub
     ''' 初期計算結果を初期計算結果パネルに取得・表示
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub IntialCalcResultView()
+    Private Sub InitialCalcResultView()
         'データロウ
         Dim data As DataRow
         ' Row 0 of the result table holds SI (kN) values and row 1 holds CGS (kgf) values. _Tani
@@ -308,7 +308,7 @@ Public Class FrmTSub
         End If
 
         ' The backing field defaults to False, so this branch is only right after
-        ' IntialCalcResultView has run.
+        ' InitialCalcResultView has run.
         If Me.IsShijisenAnzenritsuResult Then
             'クリアしている場合
 
