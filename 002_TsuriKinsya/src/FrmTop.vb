@@ -108,7 +108,7 @@ Public Class FrmTop
     End Sub
     'ー＞[Button]　Click	                               
     Private Sub btnEnsenMainte_Click(sender As System.Object, e As System.EventArgs) Handles btnEnsenMainte.Click
-        DamaMainteEnsen()
+        DataMainteEnsen()
     End Sub
     'ー＞[Button]　Click	                               
     Private Sub btnKentouStart_Click(sender As Object, e As System.EventArgs) Handles btnKentouStart.Click
@@ -146,7 +146,7 @@ Public Class FrmTop
     End Sub
     'ー＞[ToolStripMenuItem] Click	                       
     Private Sub tspEnsenMainte_Click(sender As System.Object, e As System.EventArgs) Handles tspEnsenMainte.Click
-        DamaMainteEnsen()
+        DataMainteEnsen()
     End Sub
     'ー＞[ToolStripMenuItem] Click	                       
     Private Sub tspPowerLineMainte_Click(sender As System.Object, e As System.EventArgs) Handles tspPowerLineMainte.Click
@@ -269,7 +269,7 @@ Public Class FrmTop
         End If
     End Sub
 
-    Private Sub DamaMainteEnsen()
+    Private Sub DataMainteEnsen()
         Dim frm As New DMEnsenSekou.FrmEnsenTop
         Dim result As DialogResult = ClsMsp.KinsenDataMainte(frm)
         ' Only a Yes result reloads the line list and control states. Setting runs outside loading
