@@ -167,7 +167,7 @@ Public Class FrmTop
             Me.Icon = ClsMy.MyIcon
             Me.KeyPreview = True
             '画像の設定
-            picTitle.Image = CType(ClsMy.MyVerGif, System.Drawing.Image)
+            picTitle.Image = ClsMy.MyVerGif
             'フォームの座標取得
             If My.Settings.FrmTopLocationSave = True Then
                 Me.Location = My.Settings.FrmTopLocation
