@@ -282,13 +282,13 @@ Public Class FrmTop
     End Sub
     Private Sub DataMaintePowerLine()
         Using oDataMainte As New DMPowerLine.FrmPowerLineDataMainte
-            Dim result As DialogResult = ClsMsp.PowerLineDataMainte(oDataMainte)
+            ClsMsp.PowerLineDataMainte(oDataMainte)
         End Using
     End Sub
 
     Private Sub DataMainteWireRope()
         Using oWireRopeMainte As New DMWire.FrmWireMainte
-            Dim result As DialogResult = ClsMsp.WireRopeDataMainte(oWireRopeMainte)
+            ClsMsp.WireRopeDataMainte(oWireRopeMainte)
         End Using
 
     End Sub
