@@ -134,8 +134,8 @@ Public Class FrmReport
           _Title = "吊金車による延線施工設計計算・連続径間"
 
           ' The Using block disposes the wait dialog even when a section fails to generate.
-          Using kyouk As New dlgWait(_IstRSub)
-            kyouk.Show()
+          Using waitDlg As New dlgWait(_IstRSub)
+            waitDlg.Show()
             'チェックBOX情報の取得
             Dim ii As Boolean() = _IstRSub.IsPrintItems
             '報告書の生成
@@ -144,7 +144,7 @@ Public Class FrmReport
             ' Sections are appended in this fixed order whatever order the boxes were ticked in;
             ' with nothing ticked the viewer gets an empty document.
             If ii(0) = True Then
-              kyouk.FreeText = "設計条件を生成中"
+              waitDlg.FreeText = "設計条件を生成中"
               Dim report01 As ActiveReport3 = New ARptR01TettouJyuudan
               report01.Run(True)
               ' Each section report has to be run before its pages exist to be copied into the
@@ -153,14 +153,14 @@ Public Class FrmReport
             End If
 
             If ii(1) = True Then
-              kyouk.FreeText = "入力条件を生成中"
+              waitDlg.FreeText = "入力条件を生成中"
               Dim report02 As ActiveReport3 = New ARptR02Input
               report02.Run(True)
               _Report.Document.Pages.AddRange(report02.Document.Pages)
             End If
 
             If ii(2) = True Then
-              kyouk.FreeText = "弛度張力計算書を生成中"
+              waitDlg.FreeText = "弛度張力計算書を生成中"
               ' The row count minus one selects the layout: 1–19 uses Type1, 20–39 uses Type2, and
               ' anything else, including 0 or -1 for an empty table, uses Type3. For example, 25
               ' rows gives 24 and Type2.
@@ -179,7 +179,7 @@ Public Class FrmReport
             End If
 
             If ii(3) = True Then
-              kyouk.FreeText = "各種状況計算書を生成中"
+              waitDlg.FreeText = "各種状況計算書を生成中"
               Dim kensuu As Integer = FrmRMain.IstFrmRMain.DtEnsen.Rows.Count - 1
               Dim report04 As ActiveReport3
               If kensuu >= 1 AndAlso kensuu <= 19 Then
@@ -194,7 +194,7 @@ Public Class FrmReport
             End If
 
             If ii(4) = True Then
-              kyouk.FreeText = "負荷係数計算書を生成中"
+              waitDlg.FreeText = "負荷係数計算書を生成中"
               Dim kensuu As Integer = FrmRMain.IstFrmRMain.DtEnsen.Rows.Count - 1
               Dim report05 As ActiveReport3
               If kensuu >= 1 AndAlso kensuu <= 19 Then
