@@ -137,13 +137,13 @@ Public Class FrmReport
           Using waitDlg As New dlgWait(_IstRSub)
             waitDlg.Show()
             'チェックBOX情報の取得
-            Dim ii As Boolean() = _IstRSub.IsPrintItems
+            Dim printItems As Boolean() = _IstRSub.IsPrintItems
             '報告書の生成
             _Report = New ActiveReport3
 
             ' Sections are appended in this fixed order whatever order the boxes were ticked in;
             ' with nothing ticked the viewer gets an empty document.
-            If ii(0) = True Then
+            If printItems(0) = True Then
               waitDlg.FreeText = "設計条件を生成中"
               Dim report01 As ActiveReport3 = New ARptR01TettouJyuudan
               report01.Run(True)
@@ -152,14 +152,14 @@ Public Class FrmReport
               _Report.Document.Pages.AddRange(report01.Document.Pages)
             End If
 
-            If ii(1) = True Then
+            If printItems(1) = True Then
               waitDlg.FreeText = "入力条件を生成中"
               Dim report02 As ActiveReport3 = New ARptR02Input
               report02.Run(True)
               _Report.Document.Pages.AddRange(report02.Document.Pages)
             End If
 
-            If ii(2) = True Then
+            If printItems(2) = True Then
               waitDlg.FreeText = "弛度張力計算書を生成中"
               ' The row count minus one selects the layout: 1–19 uses Type1, 20–39 uses Type2, and
               ' anything else, including 0 or -1 for an empty table, uses Type3. For example, 25
@@ -178,7 +178,7 @@ Public Class FrmReport
               _Report.Document.Pages.AddRange(report03.Document.Pages)
             End If
 
-            If ii(3) = True Then
+            If printItems(3) = True Then
               waitDlg.FreeText = "各種状況計算書を生成中"
               Dim kensuu As Integer = FrmRMain.IstFrmRMain.DtEnsen.Rows.Count - 1
               Dim report04 As ActiveReport3
@@ -193,7 +193,7 @@ Public Class FrmReport
               _Report.Document.Pages.AddRange(report04.Document.Pages)
             End If
 
-            If ii(4) = True Then
+            If printItems(4) = True Then
               waitDlg.FreeText = "負荷係数計算書を生成中"
               Dim kensuu As Integer = FrmRMain.IstFrmRMain.DtEnsen.Rows.Count - 1
               Dim report05 As ActiveReport3
