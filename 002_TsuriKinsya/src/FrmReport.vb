@@ -292,7 +292,7 @@ Public Class FrmReport
   '************************************************************************************
   Private Sub Export()
     Dim svf As New SaveFileDialog
-    Dim ex As New PdfExport
+    Dim pdfExporter As New PdfExport
     'タイトル領域にタイトルと作成日を表示する。
     Me.Text = _Title & "[" & DateTime.Now().Date.ToString("yyyyMMdd") & "]"
     Try
@@ -305,7 +305,7 @@ Public Class FrmReport
       svf.FileName = _Title & "[" & DateTime.Now().Date.ToString("yyyyMMdd") & "]"
       ' Cancelling returns silently, with no completion message.
       If svf.ShowDialog() = Windows.Forms.DialogResult.OK Then
-        ex.Export(_Report.Document, svf.FileName)
+        pdfExporter.Export(_Report.Document, svf.FileName)
       Else
         Exit Sub
       End If
@@ -315,7 +315,7 @@ Public Class FrmReport
       Exit Sub
     Finally
       svf.Dispose()
-      ex.Dispose()
+      pdfExporter.Dispose()
     End Try
     ' Reached only after the export succeeded.
     Call Report.MSG_SaveComplete(svf.FileName)
