@@ -459,8 +459,8 @@ Partial Public Class FrmTMain
 
                             _LoadFilePath = .FileName
 
-                            Dim lastfilenames As Integer = .FileName.LastIndexOf("\"c) + 1
-                            Dim filename As String = .FileName.Substring(lastfilenames)
+                            Dim fileNameStart As Integer = .FileName.LastIndexOf("\"c) + 1
+                            Dim filename As String = .FileName.Substring(fileNameStart)
 
                             Me.Text = FormTitle & "---【" & filename & "】"
 
