@@ -583,27 +583,27 @@ Partial Public Class FrmTMain
             ivd.Shijisen = tclShijiSen.SelectedIndex
 
             '支持線（ロープ）
-            Dim inputShijiswenWR As DataTable = _dtWR.Clone
-            inputShijiswenWR.TableName = "選択支持線(ロープ)"
+            Dim inputShijisenWR As DataTable = _dtWR.Clone
+            inputShijisenWR.TableName = "選択支持線(ロープ)"
             If cmbShijiWR.SelectedIndex = -1 Then
-                inputShijiswenWR.ImportRow(_drOpenFileShijisenWR)
+                inputShijisenWR.ImportRow(_drOpenFileShijisenWR)
             Else
-                inputShijiswenWR.ImportRow(_dtWR.Rows(cmbShijiWR.SelectedIndex))
+                inputShijisenWR.ImportRow(_dtWR.Rows(cmbShijiWR.SelectedIndex))
             End If
-            ivd.Shijisen_WRDt = inputShijiswenWR
+            ivd.Shijisen_WRDt = inputShijisenWR
 
             '支持線の断面に対する弾性荷重の割合
             ivd.Shijisen_WRDanseiKeisuu = txtWRDanseiKeisuu.Text
 
             '支持線（電力線）
-            Dim inputShijiswenPL As DataTable = _dtPL.Clone
-            inputShijiswenPL.TableName = "選択支持線(電力線)"
+            Dim inputShijisenPL As DataTable = _dtPL.Clone
+            inputShijisenPL.TableName = "選択支持線(電力線)"
             If cmbShijiPL.SelectedIndex = -1 Then
-                inputShijiswenPL.ImportRow(_drOpenFileShijisenPL)
+                inputShijisenPL.ImportRow(_drOpenFileShijisenPL)
             Else
-                inputShijiswenPL.ImportRow(_dtPL.Rows(cmbShijiPL.SelectedIndex))
+                inputShijisenPL.ImportRow(_dtPL.Rows(cmbShijiPL.SelectedIndex))
             End If
-            ivd.Shijisen_PLDt = inputShijiswenPL
+            ivd.Shijisen_PLDt = inputShijisenPL
 
             '支持線の必要安全率
             ivd.Shijisen_Anzenritsu = txtShijisenAnzenritsu.Text
