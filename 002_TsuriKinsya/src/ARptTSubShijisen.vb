@@ -99,10 +99,10 @@ Public Class ARptTSubShijisen
         DanseikeisuuStr = _IstFrmTMain.InputValueData.Shijisen_WRDanseiKeisuu & " [kN/mm² ]"
       Else
         ' 1c_印刷CGS
-        Dim ddsaisyoki As Double = CDbl(Gslsn08.Sys.ConvertSn.TaniTrans(CDec(_IstFrmTMain.InputValueData.Shijisen_WRDanseiKeisuu), Gslsn08.Sys.ConvertSn.TaniTrans_Type._kNmm2_kgfmm2)) / 1000.0#
+        Dim danseiKeisuuKgf As Double = CDbl(Gslsn08.Sys.ConvertSn.TaniTrans(CDec(_IstFrmTMain.InputValueData.Shijisen_WRDanseiKeisuu), Gslsn08.Sys.ConvertSn.TaniTrans_Type._kNmm2_kgfmm2)) / 1000.0#
         ' The converted kgf/mm² value is divided by 1000 to fit the "× 10³" suffix. For example, a
         ' converted 21000 prints as "21.000 × 10³".
-        DanseikeisuuStr = ddsaisyoki.ToString("0.000") & " × 10³ [kgf/mm²]"
+        DanseikeisuuStr = danseiKeisuuKgf.ToString("0.000") & " × 10³ [kgf/mm²]"
       End If
 
     Else
