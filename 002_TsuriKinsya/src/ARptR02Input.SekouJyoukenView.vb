@@ -25,7 +25,7 @@ Partial Public Class ARptR02Input
 				' Both end weights are converted to Decimal before adding, so 1.5 and 2.25 give
 				' exactly 3.75 with no binary rounding. A value that cannot convert to Decimal
 				' throws here.
-				Me.txtFEWeightAll.Text = Me.txtFEWeightAll.Text.Replace("@", CType(CType(_IstInputData.TTS03_SentanWeight, Decimal) + CType(_IstInputData.TTS03_SentanWeightOther, Decimal), Decimal).ToString)
+				Me.txtFEWeightAll.Text = Me.txtFEWeightAll.Text.Replace("@", (CType(_IstInputData.TTS03_SentanWeight, Decimal) + CType(_IstInputData.TTS03_SentanWeightOther, Decimal)).ToString)
 				Me.txtTsurikinSpace.Text = Me.txtTsurikinSpace.Text.Replace("@", _IstInputData.TTS03_TsurikinSpace)
 				' The stored tension is printed unconverted as kN when KentouTani is True and as
 				' kgf when False. Only the other unit goes through TaniTrans. kgf is rounded to a
@@ -54,7 +54,7 @@ Partial Public Class ARptR02Input
 				Me.txtColumn2FEWeight.Text = "ｶｳﾝﾀｰｳｪｲﾄ、延線ﾖｰｸ"
 				Me.txtFEWeight.Text = Me.txtFEWeight.Text.Replace("@", _IstInputData.ENS03_SentanWeight)
 				Me.txtFEWeightOther.Text = Me.txtFEWeightOther.Text.Replace("@", _IstInputData.ENS03_SentanWeightOther)
-				Me.txtFEWeightAll.Text = Me.txtFEWeightAll.Text.Replace("@", CType(CType(_IstInputData.ENS03_SentanWeight, Decimal) + CType(_IstInputData.ENS03_SentanWeightOther, Decimal), Decimal).ToString)
+				Me.txtFEWeightAll.Text = Me.txtFEWeightAll.Text.Replace("@", (CType(_IstInputData.ENS03_SentanWeight, Decimal) + CType(_IstInputData.ENS03_SentanWeightOther, Decimal)).ToString)
 				Me.txtTsurikinSpace.Text = Me.txtTsurikinSpace.Text.Replace("@", _IstInputData.ENS03_TsurikinSpace)
 				If _IstInputData.KentouTani Then						'検討時（設定単位）
 					If _PrintTani Then									'出力単位設定　True:kN　False:kgf
@@ -79,7 +79,7 @@ Partial Public Class ARptR02Input
 				Me.txtColumn2FEWeight.Text = "端末ブレーキ"
 				Me.txtFEWeight.Text = Me.txtFEWeight.Text.Replace("@", _IstInputData.TKS03_SyuutanWeight)
 				Me.txtFEWeightOther.Text = Me.txtFEWeightOther.Text.Replace("@", _IstInputData.TKS03_SyuutanWeightOther)
-				Me.txtFEWeightAll.Text = Me.txtFEWeightAll.Text.Replace("@", CType(CType(_IstInputData.TKS03_SyuutanWeight, Decimal) + CType(_IstInputData.TKS03_SyuutanWeightOther, Decimal), Decimal).ToString)
+				Me.txtFEWeightAll.Text = Me.txtFEWeightAll.Text.Replace("@", (CType(_IstInputData.TKS03_SyuutanWeight, Decimal) + CType(_IstInputData.TKS03_SyuutanWeightOther, Decimal)).ToString)
 				Me.txtTsurikinSpace.Text = Me.txtTsurikinSpace.Text.Replace("@", _IstInputData.TKS03_TsurikinSpace)
 				If _IstInputData.KentouTani Then							'検討時（設定単位）
 					If _PrintTani Then										'出力単位設定　True:kN　False:kgf
