@@ -129,10 +129,10 @@ Partial Public Class ARptR03ChidoTension_Type3
             Me.txtPosition3.RightToLeft = True
         End If
 
-        Dim txtTNo01 As DataDynamics.ActiveReports.TextBox = DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
+        Dim txtTNo01 As DataDynamics.ActiveReports.TextBox = DirectCast(Detail.Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
         ' _AryTNo must be built first. Its count picks the last tower box, e.g. 48 entries gives
         ' "txtTNo48".
-        Dim txtTNoEnd As DataDynamics.ActiveReports.TextBox = DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtTNo" & String.Format("{0:00}", _AryTNo.Count)), DataDynamics.ActiveReports.TextBox)
+        Dim txtTNoEnd As DataDynamics.ActiveReports.TextBox = DirectCast(Detail.Controls("txtTNo" & String.Format("{0:00}", _AryTNo.Count)), DataDynamics.ActiveReports.TextBox)
 
         ' Stretches txtPosition3 from the first tower box to the right edge of the last one. For
         ' example, X 1.0 and 5.0 with width 0.3 gives 4.3.
@@ -240,32 +240,32 @@ Partial Public Class ARptR03ChidoTension_Type3
                 ' Tower labels do not change between stages, so they are written only on the first
                 ' record and keep their text afterwards.
                 If _fetchCount = 0 Then
-                    DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtTNo" & S_No), DataDynamics.ActiveReports.TextBox).Text = _AryTNo.Item(L_No).ToString
-                    DirectCast(DirectCast(GroupFooter2, DataDynamics.ActiveReports.Section).Controls("txtTNoGF" & S_No), DataDynamics.ActiveReports.TextBox).Text = _AryTNo.Item(L_No).ToString
+                    DirectCast(Detail.Controls("txtTNo" & S_No), DataDynamics.ActiveReports.TextBox).Text = _AryTNo.Item(L_No).ToString
+                    DirectCast(GroupFooter2.Controls("txtTNoGF" & S_No), DataDynamics.ActiveReports.TextBox).Text = _AryTNo.Item(L_No).ToString
                 End If
 
                 ' "{0,5}" pads on the left and does not cut longer text: "12.3" becomes " 12.3".
-                DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtTsa" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtTsa2.Rows(L_No).Item(_fetchCount).ToString)
-                DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtTsb" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,7}", _dtTsb2.Rows(L_No).Item(_fetchCount).ToString)
+                DirectCast(Detail.Controls("txtTsa" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtTsa2.Rows(L_No).Item(_fetchCount).ToString)
+                DirectCast(Detail.Controls("txtTsb" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,7}", _dtTsb2.Rows(L_No).Item(_fetchCount).ToString)
                 ' A zero R is printed blank rather than as 0.
                 If Convert.ToDouble(_dtR2.Rows(L_No).Item(_fetchCount)) = 0 Then
-                    DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtR" & S_No), DataDynamics.ActiveReports.TextBox).Text = ""
+                    DirectCast(Detail.Controls("txtR" & S_No), DataDynamics.ActiveReports.TextBox).Text = ""
                 Else
-                    DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtR" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtR2.Rows(L_No).Item(_fetchCount).ToString)
+                    DirectCast(Detail.Controls("txtR" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtR2.Rows(L_No).Item(_fetchCount).ToString)
                 End If
 
                 Select Case L_No
                     ' Only the first Rows.Count positions get To, Dip and the footer maxima. Later
                     ' positions are not written.
                     Case 0 To _dtEnsen.Rows.Count - 1
-                        DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtTo" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtTo2.Rows(L_No).Item(_fetchCount).ToString)
-                        DirectCast(DirectCast(Detail, DataDynamics.ActiveReports.Section).Controls("txtDip" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtDip2.Rows(L_No).Item(_fetchCount).ToString)
+                        DirectCast(Detail.Controls("txtTo" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtTo2.Rows(L_No).Item(_fetchCount).ToString)
+                        DirectCast(Detail.Controls("txtDip" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtDip2.Rows(L_No).Item(_fetchCount).ToString)
 
                         If _fetchCount = 0 Then
                             ' The maxima come from column 0 only and are written once, on the
                             ' first record.
-                            DirectCast(DirectCast(GroupFooter2, DataDynamics.ActiveReports.Section).Controls("txtDipMax" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtD2M.Rows(L_No).Item(0).ToString)
-                            DirectCast(DirectCast(GroupFooter2, DataDynamics.ActiveReports.Section).Controls("txtLmax" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtL2M.Rows(L_No).Item(0).ToString)
+                            DirectCast(GroupFooter2.Controls("txtDipMax" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtD2M.Rows(L_No).Item(0).ToString)
+                            DirectCast(GroupFooter2.Controls("txtLmax" & S_No), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtL2M.Rows(L_No).Item(0).ToString)
                         End If
                 End Select
 
