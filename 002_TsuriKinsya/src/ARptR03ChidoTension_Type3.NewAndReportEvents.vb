@@ -378,7 +378,6 @@ Partial Public Class ARptR03ChidoTension_Type3
         End If
 
         _fetchCount = _fetchCount + 1
-        Dim Lm As Boolean = eArgs.EOF
 
     End Sub
 #End Region
