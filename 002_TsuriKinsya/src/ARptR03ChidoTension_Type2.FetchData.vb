@@ -6,7 +6,7 @@ Partial Public Class ARptR03ChidoTension_Type2
 #End Region
 
     '結合されたカラムの値が設定される際に発生
-    Private Sub ARptR03ChidoTension_Type1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptR03ChidoTension_Type2_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
         ' One record per line state, _dtEnsen.Rows.Count + 1 records in all; column _fetchCount of
         ' each table holds that state's values.
         If _fetchCount < (Me._dtEnsen.Rows.Count + 1) Then

@@ -90,7 +90,7 @@ Partial Public Class ARptR03ChidoTension_Type2
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ARptR03ChidoTension_Type1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptR03ChidoTension_Type2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         Dim cText1 As DataDynamics.ActiveReports.TextBox       '測点　表示項目
         Dim cText2 As DataDynamics.ActiveReports.TextBox       '測点　鉄塔番号表示項目
