@@ -64,7 +64,7 @@ Partial Public Class ARptR03ChidoTension_Type3
 #End Region
 
 #Region "ReportStart"
-    Private Sub ARptR03ChidoTension_Type1_ReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.ReportStart
+    Private Sub ARptR03ChidoTension_Type3_ReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.ReportStart
         If Not _dlgWait Is Nothing Then
             ' One step per stage record: FetchData emits _dtEnsen.Rows.Count + 1 records.
             _dlgWait.MaxJyoutaiCount = _dtEnsen.Rows.Count + 1
@@ -219,7 +219,7 @@ Partial Public Class ARptR03ChidoTension_Type3
 #End Region
 
 #Region " MyReport_FetchData "
-    Private Sub ARptR03ChidoTension_Type1_FetchData(ByVal sender As Object, ByVal eArgs As FetchEventArgs) Handles MyBase.FetchData
+    Private Sub ARptR03ChidoTension_Type3_FetchData(ByVal sender As Object, ByVal eArgs As FetchEventArgs) Handles MyBase.FetchData
         ' One record per stage, 0 to Rows.Count. Past that, EOF is not cleared here, so no further
         ' record is produced.
         If _fetchCount < (_dtEnsen.Rows.Count + 1) Then
