@@ -84,22 +84,22 @@ Partial Public Class ARptR03ChidoTension_Type1
         Call MakeTNo()
 
         '位置（方向）
-        Dim iWork As Integer
+        Dim iHoukou As Integer
 
         Select Case _IstInputData.J01_jyoutai
             Case 0 '金車展開（点検）
-                iWork = _IstInputData.TTS03_TenkaiHoukou
+                iHoukou = _IstInputData.TTS03_TenkaiHoukou
 
             Case 1 '延線（点検）
-                iWork = _IstInputData.ENS03_EnsenHoukou
+                iHoukou = _IstInputData.ENS03_EnsenHoukou
 
             Case 2 '金車回収（点検）
-                iWork = _IstInputData.TKS03_KaisyuuHoukou
+                iHoukou = _IstInputData.TKS03_KaisyuuHoukou
 
         End Select
 
         ' A nonzero direction for the current stage prints the position text right to left.
-        If iWork <> 0 Then
+        If iHoukou <> 0 Then
             Me.txtPosition.RightToLeft = True
 
         End If
