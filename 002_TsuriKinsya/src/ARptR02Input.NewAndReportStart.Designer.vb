@@ -69,7 +69,7 @@ Partial Public Class ARptR02Input
                 Else
                     _ShijisenDanseiKeisuu = (Convert.ToDecimal(_IstInputData.TTS02_ShijisenDanseikeisuu) * 1000).ToString("0")
                 End If
-                _ShijisenTtensionZoukaritsu = _IstInputData.TTS02_ShijisenTensionZoukaritsu
+                _ShijisenTensionZoukaritsu = _IstInputData.TTS02_ShijisenTensionZoukaritsu
                 _drHuzokusen = _IstInputData.TTS02_HuzokusenDr
                 _HuzokusenRD = _IstInputData.TTS02_HuzokusenRDN
                 If _IstInputData.KentouTani Then
@@ -113,7 +113,7 @@ Partial Public Class ARptR02Input
                 Else
                     _ShijisenDanseiKeisuu = (Convert.ToDecimal(_IstInputData.ENS02_ShijisenDanseikeisuu) * 1000).ToString("0")
                 End If
-                _ShijisenTtensionZoukaritsu = _IstInputData.ENS02_ShijisenTensionZoukaritsu
+                _ShijisenTensionZoukaritsu = _IstInputData.ENS02_ShijisenTensionZoukaritsu
                 _drHuzokusen = _IstInputData.ENS02_TsukesenDr
                 _HuzokusenRD = _IstInputData.ENS02_TsukesenRD
                 If _IstInputData.KentouTani Then
@@ -146,7 +146,7 @@ Partial Public Class ARptR02Input
                 Else
                     _ShijisenDanseiKeisuu = (Convert.ToDecimal(_IstInputData.TKS02_ShijisenDanseikeisuu) * 1000).ToString("0")
                 End If
-                _ShijisenTtensionZoukaritsu = _IstInputData.TKS02_ShijisenTensionZoukaritsu
+                _ShijisenTensionZoukaritsu = _IstInputData.TKS02_ShijisenTensionZoukaritsu
                 _drHuzokusen = _IstInputData.TKS02_HuzokusenDr
                 _HuzokusenRD = _IstInputData.TKS02_HuzokusenRDN
                 If _IstInputData.KentouTani Then
@@ -222,7 +222,7 @@ Partial Public Class ARptR02Input
             End If
         End If
         txtShijisenDanseiKeisuu.Text = _ShijisenDanseiKeisuu
-        txtShijisenTensionZoukaritsu.Text = _ShijisenTtensionZoukaritsu
+        txtShijisenTensionZoukaritsu.Text = _ShijisenTensionZoukaritsu
         If _HuzokusenRD = 0 Then
             txtHuzokusenRD.Text = "ロープ"
             txtHuzokusenName.Text = _drHuzokusen("合成種別名").ToString()

@@ -65,7 +65,7 @@ Partial Public Class ARptR02Input
     ''' should do arithmetic on them.
     ''' </summary>
     Private _ShijisenDanseiKeisuu As String    '指示線の弾性係数を表す文字列
-    Private _ShijisenTtensionZoukaritsu As String  '指示線の張力増加率を表す文字列
+    Private _ShijisenTensionZoukaritsu As String  '指示線の張力増加率を表す文字列
 
     ''' <summary>
     ''' Each wire and rope kind has its own DataRow, and the size and text fields listed after it
