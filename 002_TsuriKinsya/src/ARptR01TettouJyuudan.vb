@@ -72,12 +72,12 @@ Partial Public Class ARptR01TettouJyuudan
 
         '<状態のタイトル>
         Select Case _IstInputData.J01_jyoutai
-            Case 0 '金車展開（点検）
+            Case ParamJyoutai.Tenkai '金車展開（点検）
                 Me.txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
-            Case 1 '延線（点検）
+            Case ParamJyoutai.Ensen '延線（点検）
                 Me.txtKentouJyoutai.Text = "<< 引き線(" & _IstInputData.ENS02_HikisenDr("合成種別名").ToString & ") ← "
                 Me.txtKentouJyoutai.Text &= "付け線(" & _IstInputData.ENS02_TsukesenDr("合成種別名").ToString & ") 延 線 時 >>"
-            Case 2 '金車回収（点検）
+            Case ParamJyoutai.Kaisyuu '金車回収（点検）
                 Me.txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
         End Select
 
