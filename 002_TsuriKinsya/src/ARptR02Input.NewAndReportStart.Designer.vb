@@ -28,9 +28,9 @@ Partial Public Class ARptR02Input
         txtTime.Text = Gslsn08.Sys.ConvertSn.DateTimeJpn()
         If _dlgWait IsNot Nothing Then _dlgWait.NowCount(1)
         Select Case _IstInputData.J01_jyoutai
-            Case 0
+            Case ParamJyoutai.Tenkai
                 txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
-            Case 1
+            Case ParamJyoutai.Ensen
                 If _IstInputData.ENS02_HikisenRD = 0 Then
                     txtKentouJyoutai.Text = "<< 引き線(" & _IstInputData.ENS02_HikisenDr("合成種別名").ToString() & ") ← "
                 Else
@@ -41,7 +41,7 @@ Partial Public Class ARptR02Input
                 Else
                     txtKentouJyoutai.Text &= "付け線(" & _IstInputData.ENS02_TsukesenDr("合成種別名").ToString() & ") 延 線 時 >>"
                 End If
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
         End Select
         If _dlgWait IsNot Nothing Then _dlgWait.NowCount(2)
@@ -55,7 +55,7 @@ Partial Public Class ARptR02Input
 
     Private Sub LineInfoinitialize()
         Select Case _IstInputData.J01_jyoutai
-            Case 0
+            Case ParamJyoutai.Tenkai
                 _drShijisen = _IstInputData.TTS02_ShijisenDr
                 _ShijisenRD = _IstInputData.TTS02_ShijisenRD
                 If _IstInputData.KentouTani Then
@@ -99,7 +99,7 @@ Partial Public Class ARptR02Input
                 _RenketsuRopeTensionZoukaritsu = _IstInputData.TTS02_RenketsuRopeTensionZoukaritsu
                 _drHikisen = Nothing
                 _HikisenRD = 0
-            Case 1
+            Case ParamJyoutai.Ensen
                 _drShijisen = _IstInputData.ENS02_ShijisenDr
                 _ShijisenRD = _IstInputData.ENS02_ShijisenRD
                 If _IstInputData.KentouTani Then
@@ -132,7 +132,7 @@ Partial Public Class ARptR02Input
                 _RenketsuRopeRN = _IstInputData.ENS02_RenketsuRopeRN
                 _drHikisen = _IstInputData.ENS02_HikisenDr
                 _HikisenRD = _IstInputData.ENS02_HikisenRD
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 _drShijisen = _IstInputData.TKS02_ShijisenDr
                 _ShijisenRD = _IstInputData.TKS02_ShijisenRD
                 If _IstInputData.KentouTani Then
@@ -184,9 +184,9 @@ Partial Public Class ARptR02Input
         txtColumnDanseiKeisuu.Text = txtColumnDanseiKeisuu.Text.Replace("@@@", Gslsn08.Sys.MathSn.MyIIF(_PrintTani, "kN", "kgf"))
         txtColumnIniTension.Text = txtColumnIniTension.Text.Replace("@@@", Gslsn08.Sys.MathSn.MyIIF(_PrintTani, "kN", "kgf"))
         Select Case _IstInputData.J01_jyoutai
-            Case 0
+            Case ParamJyoutai.Tenkai
                 txtRowHuzokusen.Text = "付　属　線"
-            Case 1
+            Case ParamJyoutai.Ensen
                 txtRowHuzokusen.Text = "付　け　線"
                 txtRenketsuRopeTensionZoukaritsu.Text = "―――"
                 txtRenketsuRopeIniTension.Text = "―――"
@@ -195,7 +195,7 @@ Partial Public Class ARptR02Input
                         ctl.Visible = True
                     End If
                 Next
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 txtRowHuzokusen.Text = "付　属　線"
         End Select
         If _ShijisenRD = 0 Then
@@ -270,7 +270,7 @@ Partial Public Class ARptR02Input
             Else
                 txtRenketsuRopeSetsudanKajyuu.Text = _drRenketsuRope("切断荷重_CGS").ToString()
             End If
-            If _IstInputData.J01_jyoutai = 1 Then
+            If _IstInputData.J01_jyoutai = ParamJyoutai.Ensen Then
                 txtRenketsuRopeIniTension.Text = "―――"
                 txtRenketsuRopeTensionZoukaritsu.Text = "―――"
             Else
@@ -287,7 +287,7 @@ Partial Public Class ARptR02Input
             txtRenketsuRopeIniTension.Text = "―――"
             txtRenketsuRopeTensionZoukaritsu.Text = "―――"
         End If
-        If _IstInputData.J01_jyoutai = 1 Then
+        If _IstInputData.J01_jyoutai = ParamJyoutai.Ensen Then
             txtHikisenRD.Visible = True
             txtHikisenName.Visible = True
             txtHikisenTaniWeight.Visible = True

@@ -12,7 +12,7 @@ Partial Public Class ARptR02Input
 
 		Select Case _IstInputData.J01_jyoutai
 
-			Case 0	'牽引時
+			Case ParamJyoutai.Tenkai	'牽引時
 				Me.txtTsurikinWeight.Text = Me.txtTsurikinWeight.Text.Replace("@", _IstInputData.TTS03_TsurikinWeight)
 				Me.txtTsurikinDanmenseki.Text = Me.txtTsurikinDanmenseki.Text.Replace("@", _IstInputData.TTS03_TsurikinDanmenseki)
 				Me.txtShijikiWeight.Text = Me.txtShijikiWeight.Text.Replace("@", _IstInputData.TTS03_ShijikiWeight)
@@ -46,7 +46,7 @@ Partial Public Class ARptR02Input
 					End If
 				End If
 
-			Case 1	'延線時
+			Case ParamJyoutai.Ensen	'延線時
 				Me.txtTsurikinWeight.Text = Me.txtTsurikinWeight.Text.Replace("@", _IstInputData.ENS03_TsurikinWeight)
 				Me.txtTsurikinDanmenseki.Text = Me.txtTsurikinDanmenseki.Text.Replace("@", _IstInputData.ENS03_TsurikinDanmenseki)
 				Me.txtShijikiWeight.Text = Me.txtShijikiWeight.Text.Replace("@", _IstInputData.ENS03_ShijikiWeight)
@@ -71,7 +71,7 @@ Partial Public Class ARptR02Input
 				End If
 
 			' Same layout as the other states, but the end weights come from the Syuutan fields.
-			Case 2	'3.終端局
+			Case ParamJyoutai.Kaisyuu	'3.終端局
 				Me.txtTsurikinWeight.Text = Me.txtTsurikinWeight.Text.Replace("@", _IstInputData.TKS03_TsurikinWeight)
 				Me.txtTsurikinDanmenseki.Text = Me.txtTsurikinDanmenseki.Text.Replace("@", _IstInputData.TKS03_TsurikinDanmenseki)
 				Me.txtShijikiWeight.Text = Me.txtShijikiWeight.Text.Replace("@", _IstInputData.TKS03_ShijikiWeight)
