@@ -29,10 +29,10 @@ Partial Public Class ARptR03ChidoTension_Type1
 
         '点検時の状態
         Select Case _IstInputData.J01_jyoutai
-            Case 0 '金車展開（点検）
+            Case ParamJyoutai.Tenkai '金車展開（点検）
                 Me.txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
 
-            Case 1 '延線（点検）
+            Case ParamJyoutai.Ensen '延線（点検）
                 If _IstInputData.ENS02_HikisenRD = 0 Then
                     Me.txtKentouJyoutai.Text = "<< 引き線(" & _IstInputData.ENS02_HikisenDr("合成種別名").ToString & ") ← "
                 Else
@@ -44,7 +44,7 @@ Partial Public Class ARptR03ChidoTension_Type1
                     Me.txtKentouJyoutai.Text &= "付け線(" & _IstInputData.ENS02_TsukesenDr("合成種別名").ToString & ") 延 線 時 >>"
                 End If
 
-            Case 2 '金車回収（点検）
+            Case ParamJyoutai.Kaisyuu '金車回収（点検）
                 Me.txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
 
         End Select
@@ -54,15 +54,15 @@ Partial Public Class ARptR03ChidoTension_Type1
 
         '埋め込み文字(工事用電線時)
         Select Case _IstInputData.J01_jyoutai
-            Case 0 '金車展開（点検）
+            Case ParamJyoutai.Tenkai '金車展開（点検）
                 Me.txtExplain2.Text = Me.txtExplain2.Text.Replace("@@", _IstInputData.TTS03_SGKentouWind)
                 Me.txtExplain3.Text = "【R：連結ロープの牽引力[@@@]　　　　　　　　　　　　　　　　　　　　 】"
 
-            Case 1  '延線（点検）
+            Case ParamJyoutai.Ensen  '延線（点検）
                 Me.txtExplain2.Text = Me.txtExplain2.Text.Replace("@@", _IstInputData.ENS03_SGKentouWind)
                 Me.txtExplain3.Text = "【R：延 線 張 力[@@@]　　　　　　　　　　　　　　　　　　　　　　　　】"
 
-            Case 2 '金車回収（点検）
+            Case ParamJyoutai.Kaisyuu '金車回収（点検）
                 Me.txtExplain2.Text = Me.txtExplain2.Text.Replace("@@", _IstInputData.TKS03_SGKentouWind)
                 Me.txtExplain3.Text = "【R：連結ロープの牽引力[@@@]　　　　　　　　　　　　　　　　　　　　 】"
 
@@ -87,13 +87,13 @@ Partial Public Class ARptR03ChidoTension_Type1
         Dim iHoukou As Integer
 
         Select Case _IstInputData.J01_jyoutai
-            Case 0 '金車展開（点検）
+            Case ParamJyoutai.Tenkai '金車展開（点検）
                 iHoukou = _IstInputData.TTS03_TenkaiHoukou
 
-            Case 1 '延線（点検）
+            Case ParamJyoutai.Ensen '延線（点検）
                 iHoukou = _IstInputData.ENS03_EnsenHoukou
 
-            Case 2 '金車回収（点検）
+            Case ParamJyoutai.Kaisyuu '金車回収（点検）
                 iHoukou = _IstInputData.TKS03_KaisyuuHoukou
 
         End Select
@@ -208,15 +208,15 @@ Partial Public Class ARptR03ChidoTension_Type1
             Next iRsyu
 
             Select Case _IstInputData.J01_jyoutai
-                Case 0 '金車展開（点検）
+                Case ParamJyoutai.Tenkai '金車展開（点検）
                     ' The position text depends on the stage and on the state index, which starts
                     ' at 0.
                     Me.txtPosition.Text = Cls.ClsCHR.CwPosTT(_fetchCount)
 
-                Case 1 '延線（点検）
+                Case ParamJyoutai.Ensen '延線（点検）
                     Me.txtPosition.Text = Cls.ClsCHR.CwPosEN(_fetchCount)
 
-                Case 2 '金車回収（点検）
+                Case ParamJyoutai.Kaisyuu '金車回収（点検）
                     Me.txtPosition.Text = Cls.ClsCHR.CwPosTK(_fetchCount)
 
             End Select
