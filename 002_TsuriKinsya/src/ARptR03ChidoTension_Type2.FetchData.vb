@@ -67,7 +67,7 @@ Partial Public Class ARptR03ChidoTension_Type2
 
             '送信方向の入力
             Select Case Me._IstInputData.J01_jyoutai
-                Case 0
+                Case ParamJyoutai.Tenkai
 
                     ' Forward direction: states 0 to 20 use their own label index, and later
                     ' states restart from it, e.g. state 21 uses index 1.
@@ -95,7 +95,7 @@ Partial Public Class ARptR03ChidoTension_Type2
                     End If
 
                 ' Same split as case 0, with the EN labels.
-                Case 1
+                Case ParamJyoutai.Ensen
                     If Me._Houkou = 0 Then
                         Select Case _fetchCount
                             Case Is < 21
@@ -117,7 +117,7 @@ Partial Public Class ARptR03ChidoTension_Type2
                     End If
 
                 ' Same split as case 0, with the TK labels.
-                Case 2
+                Case ParamJyoutai.Kaisyuu
                     If Me._Houkou = 0 Then
                         Select Case _fetchCount
                             Case Is < 21

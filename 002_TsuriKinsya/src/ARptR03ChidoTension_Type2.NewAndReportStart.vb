@@ -58,17 +58,17 @@ Partial Public Class ARptR03ChidoTension_Type2
 
             ' A state other than 0, 1 or 2 leaves _Houkou at 0, so the position labels stay
             ' left-to-right.
-            Case 0
+            Case ParamJyoutai.Tenkai
 
                 '展開時
                 _Houkou = _IstInputData.TTS03_TenkaiHoukou
 
-            Case 1
+            Case ParamJyoutai.Ensen
 
                 '延線時
                 _Houkou = _IstInputData.ENS03_EnsenHoukou
 
-            Case 2
+            Case ParamJyoutai.Kaisyuu
 
                 '回収時
                 _Houkou = _IstInputData.TKS03_KaisyuuHoukou
@@ -109,12 +109,12 @@ Partial Public Class ARptR03ChidoTension_Type2
         '見出し用
         Select Case _IstInputData.J01_jyoutai
 
-            Case 0
+            Case ParamJyoutai.Tenkai
 
                 '作業状態 ("<< 吊 金 車 展 開 時 >>")
                 txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
 
-            Case 1
+            Case ParamJyoutai.Ensen
 
                 '作業状態 ("<< 引き線(DR場所名) ← 付け線(R場所名) 延 線 時 >>")
                 If _IstInputData.ENS02_HikisenRD = 0 Then
@@ -132,7 +132,7 @@ Partial Public Class ARptR03ChidoTension_Type2
                     txtKentouJyoutai.Text = txtKentouJyoutai.Text & "付け線(" & _IstInputData.ENS02_TsukesenDr("合成種別名").ToString & ") 延 線 時 >>"
                 End If
 
-            Case 2
+            Case ParamJyoutai.Kaisyuu
 
                 '作業状態 ("<< 吊 金 車 回 収 時 >>")
                 txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
@@ -148,18 +148,18 @@ Partial Public Class ARptR03ChidoTension_Type2
         '風速文字列書き換え
         Select Case _IstInputData.J01_jyoutai
 
-            Case 0
+            Case ParamJyoutai.Tenkai
 
                 txtExplain2.Text = txtExplain2.Text.Replace("@@", _IstInputData.TTS03_SGKentouWind)
                 ' txtExplain3 is overwritten here with a "@@@" placeholder. The unit replacement
                 ' below must come after this step.
                 txtExplain3.Text = "【R：連結ロープの牽引力[@@@]　　　　　　　　　　　　　　　　　　　　 】"       'R：連結ロープの牽引力
-            Case 1
+            Case ParamJyoutai.Ensen
 
                 txtExplain2.Text = txtExplain2.Text.Replace("@@", _IstInputData.ENS03_SGKentouWind)
                 txtExplain3.Text = "【R：延 線 張 力[@@@]　　　　　　　　　　　　　　　　　　　　　　　　】"
 
-            Case 2
+            Case ParamJyoutai.Kaisyuu
 
                 txtExplain2.Text = txtExplain2.Text.Replace("@@", _IstInputData.TKS03_SGKentouWind)
                 txtExplain3.Text = "【R：連結ロープの牽引力[@@@]　　　　　　　　　　　　　　　　　　　　 】"
