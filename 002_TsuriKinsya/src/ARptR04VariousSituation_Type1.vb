@@ -38,7 +38,7 @@ Partial Public Class ARptR04VariousSituation_Type1
 
     End Sub
 
-    Private Sub ARptR03ChidoTension_Type1_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
+    Private Sub ARptR04VariousSituation_Type1_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
 
         ' N+1 matches the number of fetches that FetchData reports progress for.
         If Not _dlgWait Is Nothing Then _dlgWait.MaxJyoutaiCount = _dtEnsen.Rows.Count + 1
@@ -182,7 +182,7 @@ Partial Public Class ARptR04VariousSituation_Type1
         _dtFiM.Rows.Add()
     End Sub
 
-    Private Sub ARptR03ChidoTension_Type1_FetchData(sender As Object, eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptR04VariousSituation_Type1_FetchData(sender As Object, eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
 
         ' One detail record per working state, N+1 in all, with _fetchCount as the column index
         ' into every table. Once it reaches N+1, EOF is no longer set to False and the report

@@ -18,7 +18,7 @@ Partial Public Class ARptR04VariousSituation_Type2
 
 #Region "レポートイベント"
 
-    Private Sub ARptR03ChidoTension_Type1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptR04VariousSituation_Type2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         If _dlgWait IsNot Nothing Then
             ' This is one more than the row count, matching the number of stages FetchData
             ' returns.
@@ -177,7 +177,7 @@ Partial Public Class ARptR04VariousSituation_Type2
     ''' Once _fetchCount reaches _dtEnsen.Rows.Count + 1, EOF is not set to False, which ends the
     ''' detail records.
     ''' </summary>
-    Private Sub ARptR03ChidoTension_Type1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptR04VariousSituation_Type2_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
 
         If _fetchCount < _dtEnsen.Rows.Count + 1 Then
             eArgs.EOF = False

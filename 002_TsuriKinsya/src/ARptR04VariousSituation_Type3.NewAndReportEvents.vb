@@ -84,7 +84,7 @@ Partial Public Class ARptR04VariousSituation_Type3
     ''' <summary>ﾚﾎﾟｰﾄが呼び出された時点で発生するｲﾍﾞﾝﾄ(Fetchonの直前)</summary>
     ''' <param name="sender">ｲﾍﾞﾝﾄ発生元のオブジェクト</param>
     ''' <param name="e">ｲﾍﾞﾝﾄの内容を表すｲﾍﾞﾝﾄｵﾌﾞｼﾞｪｸﾄ</param>
-    Private Sub ARptR03ChidoTension_Type1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub ARptR04VariousSituation_Type3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         '待機ﾀﾞｲｱﾛｸﾞが生成されている場合、ﾒｯｾｰｼﾞを表示
         If Not (_dlgWait Is Nothing) Then
             ' This matches the number of records FetchData returns, which is one per _dtEnsen row
@@ -216,7 +216,7 @@ Partial Public Class ARptR04VariousSituation_Type3
     ''' Each call prints one working stage. Rows of each table are towers, and the column is the
     ''' stage number _fetchCount.
     ''' </summary>
-    Private Sub ARptR03ChidoTension_Type1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptR04VariousSituation_Type3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
         '初回はｲﾍﾞﾝﾄが発生しない(飛ばされる)
         If (_fetchCount < _dtEnsen.Rows.Count + 1) Then
             ' Only setting EOF to False produces another detail record. After Rows.Count+1 stages

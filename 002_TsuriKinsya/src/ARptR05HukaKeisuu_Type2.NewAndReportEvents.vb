@@ -54,7 +54,7 @@ Partial Public Class ARptR05HukaKeisuu_Type2
     ''' レポート開始
     ''' </summary>
     ''' <remarks>テキストボックスへの設定</remarks>
-    Private Sub ARptR03ChidoTension_Type1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptR05HukaKeisuu_Type2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         ''プログレスダイアログに番号を渡す（メインとスレッドが違う為）
         If _dlgWait IsNot Nothing Then
@@ -147,7 +147,7 @@ Partial Public Class ARptR05HukaKeisuu_Type2
     ''' データ取得
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub ARptR03ChidoTension_Type1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) _
+    Private Sub ARptR05HukaKeisuu_Type2_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) _
      Handles Me.FetchData
 
         ' One detail row is made per stage, Rows.Count + 1 in all, matching MaxJyoutaiCount. Once

@@ -28,7 +28,7 @@ Partial Public Class ARptR05HukaKeisuu_Type3
         _dlgWait = dlgWait.IstDialogWait
     End Sub
 
-    Private Sub ARptR03ChidoTension_Type1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub ARptR05HukaKeisuu_Type3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         If _dlgWait IsNot Nothing Then
             ' This is one more than the row count, matching the number of records FetchData hands
             ' out, so the progress reaches its maximum on the last record.
@@ -105,7 +105,7 @@ Partial Public Class ARptR05HukaKeisuu_Type3
     ''' The state number f is _fetchCount, which runs from 0 to Rows.Count, giving Rows.Count + 1
     ''' records in all.
     ''' </summary>
-    Private Sub ARptR03ChidoTension_Type1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles MyBase.FetchData
+    Private Sub ARptR05HukaKeisuu_Type3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles MyBase.FetchData
         ' Past the last state EOF is not cleared, which ends the detail section.
         If _fetchCount < _dtEnsen.Rows.Count + 1 Then
             eArgs.EOF = False
