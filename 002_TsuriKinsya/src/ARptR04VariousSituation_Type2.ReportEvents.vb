@@ -187,46 +187,46 @@ Partial Public Class ARptR04VariousSituation_Type2
                 _dlgWait.NowCount(_fetchCount + 1)
             End If
 
-            Dim vLogic As String
+            Dim strNo As String
             For i As Integer = 0 To _AryTNo.Count - 1
                 ' Control names carry the column number as two digits starting at 01, for example
                 ' txtTNo01 or txtV12.
-                vLogic = String.Format("{0:00}", i + 1)
+                strNo = String.Format("{0:00}", i + 1)
                 ' The headings and maximum values do not change between stages, so they are
                 ' written only on the first fetch, from column 0 of each maximum table.
                 If _fetchCount = 0 Then
-                    CType(Detail.Controls("txtTNo" + vLogic), DataDynamics.ActiveReports.TextBox).Text = _AryTNo(i).ToString
-                    CType(GroupFooter2.Controls("txtTNoGF" + vLogic), DataDynamics.ActiveReports.TextBox).Text = _AryTNo(i).ToString
+                    CType(Detail.Controls("txtTNo" + strNo), DataDynamics.ActiveReports.TextBox).Text = _AryTNo(i).ToString
+                    CType(GroupFooter2.Controls("txtTNoGF" + strNo), DataDynamics.ActiveReports.TextBox).Text = _AryTNo(i).ToString
                     ' 鉄塔部分
 
                     ' 引留張力
-                    CType(GroupFooter2.Controls("txtVMax" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtVM.Rows(i).Item(_fetchCount).ToString())
+                    CType(GroupFooter2.Controls("txtVMax" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtVM.Rows(i).Item(_fetchCount).ToString())
 
-                    CType(GroupFooter2.Controls("txtPMax" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtPM.Rows(i).Item(_fetchCount).ToString())
+                    CType(GroupFooter2.Controls("txtPMax" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtPM.Rows(i).Item(_fetchCount).ToString())
 
                     ' フィルタ
-                    CType(GroupFooter2.Controls("txtFiMax" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtFiM.Rows(i).Item(_fetchCount).ToString())
+                    CType(GroupFooter2.Controls("txtFiMax" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtFiM.Rows(i).Item(_fetchCount).ToString())
                 End If
 
 
                 ' SIa SIb V SU P F
-                CType(Detail.Controls("txtSia" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtSia2.Rows(i).Item(_fetchCount).ToString())
+                CType(Detail.Controls("txtSia" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtSia2.Rows(i).Item(_fetchCount).ToString())
 
                 ' This value is padded to 7 characters, while the others are padded to 5. Longer
                 ' values are not cut.
-                CType(Detail.Controls("txtSib" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,7}", _dtSib2.Rows(i).Item(_fetchCount).ToString())
+                CType(Detail.Controls("txtSib" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,7}", _dtSib2.Rows(i).Item(_fetchCount).ToString())
 
                 ' 鉄塔部分
 
                 ' 引留張力
-                CType(Detail.Controls("txtV" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtV2.Rows(i).Item(_fetchCount).ToString())
+                CType(Detail.Controls("txtV" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtV2.Rows(i).Item(_fetchCount).ToString())
 
-                CType(Detail.Controls("txtH" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtSu2.Rows(i).Item(_fetchCount).ToString())
+                CType(Detail.Controls("txtH" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtSu2.Rows(i).Item(_fetchCount).ToString())
 
-                CType(Detail.Controls("txtP" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtP2.Rows(i).Item(_fetchCount).ToString())
+                CType(Detail.Controls("txtP" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtP2.Rows(i).Item(_fetchCount).ToString())
 
                 ' フィルタ
-                CType(Detail.Controls("txtFI" + vLogic), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtFi2.Rows(i).Item(_fetchCount).ToString())
+                CType(Detail.Controls("txtFI" + strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtFi2.Rows(i).Item(_fetchCount).ToString())
 
                 txtJyoutaiNo1.Text = "(" & _fetchCount + 1 & ")"
                 txtJyoutaiNo2.Text = "(" & _fetchCount + 1 & ")"

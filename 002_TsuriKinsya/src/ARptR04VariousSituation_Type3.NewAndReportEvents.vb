@@ -229,32 +229,32 @@ Partial Public Class ARptR04VariousSituation_Type3
 
 
             'データの表示
-            Dim CovertTNo As String
+            Dim strNo As String
             For TNo As Integer = 0 To _AryTNo.Count - 1
 
                 ' Controls are found by a two-digit suffix, so TNo 0 reads txtXxx01. The layout
                 ' must hold one control per tower under each prefix.
-                CovertTNo = String.Format("{0:00}", TNo + 1)
+                strNo = String.Format("{0:00}", TNo + 1)
                 ' Maximum values and tower headings are filled only on the first stage, and always
                 ' from column 0 of the max tables.
                 If _fetchCount = 0 Then
-                    DirectCast(Detail.Controls("txtTNo" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = _AryTNo(TNo).ToString
-                    DirectCast(GroupFooter2.Controls("txtTNoGF" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = _AryTNo(TNo).ToString
+                    DirectCast(Detail.Controls("txtTNo" & strNo), DataDynamics.ActiveReports.TextBox).Text = _AryTNo(TNo).ToString
+                    DirectCast(GroupFooter2.Controls("txtTNoGF" & strNo), DataDynamics.ActiveReports.TextBox).Text = _AryTNo(TNo).ToString
 
                     ' {0,5} left-pads to five characters and never cuts longer text, so " 12.3"
                     ' stays aligned, while a six-character value widens the cell.
-                    DirectCast(GroupFooter2.Controls("txtVMax" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtVM.Rows(TNo).Item(_fetchCount).ToString)
-                    DirectCast(GroupFooter2.Controls("txtPMax" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtPM.Rows(TNo).Item(_fetchCount).ToString)
-                    DirectCast(GroupFooter2.Controls("txtFiMax" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtFiM.Rows(TNo).Item(_fetchCount).ToString)
+                    DirectCast(GroupFooter2.Controls("txtVMax" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtVM.Rows(TNo).Item(_fetchCount).ToString)
+                    DirectCast(GroupFooter2.Controls("txtPMax" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtPM.Rows(TNo).Item(_fetchCount).ToString)
+                    DirectCast(GroupFooter2.Controls("txtFiMax" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtFiM.Rows(TNo).Item(_fetchCount).ToString)
                 End If
 
-                DirectCast(Detail.Controls("txtSia" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtSia2.Rows(TNo).Item(_fetchCount).ToString)
+                DirectCast(Detail.Controls("txtSia" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtSia2.Rows(TNo).Item(_fetchCount).ToString)
                 ' Sib is padded to seven characters, wider than the other rows.
-                DirectCast(Detail.Controls("txtSib" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,7}", _dtSib2.Rows(TNo).Item(_fetchCount).ToString)
-                DirectCast(Detail.Controls("txtV" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtV2.Rows(TNo).Item(_fetchCount).ToString)
-                DirectCast(Detail.Controls("txtH" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtSu2.Rows(TNo).Item(_fetchCount).ToString)
-                DirectCast(Detail.Controls("txtP" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtP2.Rows(TNo).Item(_fetchCount).ToString)
-                DirectCast(Detail.Controls("txtFI" & CovertTNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtFi2.Rows(TNo).Item(_fetchCount).ToString)
+                DirectCast(Detail.Controls("txtSib" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,7}", _dtSib2.Rows(TNo).Item(_fetchCount).ToString)
+                DirectCast(Detail.Controls("txtV" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtV2.Rows(TNo).Item(_fetchCount).ToString)
+                DirectCast(Detail.Controls("txtH" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtSu2.Rows(TNo).Item(_fetchCount).ToString)
+                DirectCast(Detail.Controls("txtP" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtP2.Rows(TNo).Item(_fetchCount).ToString)
+                DirectCast(Detail.Controls("txtFI" & strNo), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtFi2.Rows(TNo).Item(_fetchCount).ToString)
 
                 txtJyoutaiNo1.Text = "(" & _fetchCount + 1 & ")"
                 txtJyoutaiNo2.Text = "(" & _fetchCount + 1 & ")"
