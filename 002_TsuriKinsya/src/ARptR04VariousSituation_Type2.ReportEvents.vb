@@ -91,16 +91,16 @@ Partial Public Class ARptR04VariousSituation_Type2
             Me.txtPosition2.RightToLeft = True
         End If
 
-        Dim txt3 As DataDynamics.ActiveReports.TextBox
-        Dim txt4 As DataDynamics.ActiveReports.TextBox
+        Dim txtTNoFirst As DataDynamics.ActiveReports.TextBox
+        Dim txtTNoLast As DataDynamics.ActiveReports.TextBox
         ' txtTNo01
-        txt3 = CType(Detail.Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
+        txtTNoFirst = CType(Detail.Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
         ' The last heading column is txtTNo followed by Count+1 in two digits, so a control with
         ' that name must exist in Detail.
-        txt4 = CType(Detail.Controls("txtTNo" + String.Format("{0:00}", _dtEnsen.Rows.Count + 1)), DataDynamics.ActiveReports.TextBox)
+        txtTNoLast = CType(Detail.Controls("txtTNo" + String.Format("{0:00}", _dtEnsen.Rows.Count + 1)), DataDynamics.ActiveReports.TextBox)
         ' Stretches txtPosition2 from the left edge of the first heading to the right edge of the
         ' last one. For example, X=1.0 and X=5.0 with a width of 0.3 give a width of 4.3.
-        txtPosition2.Width = txt4.Location.X - txt3.Location.X + txt4.Width
+        txtPosition2.Width = txtTNoLast.Location.X - txtTNoFirst.Location.X + txtTNoLast.Width
     End Sub
 
     ''' <summary>

@@ -146,11 +146,11 @@ Partial Public Class ARptR04VariousSituation_Type3
             txtPosition3.RightToLeft = True
         End If
         '枠線の延設
-        Dim R1 As DataDynamics.ActiveReports.TextBox = DirectCast(Detail.Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
+        Dim txtTNoFirst As DataDynamics.ActiveReports.TextBox = DirectCast(Detail.Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
         ' The last tower is index Rows.Count, named with Rows.Count+1. With 5 rows, txtPosition3
         ' stretches from the left of txtTNo01 to the right edge of txtTNo06.
-        Dim R2 As DataDynamics.ActiveReports.TextBox = DirectCast(Detail.Controls("txtTNo" & String.Format("{0:00}", _dtEnsen.Rows.Count + 1)), DataDynamics.ActiveReports.TextBox)
-        txtPosition3.Width = R2.Location.X - R1.Location.X + R2.Width
+        Dim txtTNoLast As DataDynamics.ActiveReports.TextBox = DirectCast(Detail.Controls("txtTNo" & String.Format("{0:00}", _dtEnsen.Rows.Count + 1)), DataDynamics.ActiveReports.TextBox)
+        txtPosition3.Width = txtTNoLast.Location.X - txtTNoFirst.Location.X + txtTNoLast.Width
 
     End Sub
     ''' <summary>鉄塔リスト配列を作成</summary>

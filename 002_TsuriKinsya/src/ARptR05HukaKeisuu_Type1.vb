@@ -95,11 +95,11 @@ Partial Public Class ARptR05HukaKeisuu_Type1
         End If
 
         '1基目の鉄塔から最後の鉄塔までの幅を算出
-        Dim txt1 As DataDynamics.ActiveReports.TextBox
-        Dim txt2 As DataDynamics.ActiveReports.TextBox
-        txt1 = GroupHeader2.Controls("txtTNo01")
-        txt2 = GroupHeader2.Controls("txtTNo" & String.Format("{0:00}", _AryTNo.Count))
-        Me.txtPosition.Width = txt2.Location.X - txt1.Location.X + txt2.Width
+        Dim txtTNoFirst As DataDynamics.ActiveReports.TextBox
+        Dim txtTNoLast As DataDynamics.ActiveReports.TextBox
+        txtTNoFirst = GroupHeader2.Controls("txtTNo01")
+        txtTNoLast = GroupHeader2.Controls("txtTNo" & String.Format("{0:00}", _AryTNo.Count))
+        Me.txtPosition.Width = txtTNoLast.Location.X - txtTNoFirst.Location.X + txtTNoLast.Width
 
     End Sub
 #End Region

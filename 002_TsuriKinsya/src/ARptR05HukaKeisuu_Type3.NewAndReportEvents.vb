@@ -61,13 +61,13 @@ Partial Public Class ARptR05HukaKeisuu_Type3
             txtPosition2.RightToLeft = True
             txtPosition3.RightToLeft = True
         End If
-        Dim txt1 As DataDynamics.ActiveReports.TextBox
-        Dim txt3 As DataDynamics.ActiveReports.TextBox
+        Dim txtTNoLast As DataDynamics.ActiveReports.TextBox
+        Dim txtTNoFirst As DataDynamics.ActiveReports.TextBox
         ' txtPosition3 is stretched from the first tower column to the right edge of the last used
         ' one, so MakeTNo must run first. With 32 labels the last column is txtTNo32.
-        txt3 = CType(Detail.Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
-        txt1 = CType(Detail.Controls("txtTNo" & String.Format("{0:00}", _AryTNo.Count)), DataDynamics.ActiveReports.TextBox)
-        txtPosition3.Width = txt1.Location.X - txt3.Location.X + txt1.Width
+        txtTNoFirst = CType(Detail.Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
+        txtTNoLast = CType(Detail.Controls("txtTNo" & String.Format("{0:00}", _AryTNo.Count)), DataDynamics.ActiveReports.TextBox)
+        txtPosition3.Width = txtTNoLast.Location.X - txtTNoFirst.Location.X + txtTNoLast.Width
     End Sub
 
     ''' <summary>
