@@ -149,7 +149,7 @@ Partial Public Class ARptR04VariousSituation_Type1
     ''' </summary>
     Private Sub MakeSourceDt()
         'データテーブルからレポートデータソース作成
-        Dim rowTmp As DataRow = _dtSia2.NewRow
+        Dim rowSia As DataRow = _dtSia2.NewRow
 
         'Sib
         Dim rowSib As DataRow = _dtSib2.NewRow
@@ -161,7 +161,7 @@ Partial Public Class ARptR04VariousSituation_Type1
         Dim rowPMax As DataRow = _dtPM.NewRow
         Dim rowFiMax As DataRow = _dtFiM.NewRow
 
-        _dtSia2.Rows.InsertAt(rowTmp, 0)
+        _dtSia2.Rows.InsertAt(rowSia, 0)
         _dtSib2.Rows.InsertAt(rowSib, 0)
         _dtV2.Rows.InsertAt(rowV, 0)
         _dtSu2.Rows.InsertAt(rowSu, 0)

@@ -134,27 +134,27 @@ Partial Public Class ARptR04VariousSituation_Type2
     ''' </summary>
     Private Sub MakeSourceDt()
 
-        Dim dr10 As DataRow = _dtSia2.NewRow
-        Dim dr9 As DataRow = _dtSib2.NewRow
-        Dim dr8 As DataRow = _dtV2.NewRow
-        Dim dr7 As DataRow = _dtSu2.NewRow
-        Dim dr6 As DataRow = _dtP2.NewRow
-        Dim dr5 As DataRow = _dtFi2.NewRow
+        Dim rowSia As DataRow = _dtSia2.NewRow
+        Dim rowSib As DataRow = _dtSib2.NewRow
+        Dim rowV As DataRow = _dtV2.NewRow
+        Dim rowSu As DataRow = _dtSu2.NewRow
+        Dim rowP As DataRow = _dtP2.NewRow
+        Dim rowFi As DataRow = _dtFi2.NewRow
 
-        Dim dr4 As DataRow = _dtVM.NewRow
-        Dim dr3 As DataRow = _dtPM.NewRow
-        Dim dr2 As DataRow = _dtFiM.NewRow
+        Dim rowVMax As DataRow = _dtVM.NewRow
+        Dim rowPMax As DataRow = _dtPM.NewRow
+        Dim rowFiMax As DataRow = _dtFiM.NewRow
 
-        _dtSia2.Rows.InsertAt(dr10, 0)
-        _dtSib2.Rows.InsertAt(dr9, 0)
-        _dtV2.Rows.InsertAt(dr8, 0)
-        _dtSu2.Rows.InsertAt(dr7, 0)
-        _dtP2.Rows.InsertAt(dr6, 0)
-        _dtFi2.Rows.InsertAt(dr5, 0)
+        _dtSia2.Rows.InsertAt(rowSia, 0)
+        _dtSib2.Rows.InsertAt(rowSib, 0)
+        _dtV2.Rows.InsertAt(rowV, 0)
+        _dtSu2.Rows.InsertAt(rowSu, 0)
+        _dtP2.Rows.InsertAt(rowP, 0)
+        _dtFi2.Rows.InsertAt(rowFi, 0)
 
-        _dtVM.Rows.InsertAt(dr4, 0)
-        _dtPM.Rows.InsertAt(dr3, 0)
-        _dtFiM.Rows.InsertAt(dr2, 0)
+        _dtVM.Rows.InsertAt(rowVMax, 0)
+        _dtPM.Rows.InsertAt(rowPMax, 0)
+        _dtFiM.Rows.InsertAt(rowFiMax, 0)
 
         _dtSia2.Rows.Add()
         _dtSib2.Rows.Add()
