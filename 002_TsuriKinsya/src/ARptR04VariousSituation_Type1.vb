@@ -109,7 +109,7 @@ Partial Public Class ARptR04VariousSituation_Type1
                 End Select
         End Select
 
-        '一覧性強化不具合対応--------------------------------------------------
+        '--------------------------------------------------
         '鉄塔数が１９以下の場合、「吊位置」テキストボックスのサイズを自動調整（最後尾の鉄塔Noの位置に合わせる）
         If _dtEnsen.Rows.Count - 1 <= 19 Then
             Dim ctrlTopTno As DataDynamics.ActiveReports.TextBox = DirectCast(GroupHeader2.Controls("txtTNo01"), DataDynamics.ActiveReports.TextBox)
