@@ -49,9 +49,9 @@ Partial Public Class ARptR04VariousSituation_Type1
 
         '検討状態　吊金車展開、延線、吊金車回収
         Select Case _IstInputData.J01_jyoutai
-            Case 0
+            Case ParamJyoutai.Tenkai
                 txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
-            Case 1
+            Case ParamJyoutai.Ensen
                 If _IstInputData.ENS02_HikisenRD = 0 Then
                     txtKentouJyoutai.Text = "<< 引き線(" + _IstInputData.ENS02_HikisenDr("合成種別名").ToString + ") ← "
                 Else
@@ -62,7 +62,7 @@ Partial Public Class ARptR04VariousSituation_Type1
                 Else
                     txtKentouJyoutai.Text += "付け線(" + _IstInputData.ENS02_TsukesenDr("合成種別名").ToString + ") 延 線 時 >>"
                 End If
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
         End Select
 
@@ -86,21 +86,21 @@ Partial Public Class ARptR04VariousSituation_Type1
 
         '延線方向　下記参照
         Select Case _IstInputData.J01_jyoutai
-            Case 0
+            Case ParamJyoutai.Tenkai
                 Select Case _IstInputData.TTS03_TenkaiHoukou
                     Case 0
                         '下記以外、未設定、設定値不正
                     Case Else
                         txtPosition.RightToLeft = True
                 End Select
-            Case 1
+            Case ParamJyoutai.Ensen
                 Select Case _IstInputData.ENS03_EnsenHoukou
                     Case 0
                         '下記以外、未設定、設定値不正
                     Case Else
                         txtPosition.RightToLeft = True
                 End Select
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 Select Case _IstInputData.TKS03_KaisyuuHoukou
                     Case 0
                         '下記以外、未設定、設定値不正
@@ -225,11 +225,11 @@ Partial Public Class ARptR04VariousSituation_Type1
 
             '吊位置　下記参照
             Select Case _IstInputData.J01_jyoutai
-                Case 0
+                Case ParamJyoutai.Tenkai
                     txtPosition.Text = Cls.ClsCHR.CwPosTT(_fetchCount)
-                Case 1
+                Case ParamJyoutai.Ensen
                     txtPosition.Text = Cls.ClsCHR.CwPosEN(_fetchCount)
-                Case 2
+                Case ParamJyoutai.Kaisyuu
                     txtPosition.Text = Cls.ClsCHR.CwPosTK(_fetchCount)
             End Select
 
