@@ -69,11 +69,11 @@ Partial Public Class ARptR04VariousSituation_Type2
         ' extending direction and 2 the recovering direction. Any other value leaves _Houkou at
         ' the default of its type.
         Select Case _IstInputData.J01_jyoutai
-            Case 0
+            Case ParamJyoutai.Tenkai
                 _Houkou = _IstInputData.TTS03_TenkaiHoukou
-            Case 1
+            Case ParamJyoutai.Ensen
                 _Houkou = _IstInputData.ENS03_EnsenHoukou
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 _Houkou = _IstInputData.TKS03_KaisyuuHoukou
         End Select
 

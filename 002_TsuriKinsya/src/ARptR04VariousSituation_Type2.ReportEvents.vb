@@ -31,10 +31,10 @@ Partial Public Class ARptR04VariousSituation_Type2
         '＜見出し用 検討状態 設定＞
         Select Case _IstInputData.J01_jyoutai
 
-            Case 0
+            Case ParamJyoutai.Tenkai
                 txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
 
-            Case 1
+            Case ParamJyoutai.Ensen
                 If _IstInputData.ENS02_HikisenRD = 0 Then
                     txtKentouJyoutai.Text = "<< 引き線(" + _IstInputData.ENS02_HikisenDr("合成種別名").ToString() + ")" + " ← "
                 Else
@@ -47,7 +47,7 @@ Partial Public Class ARptR04VariousSituation_Type2
                     txtKentouJyoutai.Text += "付け線(" + _IstInputData.ENS02_TsukesenDr("合成種別名").ToString + ")" + " 延 線 時 >>"
                 End If
 
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
 
             Case Else
@@ -234,7 +234,7 @@ Partial Public Class ARptR04VariousSituation_Type2
 
             Select Case _IstInputData.J01_jyoutai
 
-                Case 0
+                Case ParamJyoutai.Tenkai
                     ' 吊り金具退避時
                     '# 吊り金具
                     '### 吊り金車退避時の吊り金具位置出力
@@ -267,7 +267,7 @@ Partial Public Class ARptR04VariousSituation_Type2
                         End Select
                     End If
 
-                Case 1
+                Case ParamJyoutai.Ensen
                     '# 中張力調査（引込線付け線延線作業時）張力引き込み時
                     '# 引込線（展開引き込みや付け線延線を行う）
                     '****************** 延線エンドキャプスタン ******************
@@ -295,7 +295,7 @@ Partial Public Class ARptR04VariousSituation_Type2
                     End If
 
 
-                Case 2
+                Case ParamJyoutai.Kaisyuu
                     '# 吊り金具回収時
                     '# 吊り金具
                     '### 吊り金具退避時の吊り金具位置出力
