@@ -41,11 +41,11 @@ Partial Public Class ARptR05HukaKeisuu_Type1
 
         '位置（方向）
         Select Case _IstInputData.J01_jyoutai
-            Case 0 '金車展開（点検）
+            Case ParamJyoutai.Tenkai '金車展開（点検）
                 _Houkou = _IstInputData.TTS03_TenkaiHoukou
-            Case 1 '延線（点検）
+            Case ParamJyoutai.Ensen '延線（点検）
                 _Houkou = _IstInputData.ENS03_EnsenHoukou
-            Case 2 '金車回収（点検）
+            Case ParamJyoutai.Kaisyuu '金車回収（点検）
                 _Houkou = _IstInputData.TKS03_KaisyuuHoukou
         End Select
 
@@ -75,12 +75,12 @@ Partial Public Class ARptR05HukaKeisuu_Type1
 
         '<状態のタイトル>
         Select Case _IstInputData.J01_jyoutai
-            Case 0 '金車展開（点検）
+            Case ParamJyoutai.Tenkai '金車展開（点検）
                 Me.txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
-            Case 1 '延線（点検）
+            Case ParamJyoutai.Ensen '延線（点検）
                 Me.txtKentouJyoutai.Text = "<< 引き線(" & _IstInputData.ENS02_HikisenDr("合成種別名").ToString & ") ← "
                 Me.txtKentouJyoutai.Text &= "付け線(" & _IstInputData.ENS02_TsukesenDr("合成種別名").ToString & ") 延 線 時 >>"
-            Case 2 '金車回収（点検）
+            Case ParamJyoutai.Kaisyuu '金車回収（点検）
                 Me.txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
         End Select
 
@@ -162,11 +162,11 @@ Partial Public Class ARptR05HukaKeisuu_Type1
 
             '位置の文字列
             Select Case _IstInputData.J01_jyoutai
-                Case 0 '金車展開（点検）
+                Case ParamJyoutai.Tenkai '金車展開（点検）
                     Me.txtPosition.Text = Cls.ClsCHR.CwPosTT(_fetchCount)
-                Case 1 '延線（点検）
+                Case ParamJyoutai.Ensen '延線（点検）
                     Me.txtPosition.Text = Cls.ClsCHR.CwPosEN(_fetchCount)
-                Case 2 '金車回収（点検）
+                Case ParamJyoutai.Kaisyuu '金車回収（点検）
                     Me.txtPosition.Text = Cls.ClsCHR.CwPosTK(_fetchCount)
             End Select
         End If
