@@ -18,11 +18,11 @@ Partial Public Class ARptR05HukaKeisuu_Type3
 
         ' A J01_jyoutai outside 0 to 2 leaves _Houkou at 0, which gives the forward layout.
         Select Case _IstInputData.J01_jyoutai
-            Case 0
+            Case ParamJyoutai.Tenkai
                 _Houkou = _IstInputData.TTS03_TenkaiHoukou
-            Case 1
+            Case ParamJyoutai.Ensen
                 _Houkou = _IstInputData.ENS03_EnsenHoukou
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 _Houkou = _IstInputData.TKS03_KaisyuuHoukou
         End Select
         _dlgWait = dlgWait.IstDialogWait
@@ -36,9 +36,9 @@ Partial Public Class ARptR05HukaKeisuu_Type3
         End If
         txtTime.Text = Gslsn08.Sys.ConvertSn.DateTimeJpn
         Select Case _IstInputData.J01_jyoutai
-            Case 0
+            Case ParamJyoutai.Tenkai
                 txtKentouJyoutai.Text = "<< 吊 金 車 展 開 時 >>"
-            Case 1
+            Case ParamJyoutai.Ensen
                 If _IstInputData.ENS02_HikisenRD = 0 Then
                     txtKentouJyoutai.Text = "<< 引き線(" & _IstInputData.ENS02_HikisenDr("合成種別名").ToString & ") ← "
                 Else
@@ -49,7 +49,7 @@ Partial Public Class ARptR05HukaKeisuu_Type3
                 Else
                     txtKentouJyoutai.Text &= "付け線(" & _IstInputData.ENS02_TsukesenDr("合成種別名").ToString & ") 延 線 時 >>"
                 End If
-            Case 2
+            Case ParamJyoutai.Kaisyuu
                 txtKentouJyoutai.Text = "<< 吊 金 車 回 収 時 >>"
         End Select
         txtLineNameTCount.Text = txtLineNameTCount.Text.Replace("@1", _IstFrmRMain.LineName).Replace("@2", (_dtEnsen.Rows.Count - 1).ToString)
@@ -129,7 +129,7 @@ Partial Public Class ARptR05HukaKeisuu_Type3
                 txtJyoutaiNo3.Text = "(" & _fetchCount + 1 & ")"
             Next
             Select Case _IstInputData.J01_jyoutai
-                Case 0
+                Case ParamJyoutai.Tenkai
 
                     ' In the forward direction, states 0 to 20 fall in band 1, states 21 to 40 in
                     ' band 2 with an offset of 20, and later states in band 3 with an offset of
@@ -170,7 +170,7 @@ Partial Public Class ARptR05HukaKeisuu_Type3
                                 txtPosition3.Text = Cls.ClsCHR.CwPosAllTsuke
                         End Select
                     End If
-                Case 1
+                Case ParamJyoutai.Ensen
                     If _Houkou = 0 Then
                         Select Case _fetchCount
                             Case 0 To 20
@@ -202,7 +202,7 @@ Partial Public Class ARptR05HukaKeisuu_Type3
                                 txtPosition3.Text = Cls.ClsCHR.CwPosAllTsuke
                         End Select
                     End If
-                Case 2
+                Case ParamJyoutai.Kaisyuu
                     If _Houkou = 0 Then
                         Select Case _fetchCount
                             Case 0 To 20
