@@ -49,6 +49,13 @@ Public Class ClsDB
         End Get
     End Property
 
+    ''' <summary>復元元のバックアップ(.mdb)のフォルダ。作業フォルダではなくプログラムのフォルダの backup</summary>
+    Public Shared ReadOnly Property BackupDirPath() As String
+        Get
+            Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backup")
+        End Get
+    End Property
+
 
 #Region "電力線データ"
 
@@ -164,7 +171,7 @@ Public Class ClsDB
 
                         ' The backup folder is resolved against the program folder, not the
                         ' process's current directory.
-                        Dim backUpSrc As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backup", FileName)
+                        Dim backUpSrc As String = Path.Combine(BackupDirPath, FileName)
 
                         Dim copyDist As String = strPath
 
@@ -205,7 +212,7 @@ Public Class ClsDB
             strPath = DirPath & "/" & FileName
         End If
 
-        Dim backUpSrc As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backup", FileName)
+        Dim backUpSrc As String = Path.Combine(BackupDirPath, FileName)
 
         Dim copyDist As String = strPath
 

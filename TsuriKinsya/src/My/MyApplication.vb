@@ -48,7 +48,7 @@ Partial Friend Class MyApplication
         If System.IO.File.Exists(Cls.ClsDB.EnsenSekouMdbPath) = False Then
             ' The backup path is resolved against the program folder, not the current working
             ' directory.
-            If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backup", Cls.ClsDB.EnsenSekouMdbName)) Then
+            If System.IO.File.Exists(System.IO.Path.Combine(Cls.ClsDB.BackupDirPath, Cls.ClsDB.EnsenSekouMdbName)) Then
                 Dim DgRslt = PLCMessage.Share.MSG_FileRestore(Cls.ClsDB.EnsenSekouMdbPath)
                 ' Only Yes restores and only No cancels; any other answer falls through and
                 ' startup goes on without restoring.
@@ -75,7 +75,7 @@ Partial Friend Class MyApplication
         If System.IO.File.Exists(Cls.ClsDB.PowerLineMdbPath) = False Then
             ' The same rules as for EnsenSekou.mdb apply, and this check runs only after that one
             ' passed.
-            If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backup", Cls.ClsDB.PowerLineMdbName)) Then
+            If System.IO.File.Exists(System.IO.Path.Combine(Cls.ClsDB.BackupDirPath, Cls.ClsDB.PowerLineMdbName)) Then
                 Dim DgRslt = PLCMessage.Share.MSG_FileRestore(Cls.ClsDB.PowerLineMdbPath)
                 If DgRslt = DialogResult.Yes Then
                     ' バックアップファイルをコピーする
@@ -97,7 +97,7 @@ Partial Friend Class MyApplication
         ' Wire.mdbの有無を確認
         If System.IO.File.Exists(Cls.ClsDB.WireMdbPath) = False Then
             ' The same rules apply again; Wire.mdb is checked last.
-            If System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "backup", Cls.ClsDB.WireMdbName)) Then
+            If System.IO.File.Exists(System.IO.Path.Combine(Cls.ClsDB.BackupDirPath, Cls.ClsDB.WireMdbName)) Then
                 Dim DgRslt = PLCMessage.Share.MSG_FileRestore(Cls.ClsDB.WireMdbPath)
                 If DgRslt = DialogResult.Yes Then
                     ' バックアップファイルをコピーする
