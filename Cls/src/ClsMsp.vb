@@ -53,8 +53,6 @@ Public Class ClsMsp
             ' If ShowDialog throws, the exception goes on to the caller. The passed-in form is
             ' always disposed, so callers must not reuse it.
             Return frm.ShowDialog
-        Catch ex As Exception
-            Throw
         Finally
             'recさせる(Garbege Collection)
             frm.Dispose()
@@ -65,8 +63,6 @@ Public Class ClsMsp
     Public Shared Function EnsenDataMainte(ByVal frm As Form) As DialogResult
         Try
             Return frm.ShowDialog
-        Catch ex As Exception
-            Throw
         Finally
             'recさせる(Garbege Collection)
             frm.Dispose()
@@ -85,8 +81,6 @@ Public Class ClsMsp
         End If
         Try
             Return frm.ShowDialog
-        Catch ex As Exception
-            Throw
         Finally
             'recさせる(Garbege Collection)
             frm.Dispose()
@@ -104,8 +98,6 @@ Public Class ClsMsp
         End If
         Try
             Return frm.ShowDialog
-        Catch ex As Exception
-            Throw
         Finally
             'recさせる(Garbege Collection)
             frm.Dispose()
